@@ -1,0 +1,9 @@
+''' <summary>
+''' Borderless window showing the points earned; Label2 holds the number.
+''' </summary>
+Public Class odTylu_punkty
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+    End Sub
+End Class
