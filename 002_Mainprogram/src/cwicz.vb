@@ -1,5 +1,6 @@
 Partial Public Class cwicz
     Inherits System.Windows.Forms.UserControl
+    Private _lastParent As Control
 
     ''' <summary>
     ''' Exercise menu placed inside the main window. It fills its parent's client area and shows six
