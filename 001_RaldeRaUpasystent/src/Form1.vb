@@ -137,6 +137,8 @@ Public Class Form1
                         Dim usun As New System.IO.FileInfo(filePath)
                         usun.Delete()
                         UstawieniaFabryczne()
+                        ' The file is closed now: reading on would reset a second time.
+                        Exit Do
                     End Try
                     ' if there is probem reset data and create new file
 
@@ -270,9 +272,11 @@ Public Class Form1
 
         Loop
         FileClose(fileReader)
+        PublicFont = New Font(fontName, fontSize)
+        PublicFontKolumna = New Font(fontNameKolumna, fontSizeKolumna)
     End Sub
 
-    Private Sub tworzNowyPlik()
+    Friend Sub tworzNowyPlik()
 
         Dim strFilePath As String = My.Application.Info.DirectoryPath & "\data\asystent.cfg"
         Dim strFileName As String = "asystent.cfg"
@@ -322,8 +326,8 @@ Public Class Form1
         zmiennabezdupy0(10) = readerwidth
         zmiennabezdupy0(11) = kolumnajakopierwsza
         zmiennabezdupy0(12) = kolumna
-        zmiennabezdupy0(13) = fontNameKolumna
-        zmiennabezdupy0(14) = fontSizeKolumna
+        zmiennabezdupy0(13) = PublicFontKolumna.Name
+        zmiennabezdupy0(14) = PublicFontKolumna.Size
         zmiennabezdupy0(15) = wysrodkowanie
         zmiennabezdupy0(16) = PodswietlajSlowaLiterowe
         zmiennabezdupy0(17) = PodswietlajIloscSlow

@@ -1,0 +1,78 @@
+Imports RaldeRaUp_asystent
+
+''' <summary>
+''' The reading assistant (part 001): its settings file and its text splitting, through Form1 and
+''' its settings form as the program joins them. Runs with the test runner copied into bin, so that
+''' My.Application.Info.DirectoryPath is the program's folder.
+''' </summary>
+Public Class AssistantTests
+    Private ReadOnly plik As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "asystent.cfg")
+
+    Private Function NowyForm1() As Form1
+        Dim f = RaldeRaUp_asystent.My.MyProject.Forms.Form1
+        If f.Visible Then f.Close()
+        RaldeRaUp_asystent.My.MyProject.Forms.Form1 = Nothing
+        f = RaldeRaUp_asystent.My.MyProject.Forms.Form1
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub SettingsAreWrittenSavedAndReset()
+        Directory.CreateDirectory(Path.GetDirectoryName(plik))
+        File.Delete(plik)
+        Dim f = NowyForm1()
+        Assert.Equal(19, File.ReadAllLines(plik).Length)
+        Assert.Equal(240, f.interwal)
+
+        Dim u = RaldeRaUp_asystent.My.MyProject.Forms.Ustawienia
+        u.Show()
+        u.NumericInterwal.Value = 120
+        u.CheckBoxKolumna.Checked = True
+        u.ButtonZapisz.PerformClick()
+        Assert.Equal("120", File.ReadAllLines(plik)(1))
+
+        f.Close()
+        f = NowyForm1()
+        Assert.Equal(120, f.interwal)
+        Assert.True(f.kolumnajakopierwsza)
+
+        u = RaldeRaUp_asystent.My.MyProject.Forms.Ustawienia
+        u.Show()
+        u.ButtonFabryczne.PerformClick()
+        Assert.Equal(240, f.interwal)
+        Assert.Equal(240, u.NumericInterwal.Value)
+        u.Close()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DamagedSettingsFileIsReplacedByDefaults()
+        Directory.CreateDirectory(Path.GetDirectoryName(plik))
+        File.WriteAllLines(plik, {"to nie kolor", "x"})
+        Dim f = NowyForm1()
+        Assert.Equal(240, f.interwal)
+        Assert.Equal(19, File.ReadAllLines(plik).Length)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PastedTextIsSplitIntoWordListsAndOpensTheReader()
+        Dim f = NowyForm1()
+        f.kolumnajakopierwsza = False
+        f.iloscSlow = 1
+        Dim wklej = GetType(Form1).GetMethod("Wklej", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+        Clipboard.Clear()
+        wklej.Invoke(f, Nothing)
+        Assert.Empty(f.listaslow2)
+
+        Clipboard.SetText("a to jest kot domowy.Koniec")
+        wklej.Invoke(f, Nothing)
+        Assert.Equal({"a", "to", "jest", "kot", "domowy.", "Koniec"}, f.listaslow2.ToArray())
+        Assert.Equal({"a to ", "jest", "kot domowy.", "Koniec"}, f.listaslow.ToArray())
+        Assert.True(Application.OpenForms().OfType(Of Tahistoskop).Any)
+        RaldeRaUp_asystent.My.MyProject.Forms.Tahistoskop.Close()
+        f.Close()
+    End Sub
+End Class
