@@ -8,13 +8,13 @@ cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* bin/
 export MONO_IOMAP=all ALSA_CONFIG_PATH=/usr/share/alsa/alsa.conf:$PWD/stubs/alsa/asound.conf
 # the SQL Server stand-in, on a fresh database of its own
 rm -f /tmp/raldera-test.db
-mono bin/stubs/sqlserver.exe 14330 /tmp/raldera-test.db > /tmp/raldera-sqlserver.log 2>&1 &
+mono bin/stubs/SqlServerStandIn.exe 14330 /tmp/raldera-test.db 002_Mainprogram/data/db/schema.sql > /tmp/raldera-sqlserver.log 2>&1 &
 sql=$!
 trap 'kill $sql 2>/dev/null || true' EXIT
-sleep 2
+for i in $(seq 60); do (echo > /dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.5; done
 cd bin
 rc=0
-xvfb-run -a -s "-screen 0 1280x800x24" mono xunit.console.exe Tests.dll -noshadow -noappdomain -xml ../test-results.xml || rc=$?
+xvfb-run -a -s "-screen 0 1280x800x24" mono xunit.console.exe Tests.dll -noshadow -noappdomain -parallel none -xml ../test-results.xml || rc=$?
 cd ..
 python3 - <<'PY'
 import xml.etree.ElementTree as ET

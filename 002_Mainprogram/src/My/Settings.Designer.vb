@@ -39,6 +39,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;User ID=program;Password=program;MultipleActiveResultSets=True;Connect Timeout=180")>  _
+        Public ReadOnly Property polaczenieSQL() As String
+            Get
+                Return CType(Me("polaczenieSQL"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
