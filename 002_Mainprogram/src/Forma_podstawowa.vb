@@ -212,6 +212,7 @@ Public Class Forma_podstawowa
             ms.Close()
 
             GrajNaStarcie = True
+            glosnosc = 100
         End If
 
         Me.Controls.Add(player_men)

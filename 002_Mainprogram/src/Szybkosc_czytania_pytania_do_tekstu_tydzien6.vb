@@ -217,6 +217,10 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien6
             RadioButton42.BackColor = Color.Tomato
             iloscPytan += 1
             Ostatni()
+        ElseIf RadioButton32.Checked = True Then
+            RadioButton32.BackColor = Color.Tomato
+            iloscPytan += 1
+            Ostatni()
         End If
     End Sub
 

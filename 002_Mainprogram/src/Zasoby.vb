@@ -614,4 +614,134 @@ Public Class Zasoby
             End If
         Next
     End Sub
+    '########################################################################### listy słów
+    ''' <summary>
+    ''' Appends every word of one word file in data\pliki txt\slowa (the files Edytuj_slowa edits,
+    ''' one word per line) to lista. A missing file adds nothing.
+    ''' </summary>
+    Private Sub wczytajSlowa(ByVal nazwaPliku As String, ByRef lista As List(Of String))
+        Dim sciezka As String = My.Application.Info.DirectoryPath & "\data\pliki txt\slowa\" & nazwaPliku
+        If Not File.Exists(sciezka) Then Exit Sub
+        For Each slowo As String In File.ReadAllText(sciezka).Split(New Char() {" "c, ControlChars.Cr, ControlChars.Lf, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
+            lista.Add(slowo)
+        Next
+    End Sub
+    ''' <summary>
+    ''' Appends the words of every length file (3 to 20 letters) that begin with litera, ignoring
+    ''' case, so the letter lists follow the same edited files.
+    ''' </summary>
+    Private Sub wczytajSlowaNaLitere(ByVal litera As String, ByRef lista As List(Of String))
+        Dim wszystkie As New List(Of String)
+        For dlugosc As Integer = 3 To 20
+            wczytajSlowa(dlugosc.ToString & "literowe.txt", wszystkie)
+        Next
+        For Each slowo As String In wszystkie
+            If slowo.StartsWith(litera, StringComparison.OrdinalIgnoreCase) Then lista.Add(slowo)
+        Next
+    End Sub
+    Public Sub GenerujLista3Literowa()
+        wczytajSlowa("3literowe.txt", lista_3literowa)
+    End Sub
+    Public Sub GenerujLista4Literowa()
+        wczytajSlowa("4literowe.txt", lista_4literowa)
+    End Sub
+    Public Sub GenerujLista5Literowa()
+        wczytajSlowa("5literowe.txt", lista_5literowa)
+    End Sub
+    Public Sub GenerujLista6Literowa()
+        wczytajSlowa("6literowe.txt", lista_6literowa)
+    End Sub
+    Public Sub GenerujLista7Literowa()
+        wczytajSlowa("7literowe.txt", lista_7literowa)
+    End Sub
+    Public Sub GenerujLista8Literowa()
+        wczytajSlowa("8literowe.txt", lista_8literowa)
+    End Sub
+    Public Sub GenerujLista9Literowa()
+        wczytajSlowa("9literowe.txt", lista_9literowa)
+    End Sub
+    Public Sub GenerujLista10Literowa()
+        wczytajSlowa("10literowe.txt", lista_10literowa)
+    End Sub
+    Public Sub GenerujLista11Literowa()
+        wczytajSlowa("11literowe.txt", lista_11literowa)
+    End Sub
+    Public Sub GenerujLista12Literowa()
+        wczytajSlowa("12literowe.txt", lista_12literowa)
+    End Sub
+    Public Sub GenerujLista13Literowa()
+        wczytajSlowa("13literowe.txt", lista_13literowa)
+    End Sub
+    Public Sub GenerujLista14Literowa()
+        wczytajSlowa("14literowe.txt", lista_14literowa)
+    End Sub
+    Public Sub GenerujLista15Literowa()
+        wczytajSlowa("15literowe.txt", lista_15literowa)
+    End Sub
+    Public Sub GenerujLista16Literowa()
+        wczytajSlowa("16literowe.txt", lista_16literowa)
+    End Sub
+    Public Sub GenerujLista17Literowa()
+        wczytajSlowa("17literowe.txt", lista_17literowa)
+    End Sub
+    Public Sub GenerujLista18Literowa()
+        wczytajSlowa("18literowe.txt", lista_18literowa)
+    End Sub
+    Public Sub GenerujLista19Literowa()
+        wczytajSlowa("19literowe.txt", lista_19literowa)
+    End Sub
+    Public Sub GenerujLista20Literowa()
+        wczytajSlowa("20literowe.txt", lista_20literowa)
+    End Sub
+    Public Sub Generuj_listeA()
+        wczytajSlowaNaLitere("A", listaA)
+    End Sub
+    Public Sub Generuj_listeB()
+        wczytajSlowaNaLitere("B", listaB)
+    End Sub
+    Public Sub Generuj_listeC()
+        wczytajSlowaNaLitere("C", listaC)
+    End Sub
+    Public Sub Generuj_listeD()
+        wczytajSlowaNaLitere("D", listaD)
+    End Sub
+    Public Sub Generuj_listeE()
+        wczytajSlowaNaLitere("E", listaE)
+    End Sub
+    Public Sub Generuj_listeF()
+        wczytajSlowaNaLitere("F", listaF)
+    End Sub
+    Public Sub Generuj_listeG()
+        wczytajSlowaNaLitere("G", listaG)
+    End Sub
+    Public Sub Generuj_listeH()
+        wczytajSlowaNaLitere("H", listaH)
+    End Sub
+    Public Sub Generuj_listeI()
+        wczytajSlowaNaLitere("I", listaI)
+    End Sub
+    Public Sub Generuj_listeJ()
+        wczytajSlowaNaLitere("J", listaJ)
+    End Sub
+    Public Sub Generuj_listeK()
+        wczytajSlowaNaLitere("K", listaK)
+    End Sub
+    Public Sub Generuj_listeL()
+        wczytajSlowaNaLitere("L", listaL)
+    End Sub
+    Public Sub Generuj_listeM()
+        wczytajSlowaNaLitere("M", listaM)
+    End Sub
+    Public Sub Generuj_listeN()
+        wczytajSlowaNaLitere("N", listaN)
+    End Sub
+    Public Sub Generuj_listeO()
+        wczytajSlowaNaLitere("O", listaO)
+    End Sub
+    Public Sub Generuj_listeP()
+        wczytajSlowaNaLitere("P", listaP)
+    End Sub
+    Public Sub Generuj_listeR()
+        wczytajSlowaNaLitere("R", listaR)
+    End Sub
 End Class

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.IO.File
 Imports org.apache.pdfbox
 Imports org.apache.pdfbox.pdmodel
 Imports org.apache.pdfbox.util
@@ -938,7 +937,7 @@ Public Class czytelnia_Class
                 listaszaredoczarnych.Add(listaLabeli_szare(ii).Text.Substring(0, zakres))
                 listaszaredoczarnych.Add(listaLabeli_szare(ii).Text.Substring(zakres, zakres))
                 listaszaredoczarnych.Add(listaLabeli_szare(ii).Text.Substring(2 * zakres))
-            ElseIf listaLabeli_szare(ii).Text.Length >= zakres And listaLabeli_szare(ii).Text.Length < 2 * zakres Then
+            ElseIf listaLabeli_szare(ii).Text.Length >= szerokosc / 2 And listaLabeli_szare(ii).Text.Length < 2 * zakres Then
                 Dim iii As Integer = 0
                 Dim tekstasfa As String = listaLabeli_szare(ii).Text.Substring(0, (szerokosc / 2))
                 If tekstasfa.Substring(tekstasfa.Length - 1) = " " Then

@@ -8,7 +8,7 @@ Public Class info_cwiczenie9_pam_memory
     Private Sub Button1_Click(sender As System.Object, e As EventArgs) Handles Button1.Click
         ' Audio.Play runs in the background, so closing does not wait for the sound.
         My.Computer.Audio.Play(My.Application.Info.DirectoryPath + "\data\sounds\Bleeep-Public_D-17_hifi.wav")
-        gra_w_kolory.Enabled = True
+        cwiczenie9_pam_memory.Enabled = True
         Me.Close()
     End Sub
 

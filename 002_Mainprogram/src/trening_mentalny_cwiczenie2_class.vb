@@ -756,9 +756,6 @@ Public Class trening_mentalny_cwiczenie2_class
                 Next
             Next
         End If
-        For i As Integer = 0 To tablicadzielnikow3.Count - 1
-            MsgBox(tablicadzielnikow3(i).ToString)
-        Next
         losowyDzielnik = tablicadzielnikow3(randomNum.Next(0, tablicadzielnikow3.Count))
         Return losowyDzielnik
 

@@ -34,7 +34,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Enum
 
     ''' <summary>A collection whose items can also be found by their Name.</summary>
-    Public Class NamedCollection(Of T As {Class, INamed})
+    Public Class NamedCollection(Of T As {Class, INamed, New})
         Inherits Collection(Of T)
         Friend Owner As Chart
 
@@ -43,6 +43,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 Return Me.First(Function(x) x.Name = name)
             End Get
         End Property
+
+        Public Overloads Function Add(ByVal name As String) As T
+            Dim item As New T
+            item.Name = name
+            Add(item)
+            Return item
+        End Function
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As T)
             MyBase.InsertItem(index, item)
@@ -56,7 +63,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Interface INamed
-        ReadOnly Property Name As String
+        Property Name As String
     End Interface
 
     Public Class ElementPosition
@@ -87,6 +94,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class AxisScaleBreakStyle
         Public Property Spacing As Double
         Public Property CollapsibleSpaceThreshold As Integer
+        Public Property StartFromZero As StartFromZero
     End Class
 
     Public Class Axis
@@ -211,11 +219,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             item.Owner = Owner
             MyBase.InsertItem(index, item)
         End Sub
-        Public Overloads Function Add(ByVal name As String) As Series
-            Dim s As New Series(name)
-            Add(s)
-            Return s
-        End Function
     End Class
 
     ''' <summary>The chart control: holds areas, series, legends and titles and paints them.</summary>

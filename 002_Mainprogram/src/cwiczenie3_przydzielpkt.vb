@@ -1,0 +1,22 @@
+''' <summary>
+''' Points of a cwiczenie3_tekstNaOkregu round. Set dobrze and pkt before showing it.
+''' </summary>
+Public Class cwiczenie3_przydzielpkt
+    Public dobrze As Boolean
+    Public pkt As Integer
+
+    Private Sub cwiczenie3_przydzielpkt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\data\sounds\deep_pon-xrikazen-7422_hifi.wav")
+        If dobrze = True Then
+            Label2.ForeColor = Color.LightGreen
+        Else
+            Label2.ForeColor = Color.Tomato
+        End If
+        Label2.Text = pkt.ToString
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\data\sounds\Bleeep-Public_D-17_hifi.wav")
+        Me.Close()
+    End Sub
+End Class

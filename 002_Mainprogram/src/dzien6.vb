@@ -1,0 +1,27 @@
+''' <summary>
+''' Day 6 of the course: the eye exercise, then task 1 (dzien6_graWkolory) and the tasks below in order.
+''' The fields keep the names the exercises use to reach this day's tasks.
+''' </summary>
+Public Class dzien6
+    Inherits dzien_baza
+
+    Public dzien6_zadanie1 As New dzien6_graWkolory
+    Public dzien6_zadanie2 As New dzien1_zadanie2
+    Public dzien6_zadanie3 As New dzien1_zadanie2
+    Public dzien6_zadanie4 As New dzien1_zadanie3
+    Public dzien6_zadanie5 As New dzien1_zadanie4
+    Public dzien6_zadanie6 As New dzien1_zadanie5
+    Public dzien6_zadanie7 As New dzien1_zadanie6
+    Public dzien6_zadanie8 As New dzien3_szukanieprzedrostkow_forma
+
+    Public Sub New()
+        MyBase.New()
+        kroki.Add(Sub() Bezposrednio(dzien6_zadanie2, Sub() dzien6_zadanie2.start(poziom, True)))
+        kroki.Add(Sub() Bezposrednio(dzien6_zadanie3, Sub() dzien6_zadanie3.start(poziom, False)))
+        kroki.Add(Sub() Bezposrednio(dzien6_zadanie4, Sub() dzien6_zadanie4.start(poziom)))
+        kroki.Add(Sub() Bezposrednio(dzien6_zadanie5, Sub() dzien6_zadanie5.start(poziom)))
+        kroki.Add(Sub() ZOpisem(dzien_kwadratyPamieciowe, dzien6_zadanie6))
+        kroki.Add(Sub() ZOpisem(dzien_kostki, dzien6_zadanie7))
+        kroki.Add(Sub() ZOpisem(dzien3_szukanieprzedrostkow, dzien6_zadanie8))
+    End Sub
+End Class

@@ -1,0 +1,12 @@
+''' <summary>
+''' Result of the reading test of week 6: the result form of week 1 with this week's table.
+''' </summary>
+Public Class szybkosc_czytania_tydz6_pozzro
+    Inherits szybkoscczytania_tydz1_pozzro
+
+    Protected Overrides ReadOnly Property numerTygodnia As Integer
+        Get
+            Return 6
+        End Get
+    End Property
+End Class

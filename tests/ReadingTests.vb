@@ -1,0 +1,240 @@
+Imports Main_program
+
+''' <summary>
+''' Reading: the weekly reading speed tests (Szybkosc_czytania_tydzienN, their question forms and
+''' result forms), the reading room (CzytelniaForm, PDFs through the PDFBox stand-in, bookmarks),
+''' and the settings editors' word list and mail. The week test saves through the SQL Server
+''' stand-in on 127.0.0.1:14330. Runs with the test runner in bin, so that
+''' My.Application.Info.DirectoryPath is the program's folder.
+''' </summary>
+Public Class ReadingTests
+
+    Private Shared ReadOnly Property Glowna As Forma_podstawowa
+        Get
+            Return Main_program.My.MyProject.Forms.Forma_podstawowa
+        End Get
+    End Property
+
+    Private Shared ReadOnly Property Katalog As String
+        Get
+            Return Main_program.My.MyProject.Application.Info.DirectoryPath
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Closes the message boxes the program shows (answering Yes), so that a test never waits on
+    ''' one; their texts are kept in Komunikaty.
+    ''' </summary>
+    Private Class ZamykanieKomunikatow
+        Implements IDisposable
+        Public ReadOnly Komunikaty As New List(Of String)
+        Private WithEvents zegar As New Timer With {.Interval = 100}
+
+        Public Sub New()
+            zegar.Start()
+        End Sub
+
+        Private Sub zegar_Tick(sender As Object, e As EventArgs) Handles zegar.Tick
+            For Each okno As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If okno.GetType().Name.Contains("MessageBox") Then
+                    Komunikaty.Add(String.Join(" ", okno.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                    okno.DialogResult = DialogResult.Yes
+                    okno.Close()
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            zegar.Stop()
+            zegar.Dispose()
+        End Sub
+    End Class
+
+    Private Shared Sub Pokaz(okno As Form)
+        okno.TopLevel = False
+        Glowna.Controls.Add(okno)
+        okno.Show()
+    End Sub
+
+    Private Shared Function Kontrolka(Of T As Control)(rodzic As Control, nazwa As String) As T
+        Return DirectCast(rodzic.Controls.Find(nazwa, True)(0), T)
+    End Function
+
+    ''' <summary>
+    ''' Words of the week text as the reading form counts them.
+    ''' </summary>
+    Private Shared Function SlowaTekstu(plik As String) As Integer
+        Dim tekst As String = New czytelnia_Class().przygotuj_tekst(File.ReadAllText(plik, System.Text.Encoding.Default) & vbLf)
+        Return Szybkosc_czytania_tydzien1.PoliczSlowa(tekst.Split(" "c).Where(Function(s) s.Length > 0).ToList())
+    End Function
+
+    ' The right and a wrong answer of each question of week 1, by check button 1 to 20.
+    Private Shared ReadOnly Dobre() As String = {"RadioButton2", "RadioButton6", "RadioButton9", "RadioButton10", "RadioButton14", "RadioButton18", "RadioButton20", "RadioButton24", "RadioButton27", "RadioButton29", "RadioButton31", "RadioButton36", "RadioButton38", "RadioButton41", "RadioButton44", "RadioButton47", "RadioButton50", "RadioButton53", "RadioButton57", "RadioButton58"}
+    Private Shared ReadOnly Zle() As String = {"RadioButton3", "RadioButton5", "RadioButton7", "RadioButton11", "RadioButton13", "RadioButton16", "RadioButton19", "RadioButton22", "RadioButton25", "RadioButton28", "RadioButton32", "RadioButton34", "RadioButton39", "RadioButton40", "RadioButton45", "RadioButton48", "RadioButton49", "RadioButton52", "RadioButton55", "RadioButton59"}
+
+    <Fact>
+    Public Sub AWeekTestGivesWordsPerMinuteAndComprehensionAndShowsThemNextTime()
+        Using komunikaty As New ZamykanieKomunikatow
+            Glowna.id_uzytkownika = 700000 + New Random().Next(99999)
+            Glowna.data = Today
+            Dim slowa As Integer = SlowaTekstu(Path.Combine(Katalog, "data", "dc", "Tydzien1.txt"))
+
+            Dim czytanie = Main_program.My.MyProject.Forms.Szybkosc_czytania_tydzien1
+            Pokaz(czytanie)
+            Assert.True(czytanie.Button1.Enabled)
+            Dim zewnatrz = Stopwatch.StartNew()
+            czytanie.Button1.PerformClick()
+            Dim wewnatrz = Stopwatch.StartNew()
+            While czytanie.Button2.Text <> "Koniec"
+                czytanie.Button2.PerformClick()
+            End While
+            Threading.Thread.Sleep(1500)
+            wewnatrz.Stop()
+            czytanie.Button2.PerformClick()
+            zewnatrz.Stop()
+
+            ' The clock runs from Start to the click on Koniec.
+            Assert.InRange(czytanie.szybkoscczytania, CInt(Math.Floor(slowa / zewnatrz.Elapsed.TotalMinutes)), CInt(Math.Ceiling(slowa / wewnatrz.Elapsed.TotalMinutes)))
+
+            ' Eighteen right answers of twenty: 5 points each.
+            Dim pytania = Main_program.My.MyProject.Forms.szybkosc_czytania_pytania_do_tekstu_tydzien1
+            Assert.True(pytania.Visible)
+            For i As Integer = 0 To 19
+                Kontrolka(Of RadioButton)(pytania, If(i < 2, Zle(i), Dobre(i))).Checked = True
+                Kontrolka(Of Button)(pytania, "Button" & (i + 1).ToString).PerformClick()
+            Next
+            Assert.Equal(90, pytania.rezultat)
+
+            Dim wynik = Main_program.My.MyProject.Forms.szybkoscczytania_tydz1_pozzro
+            Assert.True(wynik.Visible)
+            Assert.Same(pytania, wynik.Parent)
+            Assert.Equal(czytanie.szybkoscczytania.ToString & " słów/minutę", wynik.Label3.Text)
+            Assert.Equal("90 %", wynik.Label5.Text)
+            Assert.Equal(szybkoscczytania_tydz1_pozzro.Efektywnosc(czytanie.szybkoscczytania, 90).ToString & " słów/minutę", wynik.Label7.Text)
+
+            Dim predkosc As Integer = czytanie.szybkoscczytania
+            wynik.Button1.PerformClick()
+            Assert.True(czytanie.IsDisposed)
+            Assert.True(pytania.IsDisposed)
+
+            ' The next visit shows the saved result.
+            Dim ponownie = Main_program.My.MyProject.Forms.Szybkosc_czytania_tydzien1
+            Pokaz(ponownie)
+            Assert.Equal(predkosc.ToString & " słów/minutę", ponownie.Label4.Text)
+            Assert.Equal("90 %", ponownie.Label5.Text)
+            Assert.Equal(Today.ToString("dd-MM-yyyy", Globalization.CultureInfo.InvariantCulture), ponownie.Label3.Text)
+            ponownie.Close()
+            Assert.Empty(komunikaty.Komunikaty)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SpeedIsTheWordsOverTheMinutesWithoutLineBreaks()
+        Assert.Equal(300, Szybkosc_czytania_tydzien1.SlowaNaMinute(450, TimeSpan.FromSeconds(90)))
+        Assert.Equal(0, Szybkosc_czytania_tydzien1.SlowaNaMinute(450, TimeSpan.Zero))
+        Dim tekst As String = New czytelnia_Class().przygotuj_tekst("Ala ma kota." & vbCrLf & "Kot ma Alę." & vbLf)
+        Assert.Equal(6, Szybkosc_czytania_tydzien1.PoliczSlowa(tekst.Split(" "c).ToList()))
+    End Sub
+
+    <Fact>
+    Public Sub EffectiveSpeedIsTheUnderstoodShareRounded()
+        Assert.Equal(240, szybkoscczytania_tydz1_pozzro.Efektywnosc(300, 80))
+        Assert.Equal(117, szybkoscczytania_tydz1_pozzro.Efektywnosc(333, 35))
+        Assert.Equal(0, szybkoscczytania_tydz1_pozzro.Efektywnosc(333, 0))
+    End Sub
+
+    ''' <summary>
+    ''' A PDF of three pages, one line each, shows its text in the reader.
+    ''' </summary>
+    <Fact>
+    Public Sub APdfShowsItsTextInTheReadingRoom()
+        Using komunikaty As New ZamykanieKomunikatow
+            Glowna.sciezkadoczytelnia = Path.Combine(Katalog, "..", "tests", "czytelnia_test.pdf")
+            Dim czytnik = Main_program.My.MyProject.Forms.CzytelniaForm
+            Pokaz(czytnik)
+            Dim wiersze = czytnik.Panel1.Controls.Cast(Of Control)().Select(Function(c) c.Text).Where(Function(t) t <> "").ToList()
+            Assert.Equal({"Ala ma kota. Strona pierwsza.", "Kot ma Ale. Strona druga.", "Koniec tekstu. Strona trzecia."}, wiersze)
+            Assert.Equal("1 / 1", czytnik.Label2.Text)
+            czytnik.Button6.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ABookmarkTakesTheReaderBackToItsPage()
+        Using komunikaty As New ZamykanieKomunikatow
+            Dim ksiazka As String = Path.Combine(Path.GetTempPath(), "czytanie_zakladka_" & Guid.NewGuid().ToString("N") & ".txt")
+            File.Copy(Path.Combine(Katalog, "data", "dc", "Tydzien3.txt"), ksiazka)
+            Glowna.sciezkadoczytelnia = ksiazka
+            Dim czytnik = Main_program.My.MyProject.Forms.CzytelniaForm
+            Pokaz(czytnik)
+            Dim stron As Integer = CInt(czytnik.Label2.Text.Split("/"c)(1))
+            Assert.True(stron >= 2)
+            czytnik.Button2.PerformClick()
+            Assert.Equal("2 / " & stron, czytnik.Label2.Text)
+            czytnik.Button4.PerformClick()
+            czytnik.Button6.PerformClick()
+
+            Dim znowu = Main_program.My.MyProject.Forms.CzytelniaForm
+            Pokaz(znowu)
+            Assert.Equal("1 / " & stron, znowu.Label2.Text)
+            Assert.Equal("str. 2", znowu.Label26.Text)
+            znowu.Button5.PerformClick()
+            Assert.Equal("2 / " & stron, znowu.Label2.Text)
+            znowu.Button6.PerformClick()
+            File.Delete(Path.Combine(Katalog, "data", "bookmark", Path.GetFileName(ksiazka) & ".cfg"))
+            File.Delete(ksiazka)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewWordsAreTheUnknownWordsOfTheListsLength()
+        Dim posiadane As New List(Of String) From {"zebra"}
+        Assert.Equal({"kotek", "nowak", "krowa"}, dodajSlowa_okno.NoweSlowa("Zebra, kotek i nowak. Krowa! Kotek 12345 łąka", 5, posiadane))
+    End Sub
+
+    ''' <summary>
+    ''' A word list opened in Edytuj_slowa, extended through dodajSlowa_okno and saved, is read back
+    ''' from its file with the new words, one per line.
+    ''' </summary>
+    <Fact>
+    Public Sub AnEditedWordListIsSavedToItsFile()
+        Using komunikaty As New ZamykanieKomunikatow
+            Dim nazwa As String = "czytanie_" & Guid.NewGuid().ToString("N") & ".txt"
+            Dim plik As String = Path.Combine(Katalog, "data", "pliki txt", "slowa", nazwa)
+            File.WriteAllText(plik, "kotek" & vbCrLf & "zebra" & vbCrLf)
+            Try
+                Dim edytor As New Edytuj_slowa
+                edytor.Show()
+                edytor.ListBox1.SelectedIndex = edytor.ListBox1.Items.IndexOf(nazwa)
+                Assert.Equal("2 słów", edytor.Label1.Text)
+                Assert.Equal(5, edytor.literowe)
+
+                Dim dodawanie As New dodajSlowa_okno
+                dodawanie.listaposiadanychslowa = New List(Of String) From {"kotek", "zebra"}
+                edytor.odswiezkarte(dodajSlowa_okno.NoweSlowa("Krowa i kotek, nowak.", edytor.literowe, dodawanie.listaposiadanychslowa))
+                edytor.Button7.PerformClick()
+
+                Assert.Equal({"kotek", "zebra", "krowa", "nowak"}, File.ReadAllLines(plik).Where(Function(l) l <> ""))
+                Assert.Contains(komunikaty.Komunikaty, Function(k) k.Contains("Zapis udany!"))
+                edytor.Dispose()
+            Finally
+                File.Delete(plik)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AMessageLandsInThePickupFolder()
+        Dim przed As New HashSet(Of String)
+        If Directory.Exists(Poczt_wyslijmaila.KatalogPoczty()) Then przed.UnionWith(Directory.GetFiles(Poczt_wyslijmaila.KatalogPoczty()))
+        Poczt_wyslijmaila.Wyslij("jan.kowalski@example.com", "Pytanie o kurs", "Dzień dobry.")
+        Dim nowe = Directory.GetFiles(Poczt_wyslijmaila.KatalogPoczty(), "*.eml").Where(Function(p) Not przed.Contains(p)).ToList()
+        Assert.Single(nowe)
+        Dim tresc As String = File.ReadAllText(nowe(0))
+        Assert.Contains("To: " & Main_program.My.MySettings.Default.PocztaAdresat, tresc)
+        Assert.Contains("From: jan.kowalski@example.com", tresc)
+        File.Delete(nowe(0))
+
+        Assert.Throws(Of FormatException)(Sub() Poczt_wyslijmaila.Wyslij("nie adres", "x", "y"))
+    End Sub
+End Class
