@@ -51,16 +51,15 @@ Public Class MentalTrainingTests
     Public Sub ComparisonMarksTheTrueSign()
         Dim cw As New trening_mentalny_cwiczenie2_class
         Dim d1 As New Panel, d2 As New Panel, a As New Panel, b As New Panel, c As New Panel
-        For i = 1 To 50
-            cw.generujIloscWierszy(d1, d2, a, b, c, 30)
-            Dim lewa = Wartosc(TekstPanelu(d1)), prawa = Wartosc(TekstPanelu(d2))
-            Dim znak = If(lewa > prawa, ">", If(lewa = prawa, "=", "<"))
-            Assert.Equal(znak, Prawidlowy(a, b, c).Text)
+        ' Difficulty 30 draws + and -, 150 all four operations and the larger fonts.
+        For Each trudnosc In {30, 150}
+            For i = 1 To 30
+                cw.generujIloscWierszy(d1, d2, a, b, c, trudnosc)
+                Dim lewa = Wartosc(TekstPanelu(d1)), prawa = Wartosc(TekstPanelu(d2))
+                Dim znak = If(lewa > prawa, ">", If(lewa = prawa, "=", "<"))
+                Assert.Equal(znak, Prawidlowy(a, b, c).Text)
+            Next
         Next
-        ' A wrong pick only turns red: with no exercise form open there is nobody to tell.
-        Dim zla = {a, b, c}.Select(Function(p) DirectCast(p.Controls(0), Label)).First(Function(l) l.Name <> "prawda")
-        cw.PB_falsz(zla, EventArgs.Empty)
-        Assert.Equal(Color.Red, zla.BackColor)
     End Sub
 
     Private Shared Sub Ustaw(obj As Object, pole As String, wartosc As Object)

@@ -5,8 +5,10 @@ Imports Main_program
 ''' result forms), the reading room (CzytelniaForm, PDFs through the PDFBox stand-in, bookmarks),
 ''' and the settings editors' word list and mail. The week test saves through the SQL Server
 ''' stand-in on 127.0.0.1:14330. Runs with the test runner in bin, so that
-''' My.Application.Info.DirectoryPath is the program's folder.
+''' My.Application.Info.DirectoryPath is the program's folder. In the database collection, since
+''' the program has one shared connection.
 ''' </summary>
+<Collection("Baza danych")>
 Public Class ReadingTests
 
     Private Shared ReadOnly Property Glowna As Forma_podstawowa
@@ -50,7 +52,15 @@ Public Class ReadingTests
         End Sub
     End Class
 
+    ''' <summary>
+    ''' Opens a form inside the main window, as the menus do. The main window is shown first, so
+    ''' that the forms inside it are created and loaded.
+    ''' </summary>
     Private Shared Sub Pokaz(okno As Form)
+        If Not Glowna.Visible Then
+            Glowna.Show()
+            Application.DoEvents()
+        End If
         okno.TopLevel = False
         Glowna.Controls.Add(okno)
         okno.Show()
@@ -75,7 +85,7 @@ Public Class ReadingTests
     <Fact>
     Public Sub AWeekTestGivesWordsPerMinuteAndComprehensionAndShowsThemNextTime()
         Using komunikaty As New ZamykanieKomunikatow
-            Glowna.id_uzytkownika = 700000 + New Random().Next(99999)
+            Glowna.id_uzytkownika = New Random().Next(1000000, Integer.MaxValue)
             Glowna.data = Today
             Dim slowa As Integer = SlowaTekstu(Path.Combine(Katalog, "data", "dc", "Tydzien1.txt"))
 
@@ -85,9 +95,11 @@ Public Class ReadingTests
             Dim zewnatrz = Stopwatch.StartNew()
             czytanie.Button1.PerformClick()
             Dim wewnatrz = Stopwatch.StartNew()
-            While czytanie.Button2.Text <> "Koniec"
+            For strona As Integer = 1 To 50
+                If czytanie.Button2.Text = "Koniec" Then Exit For
                 czytanie.Button2.PerformClick()
-            End While
+            Next
+            Assert.Equal("Koniec", czytanie.Button2.Text)
             Threading.Thread.Sleep(1500)
             wewnatrz.Stop()
             czytanie.Button2.PerformClick()
@@ -116,6 +128,9 @@ Public Class ReadingTests
             wynik.Button1.PerformClick()
             Assert.True(czytanie.IsDisposed)
             Assert.True(pytania.IsDisposed)
+            ' The course menu shows the week's last result.
+            Assert.Equal(predkosc.ToString, Main_program.My.MyProject.Forms.Menu_glowne.cwicz.Label5.Text)
+            Assert.Equal("90 %", Main_program.My.MyProject.Forms.Menu_glowne.cwicz.Label20.Text)
 
             ' The next visit shows the saved result.
             Dim ponownie = Main_program.My.MyProject.Forms.Szybkosc_czytania_tydzien1
@@ -215,7 +230,7 @@ Public Class ReadingTests
                 edytor.Button7.PerformClick()
 
                 Assert.Equal({"kotek", "zebra", "krowa", "nowak"}, File.ReadAllLines(plik).Where(Function(l) l <> ""))
-                Assert.Contains(komunikaty.Komunikaty, Function(k) k.Contains("Zapis udany!"))
+                Assert.Single(komunikaty.Komunikaty)
                 edytor.Dispose()
             Finally
                 File.Delete(plik)

@@ -7,6 +7,7 @@ Public Class Czytanie_slow_cwiczenie4
     Private Czytanie_slow_class As New Czytanie_slow_class
     Private pozycja As Integer
     Private przeczytane As Integer
+    Private ostatniaStrona As Boolean
 
     Sub New()
         InitializeComponent()
@@ -35,8 +36,7 @@ Public Class Czytanie_slow_cwiczenie4
         Czytanie_slow_class.generujTekst()
         Czytanie_slow_class.kontroler = 0
         Czytanie_slow_class.WybierzIpodzielTekst()
-        Czytanie_slow_class.kreatorStrony(Panel6)
-        pozycja = 0
+        nowaStrona()
         Timer2.Interval = Math.Max(1, CInt(60000 / poziom))
         Timer2.Start()
     End Sub
@@ -52,12 +52,21 @@ Public Class Czytanie_slow_cwiczenie4
             Exit Sub
         End If
         ' The page is read: the next page follows, or the run ends with the passage.
-        If Czytanie_slow_class.kontroler >= Czytanie_slow_class.listaSlow.Count - 1 Then
+        If ostatniaStrona Then
             Zakoncz(CInt(Math.Floor(przeczytane * lewel / 100)))
         Else
-            Czytanie_slow_class.kreatorStrony(Panel6)
-            pozycja = 0
+            nowaStrona()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' kreatorStrony starts the next passage (kontroler back to 0) once the words run out, so a
+    ''' page after which kontroler is 0 or at the end holds the passage's last words.
+    ''' </summary>
+    Private Sub nowaStrona()
+        Czytanie_slow_class.kreatorStrony(Panel6)
+        pozycja = 0
+        ostatniaStrona = Czytanie_slow_class.kontroler = 0 OrElse Czytanie_slow_class.kontroler >= Czytanie_slow_class.listaSlow.Count - 1
     End Sub
 
     Protected Overrides Sub Zatrzymaj()

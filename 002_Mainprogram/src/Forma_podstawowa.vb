@@ -234,6 +234,8 @@ Public Class Forma_podstawowa
             Web_update.Main()
         End If
 
+        Forma_logowania.MdiParent = Me
+        Forma_logowania.Show()
     End Sub
 
     ''' <summary>

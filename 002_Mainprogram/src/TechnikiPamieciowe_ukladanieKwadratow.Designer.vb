@@ -78,7 +78,7 @@ Partial Class TechnikiPamieciowe_ukladanieKwadratow
         'NumericUpDown1
         '
         Me.NumericUpDown1.Location = New System.Drawing.Point(490, 11)
-        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
+        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.NumericUpDown1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(50, 20)

@@ -141,7 +141,8 @@ Public Class Zasoby
                 temp = RTrim(temp)
                 ' Counts how many space widths still fit in the free width. That count is what
                 ' gets shared between the gaps below.
-                Do While TextRenderer.MeasureText(temp + " ", label_withText.Font).Width < label_withText.Width - label_withText.Padding.Left - label_withText.Padding.Right
+                ' Measured against a closing "x", since a trailing space alone may measure as nothing.
+                Do While TextRenderer.MeasureText(temp + " x", label_withText.Font).Width - TextRenderer.MeasureText("x", label_withText.Font).Width < label_withText.Width - label_withText.Padding.Left - label_withText.Padding.Right
                     temp += " "
                     space += 1
                 Loop

@@ -414,7 +414,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label24
         '
         Me.Label24.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label24.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label24.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label24.Location = New System.Drawing.Point(0, 95)
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(100, 20)
@@ -446,7 +446,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label25
         '
         Me.Label25.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label25.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label25.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label25.Location = New System.Drawing.Point(0, 95)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(100, 20)
@@ -478,7 +478,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label26
         '
         Me.Label26.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label26.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label26.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label26.Location = New System.Drawing.Point(0, 95)
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(100, 20)
@@ -510,7 +510,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label27
         '
         Me.Label27.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label27.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label27.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label27.Location = New System.Drawing.Point(0, 95)
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(100, 20)
@@ -542,7 +542,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label23
         '
         Me.Label23.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label23.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label23.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label23.Location = New System.Drawing.Point(0, 95)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(100, 20)
@@ -574,7 +574,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label28
         '
         Me.Label28.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label28.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label28.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label28.Location = New System.Drawing.Point(0, 95)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(100, 20)
@@ -606,7 +606,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label29
         '
         Me.Label29.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label29.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label29.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label29.Location = New System.Drawing.Point(0, 95)
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(100, 20)
@@ -638,7 +638,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label30
         '
         Me.Label30.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label30.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label30.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label30.Location = New System.Drawing.Point(0, 95)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(100, 20)
@@ -670,7 +670,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label31
         '
         Me.Label31.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label31.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label31.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label31.Location = New System.Drawing.Point(0, 95)
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(100, 20)
@@ -702,7 +702,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label32
         '
         Me.Label32.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label32.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label32.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label32.Location = New System.Drawing.Point(0, 95)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(100, 20)
@@ -734,7 +734,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label53
         '
         Me.Label53.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label53.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label53.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label53.Location = New System.Drawing.Point(0, 95)
         Me.Label53.Name = "Label53"
         Me.Label53.Size = New System.Drawing.Size(100, 20)
@@ -766,7 +766,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label51
         '
         Me.Label51.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label51.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label51.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label51.Location = New System.Drawing.Point(0, 95)
         Me.Label51.Name = "Label51"
         Me.Label51.Size = New System.Drawing.Size(100, 20)
@@ -798,7 +798,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label49
         '
         Me.Label49.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label49.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label49.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label49.Location = New System.Drawing.Point(0, 95)
         Me.Label49.Name = "Label49"
         Me.Label49.Size = New System.Drawing.Size(100, 20)
@@ -830,7 +830,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label47
         '
         Me.Label47.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label47.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label47.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label47.Location = New System.Drawing.Point(0, 95)
         Me.Label47.Name = "Label47"
         Me.Label47.Size = New System.Drawing.Size(100, 20)
@@ -862,7 +862,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label45
         '
         Me.Label45.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label45.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label45.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label45.Location = New System.Drawing.Point(0, 95)
         Me.Label45.Name = "Label45"
         Me.Label45.Size = New System.Drawing.Size(100, 20)
@@ -894,7 +894,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label43
         '
         Me.Label43.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label43.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label43.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label43.Location = New System.Drawing.Point(0, 95)
         Me.Label43.Name = "Label43"
         Me.Label43.Size = New System.Drawing.Size(100, 20)
@@ -926,7 +926,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label41
         '
         Me.Label41.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label41.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label41.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label41.Location = New System.Drawing.Point(0, 95)
         Me.Label41.Name = "Label41"
         Me.Label41.Size = New System.Drawing.Size(100, 20)
@@ -958,7 +958,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label39
         '
         Me.Label39.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label39.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label39.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label39.Location = New System.Drawing.Point(0, 95)
         Me.Label39.Name = "Label39"
         Me.Label39.Size = New System.Drawing.Size(100, 20)
@@ -990,7 +990,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label35
         '
         Me.Label35.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label35.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label35.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label35.Location = New System.Drawing.Point(0, 95)
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(100, 20)
@@ -1022,7 +1022,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         'Label9
         '
         Me.Label9.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Label9.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label9.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label9.Location = New System.Drawing.Point(0, 95)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(100, 20)

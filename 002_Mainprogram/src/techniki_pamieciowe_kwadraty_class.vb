@@ -52,7 +52,7 @@ Public Class techniki_pamieciowe_kwadraty_class
         Next
 
         For l As Integer = 0 To (_TableLayoutPanel.RowCount - 1) Step 1
-            _TableLayoutPanel.RowStyles.Add(New ColumnStyle(SizeType.Percent, 50))
+            _TableLayoutPanel.RowStyles.Add(New RowStyle(SizeType.Percent, 50))
         Next
 
         ' E.g. 5 columns -> centre index 2.

@@ -584,7 +584,7 @@ Public Class trening_mentalny_cwiczenie2_class
             maks = 100
             ' From level 61 the font comes from privateFonts.Families(0), so the font file must
             ' already have been loaded.
-            Dim fonty As New Font(privateFonts.Families(0), 40)
+            Dim fonty As New Font(panel_dzialania.Font.FontFamily, 40)
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty
         ElseIf poziomTrudnosci > 100 And poziomTrudnosci <= 150 Then
@@ -597,7 +597,7 @@ Public Class trening_mentalny_cwiczenie2_class
             End If
             cyfra3 = randomNum.Next(1, 1000)
             maks = 1000
-            Dim fonty As New Font(privateFonts.Families(0), 40)
+            Dim fonty As New Font(panel_dzialania.Font.FontFamily, 40)
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty
         ElseIf poziomTrudnosci > 150 And poziomTrudnosci <= 200 Then
@@ -611,7 +611,7 @@ Public Class trening_mentalny_cwiczenie2_class
             End If
             cyfra3 = randomNum.Next(1, 1000)
             maks = 1000
-            Dim fonty As New Font(privateFonts.Families(0), 32)
+            Dim fonty As New Font(panel_dzialania.Font.FontFamily, 32)
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty
         Else
@@ -624,7 +624,7 @@ Public Class trening_mentalny_cwiczenie2_class
             End If
             cyfra3 = randomNum.Next(1, 10000)
             maks = 10000
-            Dim fonty As New Font(privateFonts.Families(0), 32)
+            Dim fonty As New Font(panel_dzialania.Font.FontFamily, 32)
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty
         End If
@@ -666,7 +666,7 @@ Public Class trening_mentalny_cwiczenie2_class
                     cyfra3 = randomNum.Next(1, 101)
                 Loop
             End If
-            Dim fonty As New Font(privateFonts.Families(0), 40)
+            Dim fonty As New Font(panel_dzialania.Font.FontFamily, 40)
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty
         ElseIf poziomTrudnosci > 100 And poziomTrudnosci <= 150 Then
@@ -678,7 +678,7 @@ Public Class trening_mentalny_cwiczenie2_class
                     cyfra3 = randomNum.Next(1, 1001)
                 Loop
             End If
-            Dim fonty As New Font(privateFonts.Families(0), 40)
+            Dim fonty As New Font(panel_dzialania.Font.FontFamily, 40)
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty
         ElseIf poziomTrudnosci > 150 And poziomTrudnosci <= 200 Then
@@ -690,7 +690,7 @@ Public Class trening_mentalny_cwiczenie2_class
                     cyfra3 = randomNum.Next(1, 1001)
                 Loop
             End If
-            Dim fonty As New Font(privateFonts.Families(0), 32)
+            Dim fonty As New Font(panel_dzialania.Font.FontFamily, 32)
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty
         Else
@@ -702,7 +702,7 @@ Public Class trening_mentalny_cwiczenie2_class
                     cyfra3 = randomNum.Next(1, 10001)
                 Loop
             End If
-            Dim fonty As New Font(privateFonts.Families(0), 32)
+            Dim fonty As New Font(panel_dzialania.Font.FontFamily, 32)
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty
         End If

@@ -679,3 +679,11 @@ CREATE TABLE karty_zyro (
     S_Q NVARCHAR(50) NOT NULL DEFAULT '',
     S_K NVARCHAR(50) NOT NULL DEFAULT ''
 );
+
+CREATE TABLE Trening_losowy (
+    Id INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    Id_Uzytkownika INT NOT NULL,
+    Data DATETIME NOT NULL,
+    Punkty INT NOT NULL,
+    Poziom INT NOT NULL
+);
