@@ -4,7 +4,7 @@
 set -eu
 cd "$(dirname "$0")"
 dotnet build RaldeRaUp.slnx -nologo -v q
-cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* bin/
+find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 -maxdepth 1 -type f -exec cp {} bin/ \;
 export MONO_IOMAP=all ALSA_CONFIG_PATH=/usr/share/alsa/alsa.conf:$PWD/stubs/alsa/asound.conf
 # the SQL Server stand-in, on a fresh database of its own
 rm -f /tmp/raldera-test.db
@@ -13,12 +13,20 @@ sql=$!
 trap 'kill $sql 2>/dev/null || true' EXIT
 for i in $(seq 60); do (echo > /dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.5; done
 cd bin
+# each test class in a process of its own: the forms' default instances live as long as the process
 rc=0
-xvfb-run -a -s "-screen 0 1280x800x24" mono xunit.console.exe Tests.dll -noshadow -noappdomain -parallel none -xml ../test-results.xml || rc=$?
+rm -f ../test-results-*.xml
+for c in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)$/\1/p' ../tests/*.vb); do
+  xvfb-run -a -s "-screen 0 1280x800x24" mono xunit.console.exe Tests.dll -noshadow -noappdomain -parallel none \
+    -class "Tests.$c" -xml "../test-results-$c.xml" || rc=1
+done
 cd ..
 python3 - <<'PY'
-import xml.etree.ElementTree as ET
-a = ET.parse('test-results.xml').getroot().find('assembly')
-print(f"{a.get('passed')} passed, {a.get('failed')} failed")
+import glob, xml.etree.ElementTree as ET
+p = f = 0
+for x in glob.glob('test-results-*.xml'):
+    a = ET.parse(x).getroot().find('assembly')
+    p += int(a.get('passed')); f += int(a.get('failed')) + int(a.get('errors') or 0)
+print(f"{p} passed, {f} failed")
 PY
 exit $rc

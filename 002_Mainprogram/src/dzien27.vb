@@ -1,13 +1,12 @@
 ''' <summary>
-''' Day 27 of the course: the eye exercise, then task 1 (dzien5_podobienstwa) and the tasks below in order.
+''' Day 27 of the course: the eye exercise, then task 1 (dzien1_zadanie4_nw) and the tasks below in order.
 ''' The fields keep the names the exercises use to reach this day's tasks.
 ''' </summary>
 Public Class dzien27
     Inherits dzien_baza
 
-    Public dzien27_zadanie1 As New dzien5_podobienstwa
+    Public dzien27_zadanie1 As New dzien1_zadanie4_nw
     Public dzien27_zadanie2 As New PZT_listyslowDoZapamietania_cw
-    Public dzien27_zadanie3 As New dzien1_zadanie4_nw
     Public dzien27_zadanie4 As New Forma_dzialania_matematyczne_rodzajDzialania
     Public dzien27_zadanie5 As New dzien1_zadanie5
     Public dzien27_zadanie6 As New ZapamietywanieKart_cwiczenie
@@ -17,7 +16,6 @@ Public Class dzien27
     Public Sub New()
         MyBase.New()
         kroki.Add(Sub() Bezposrednio(dzien27_zadanie2, Sub() dzien27_zadanie2.start(poziom)))
-        kroki.Add(Sub() Bezposrednio(dzien27_zadanie3, Sub() dzien27_zadanie3.Start(poziom)))
         kroki.Add(Sub() ZOpisem(dzialania_matematyczne_rodzajDzialania, dzien27_zadanie4))
         kroki.Add(Sub() ZOpisem(dzien_kwadratyPamieciowe, dzien27_zadanie5))
         kroki.Add(Sub() Bezposrednio(dzien27_zadanie6, Sub() dzien27_zadanie6.Start(poziom)))

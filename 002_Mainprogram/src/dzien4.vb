@@ -1,11 +1,11 @@
 ''' <summary>
-''' Day 4 of the course: the eye exercise, then task 1 (dzien6_graWkolory) and the tasks below in order.
+''' Day 4 of the course: the eye exercise, then task 1 (dzien1_zadanie3_nw) and the tasks below in order.
 ''' The fields keep the names the exercises use to reach this day's tasks.
 ''' </summary>
 Public Class dzien4
     Inherits dzien_baza
 
-    Public dzien4_zadanie1 As New dzien6_graWkolory
+    Public dzien4_zadanie1 As New dzien1_zadanie3_nw
     Public dzien4_zadanie2 As New dzien1_zadanie2
     Public dzien4_zadanie3 As New dzien1_zadanie3
     Public dzien4_zadanie4 As New dzien1_zadanie4
