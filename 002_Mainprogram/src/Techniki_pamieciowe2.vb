@@ -103,7 +103,7 @@ Public Class techniki_pamieciowe2
         Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_cwiczenie6", cwiczenie6_Daty, Label23)
         Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_cwiczenie7", cwiczenie7_Daty, Label24)
         Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_cwiczenie8", cwiczenie8_Daty, Label25)
-        Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_cwiczenie9", cwiczenie8_Daty, Label26)
+        Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_cwiczenie9", cwiczenie9_Daty, Label26)
 
         ' Empties the description area. The MouseEnter handlers then see the description missing,
         ' so the next hover calls refreshMe again. Clear does not dispose the removed controls,
