@@ -75,4 +75,17 @@ Public Class AssistantTests
         RaldeRaUp_asystent.My.MyProject.Forms.Tahistoskop.Close()
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub HidesToTheTrayAndComesBackOnItsIcon()
+        Dim f = NowyForm1()
+        Dim flagi = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(Form1).GetMethod("menuChoice2", flagi).Invoke(f, {New ToolStripMenuItem With {.Tag = 5}, EventArgs.Empty})
+        Assert.False(f.Visible)
+        Assert.True(f.NotifyIcon1.Visible)
+        GetType(Form1).GetMethod("NotifyIcon1_MouseClick", flagi).Invoke(f, {f.NotifyIcon1, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Assert.True(f.Visible)
+        Assert.False(f.NotifyIcon1.Visible)
+        f.Close()
+    End Sub
 End Class

@@ -355,7 +355,8 @@ Public Class Form1
                 Try
                     ' Process.Start throws if the program is not next to this executable. The user
                     ' is then offered the download window.
-                    Process.Start(My.Application.Info.DirectoryPath & "\RaldeRa up.exe")
+                    ' Path.Combine: under Mono the program's folder is taken from the path given here.
+                    Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "RaldeRa up.exe"))
                 Catch ex As Exception
                     Dim result2 As DialogResult = MessageBox.Show("Nie wykryto zainstalowanego programu RaldeRa up. Czy chcesz dodać do swojego programu zestaw RaldeRa up?", "Uwaga!", MessageBoxButtons.YesNo)
                     If result2 = System.Windows.Forms.DialogResult.Yes Then

@@ -14,7 +14,7 @@ Public Class aktualizacja
                 Dim nowy As String = IO.Path.Combine(cel, IO.Path.GetFileName(plik))
                 If Not IO.File.Exists(nowy) Then IO.File.Copy(plik, nowy)
             Next
-            Process.Start(cel & "\RaldeRa up.exe")
+            Process.Start(IO.Path.Combine(cel, "RaldeRa up.exe"))
             Me.Close()
         Catch ex As Exception
             MessageBox.Show("Nie udało się dodać programu RaldeRa up: " & ex.Message, "Uwaga!")
