@@ -15,20 +15,22 @@ Public Class RandomTrainingTests
     End Function
 
     <Fact>
-    Public Sub Losuj_BierzePoJednymCwiczeniuZKazdegoZestawu_BezTychBezGospodarza()
+    Public Sub Losuj_BierzePoJednymCwiczeniuZKazdegoZestawu_KazdeMozeWypasc()
         Dim trening As losowe_treningi = CType(Domyslna("losowe_treningi"), losowe_treningi)
+        Dim wypadly As New HashSet(Of Point)
         For ziarno = 0 To 199
             trening.Losuj(New Random(ziarno))
             Assert.Equal(4, trening.wylosowane.Count)
             Assert.Equal(New Integer() {1, 2, 3, 4}, trening.wylosowane.Select(Function(p) p.X).OrderBy(Function(z) z).ToArray())
             For Each p In trening.wylosowane
                 Assert.Contains(p.Y, losowe_treningi.DoWylosowania(p.X - 1))
+                wypadly.Add(p)
             Next
-            ' The dialogs whose exercises have no host in random training are never drawn.
-            Assert.DoesNotContain(New Point(1, 8), trening.wylosowane)
-            Assert.DoesNotContain(New Point(2, 6), trening.wylosowane)
         Next
         Assert.Equal(0, trening.aktualne)
+        ' Every branch of LosowyTrening_Class.WybierzGre is drawn, the six standalone exercise forms
+        ' (symbols, card spread, neuron, greater/less, letters, sorting) too.
+        Assert.Equal(9 + 12 + 6 + 8, wypadly.Count)
     End Sub
 
     <Fact>
@@ -55,6 +57,39 @@ Public Class RandomTrainingTests
         Assert.IsType(Of Dopasowywanieslow)(trening.Panel3_nieRes.Controls(0))
         Assert.False(trening.PictureBox2.Enabled)
         Assert.Equal(7, trening.punkty_suma)
+    End Sub
+
+    ''' <summary>
+    ''' The sorting board hosted in random training, played to its end through segregacja_Class: the
+    ''' points go to random training (not to the standalone form) and "next" is on.
+    ''' Needs the database stand-in.
+    ''' </summary>
+    <Fact>
+    Public Sub Segregacja_WLosowym_KoniecGryLiczySieDoTreningu()
+        Dim glowna As Object = Domyslna("Forma_podstawowa")
+        glowna.id_uzytkownika = 7008
+        glowna.data = Date.Today
+        Dim trening As losowe_treningi = CType(Domyslna("losowe_treningi"), losowe_treningi)
+        trening.Show()
+        trening.Panel3_nieRes.Controls.Clear()
+        Dim przed As Integer = trening.ListaPunktow.Count
+        Dim suma As Integer = trening.punkty_suma
+        Dim gra As segregacja = trening.TreningMentalny_Segregacja
+        losowe_dialog_baza.DodajDoLosowego(gra)
+        gra.Start(1)
+        Assert.False(trening.PictureBox2.Enabled)
+
+        Dim plansza As Control = gra.Controls.Find("Panel1", True)(0)
+        Dim klik As MethodInfo = GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For Each pole In plansza.Controls.OfType(Of Label)().OrderBy(Function(l) CInt(l.Text)).ToList()
+            klik.Invoke(pole, {EventArgs.Empty})
+        Next
+
+        Assert.Equal(przed + 1, trening.ListaPunktow.Count)
+        Assert.True(trening.ListaPunktow.Last() > 0)
+        Assert.Equal(suma + trening.ListaPunktow.Last(), trening.punkty_suma)
+        Assert.True(trening.PictureBox2.Enabled)
+        trening.Hide()
     End Sub
 
     ''' <summary>

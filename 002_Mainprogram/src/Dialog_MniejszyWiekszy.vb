@@ -6,12 +6,12 @@ Public Class Dialog_MniejszyWiekszy
 
     Public Sub New()
         MyBase.New("Większe, mniejsze, równe",
-                   "Porównuj wartości i wskazuj, która jest większa, mniejsza lub czy są równe. To ćwiczenie możesz pominąć przyciskiem u góry.")
+                   "Porównuj wartości i wskazuj, która jest większa, mniejsza lub czy są równe.")
     End Sub
 
     Protected Overrides Sub Uruchom()
-        ' No control of random training hosts this exercise yet (see losowe_treningi), so the next
-        ' one can be chosen at once.
-        OdblokujNastepne()
+        Dim poziom As Integer = PoziomStartowy("dzialania_matematyczne_WiekszeMniejszeRowne", 1)
+        DodajDoLosowego(losowe_treningi.TreningMentalny_wiekszeMniejsze)
+        losowe_treningi.TreningMentalny_wiekszeMniejsze.Start(poziom)
     End Sub
 End Class

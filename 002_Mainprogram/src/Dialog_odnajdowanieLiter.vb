@@ -6,12 +6,12 @@ Public Class Dialog_odnajdowanieLiter
 
     Public Sub New()
         MyBase.New("Odnajdowanie liter",
-                   "Odnajduj na planszy wskazane litery. To ćwiczenie możesz pominąć przyciskiem u góry.")
+                   "Odnajduj na planszy wskazane litery.")
     End Sub
 
     Protected Overrides Sub Uruchom()
-        ' No control of random training hosts this exercise yet (see losowe_treningi), so the next
-        ' one can be chosen at once.
-        OdblokujNastepne()
+        Dim poziom As Integer = PoziomStartowy("dzialania_matematyczne_poszukiwanieliter", 1)
+        DodajDoLosowego(losowe_treningi.TreningMentalny_OdnajdowanieLiter)
+        losowe_treningi.TreningMentalny_OdnajdowanieLiter.Start(poziom)
     End Sub
 End Class

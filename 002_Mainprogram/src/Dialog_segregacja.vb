@@ -6,12 +6,12 @@ Public Class Dialog_segregacja
 
     Public Sub New()
         MyBase.New("Segregacja",
-                   "Segreguj elementy planszy według wskazanej zasady. To ćwiczenie możesz pominąć przyciskiem u góry.")
+                   "Klikaj liczby na planszy po kolei, od 0, jak najszybciej.")
     End Sub
 
     Protected Overrides Sub Uruchom()
-        ' No control of random training hosts this exercise yet (see losowe_treningi), so the next
-        ' one can be chosen at once.
-        OdblokujNastepne()
+        Dim poziom As Integer = PoziomStartowy("dzialania_matematyczne_cwiczenie7", 1)
+        DodajDoLosowego(losowe_treningi.TreningMentalny_Segregacja)
+        losowe_treningi.TreningMentalny_Segregacja.Start(poziom)
     End Sub
 End Class

@@ -54,95 +54,95 @@ Public Class KartyPamieciowaGra
                 ' Names come from whichever of the two forms is open, and the first check wins.
                 ' Names must be added in step with the cards, because both lists are read by the
                 ' same index.
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_Serca_Nazwy(a))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_Serca_Nazwy(a))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_Serca_Nazwy(a))
                 End If
                 Bezpowtorzen.Add(False)
             Next
         ElseIf lewel > 12 And lewel <= 25 Then
             For a = 0 To 12
                 kartyDoPrzetasowania.Add(zasoby.listaKart_serca(a))
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_Serca_Nazwy(a))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_Serca_Nazwy(a))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_Serca_Nazwy(a))
                 End If
                 Bezpowtorzen.Add(False)
             Next
             For b = 0 To lewel - 13
                 kartyDoPrzetasowania.Add(zasoby.listaKart_dzwonki(b))
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_dzwonki_Nazwy(b))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_dzwonki_Nazwy(b))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_dzwonki_Nazwy(b))
                 End If
                 Bezpowtorzen.Add(False)
             Next
         ElseIf lewel > 25 And lewel <= 38 Then
             For a = 0 To 12
                 kartyDoPrzetasowania.Add(zasoby.listaKart_serca(a))
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_Serca_Nazwy(a))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_Serca_Nazwy(a))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_Serca_Nazwy(a))
                 End If
                 Bezpowtorzen.Add(False)
             Next
             For b = 0 To 12
                 kartyDoPrzetasowania.Add(zasoby.listaKart_dzwonki(b))
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_dzwonki_Nazwy(b))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_dzwonki_Nazwy(b))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_dzwonki_Nazwy(b))
                 End If
                 Bezpowtorzen.Add(False)
             Next
             For c = 0 To lewel - 26
                 kartyDoPrzetasowania.Add(zasoby.listaKart_zyro(c))
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_zyro_Nazwy(c))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_zyro_Nazwy(c))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_zyro_Nazwy(c))
                 End If
                 Bezpowtorzen.Add(False)
             Next
         ElseIf lewel > 38 And lewel <= 52 Then
             For a = 0 To 12
                 kartyDoPrzetasowania.Add(zasoby.listaKart_serca(a))
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_Serca_Nazwy(a))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_Serca_Nazwy(a))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_Serca_Nazwy(a))
                 End If
                 Bezpowtorzen.Add(False)
             Next
             For b = 0 To 12
                 kartyDoPrzetasowania.Add(zasoby.listaKart_dzwonki(b))
 
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_dzwonki_Nazwy(b))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_dzwonki_Nazwy(b))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_dzwonki_Nazwy(b))
                 End If
                 Bezpowtorzen.Add(False)
             Next
             For c = 0 To 12
                 kartyDoPrzetasowania.Add(zasoby.listaKart_zyro(c))
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_zyro_Nazwy(c))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_zyro_Nazwy(c))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_zyro_Nazwy(c))
                 End If
                 Bezpowtorzen.Add(False)
             Next
             For d = 0 To lewel - 39
                 kartyDoPrzetasowania.Add(zasoby.listaKart_wino(d))
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_Wino_Nazwy(d))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_Wino_Nazwy(d))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    nazwyDoPrzetasowania.Add(KartyPamieciowaGra_forma.Karty_Wino_Nazwy(d))
                 End If
                 Bezpowtorzen.Add(False)
             Next
@@ -277,10 +277,10 @@ Public Class KartyPamieciowaGra
 
                 ponowneLosowanie()
             Else
-                If (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
-                    KartyPamieciowaGra_forma.PrzydzielPunkty(Math.Round(punkty))
-                ElseIf (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
+                If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     losowe_treningi.TechnikiPamieciowe_PolozenieKart.createEndPanel(Math.Round(punkty))
+                ElseIf (Application.OpenForms().OfType(Of KartyPamieciowaGra_forma).Any) Then
+                    KartyPamieciowaGra_forma.PrzydzielPunkty(Math.Round(punkty))
                 End If
 
             End If

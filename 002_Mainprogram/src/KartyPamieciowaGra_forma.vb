@@ -47,8 +47,9 @@ Public Class KartyPamieciowaGra_forma
         Me.BringToFront()
         Wykresy_postepu_Class.na_loadzie(tabela, daty, data_najwiekszaZBazy, poziommax)
         If poziommax > 0 Then NumericUpDown1.Value = Math.Min(poziommax, NumericUpDown1.Maximum)
-        ' The description with the progress charts opens by itself on the first run.
-        If daty.Count = 0 Then Me.BeginInvoke(New MethodInvoker(AddressOf pokazOpis))
+        ' The description with the progress charts opens by itself on the first run (hosted in
+        ' random training, its dialog has shown it).
+        If daty.Count = 0 AndAlso losowe_dialog_baza.Gospodarz(Me) Is Nothing Then Me.BeginInvoke(New MethodInvoker(AddressOf pokazOpis))
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -74,6 +75,30 @@ Public Class KartyPamieciowaGra_forma
         Dim wynik As Integer = punkty
         Wykresy_postepu_Class.na_exicie(wynik, data_najwiekszaZBazy, tabela, CInt(NumericUpDown1.Value))
         If punkty > 0 Then data_najwiekszaZBazy = Forma_podstawowa.data
+    End Sub
+
+    ''' <summary>
+    ''' Hosted (non-top-level) in random training: one spread at the given level with the names
+    ''' just saved by polozeniekart_info, without the Start, description and back buttons.
+    ''' </summary>
+    Public Sub Start(poziom As Integer)
+        Me.Dock = DockStyle.Fill
+        Button2.Visible = False
+        Button4.Visible = False
+        Button5.Visible = False
+        Me.Show()
+        aktualizujNazwyKard()
+        NumericUpDown1.Value = Math.Max(NumericUpDown1.Minimum, Math.Min(NumericUpDown1.Maximum, poziom))
+        Button2_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' The end of a hosted spread: the score is shown and goes to random training.
+    ''' </summary>
+    Public Sub createEndPanel(punkty As Integer)
+        Label2.Text = punkty.ToString
+        Button1.Enabled = False
+        losowe_dialog_baza.ZglosWynik(Me, punkty, tabela, CInt(NumericUpDown1.Value))
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

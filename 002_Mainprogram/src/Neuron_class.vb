@@ -132,13 +132,12 @@ Public Class Neuron_class
                     listawylosowanych(i).BackgroundImage = listaznaczkow(i)
                     Timer2.Stop()
                 Next
-                ' The points go to the neuron form if it is open, otherwise to losowe_treningi.
-                If Application.OpenForms.OfType(Of Main_program.neuron).Any Then
+                ' The points go to losowe_treningi if it is open (it hosts a neuron form), otherwise
+                ' to the neuron form.
+                If Application.OpenForms.OfType(Of Main_program.losowe_treningi).Any Then
+                    losowe_treningi.NeuronGame.koniecGry(punktyDoZdobycia)
+                ElseIf Application.OpenForms.OfType(Of Main_program.neuron).Any Then
                     neuron.PrzydzielPunkty(punktyDoZdobycia)
-                Else
-                    If Application.OpenForms.OfType(Of Main_program.losowe_treningi).Any Then
-                        losowe_treningi.NeuronGame.koniecGry(punktyDoZdobycia)
-                    End If
                 End If
 
             End If
@@ -198,12 +197,10 @@ Public Class Neuron_class
                 listawylosowanych(i).BackColor = Color.FromArgb(255, Color.Tomato)
                 listawylosowanych(i).Enabled = False
             Next
-            If Application.OpenForms.OfType(Of Main_program.neuron).Any Then
+            If Application.OpenForms.OfType(Of Main_program.losowe_treningi).Any Then
+                losowe_treningi.NeuronGame.koniecGry(0)
+            ElseIf Application.OpenForms.OfType(Of Main_program.neuron).Any Then
                 neuron.PrzydzielPunkty(0)
-            Else
-                If Application.OpenForms.OfType(Of Main_program.losowe_treningi).Any Then
-                    losowe_treningi.NeuronGame.koniecGry(0)
-                End If
             End If
             Timer2.Stop()
         End If

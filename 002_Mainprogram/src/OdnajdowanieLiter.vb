@@ -42,6 +42,7 @@ Public Class OdnajdowanieLiter
             Timer_czas.Stop()
             Panel1.Enabled = False
             Wynik(AktualnePunkty(), poziom)
+            losowe_dialog_baza.ZglosWynik(Me, AktualnePunkty(), tabela, poziom)
             Label_koniec.Text = "Koniec czasu: " & AktualnePunkty().ToString & " pkt"
             Label_koniec.Visible = True
             Label_koniec.BringToFront()

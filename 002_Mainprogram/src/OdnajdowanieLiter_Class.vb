@@ -163,15 +163,7 @@ Public Class OdnajdowanieLiter_Class
         End If
         ' The first open form found takes the score and the new round. The order of checks decides
         ' which form wins if several are open.
-        If Application.OpenForms.OfType(Of OdnajdowanieLiter).Any() Then             'sprawdzenie na ktorej formie dziala procedura
-            _iloscLiterNaPlanszy -= 1
-            _PozostaloLiterLabel.Text = _iloscLiterNaPlanszy.ToString
-            If _iloscLiterNaPlanszy = 0 Then
-                ' An empty target count starts the next round.
-                OdnajdowanieLiter.tworzNowezadanie()
-            End If
-            OdnajdowanieLiter.Label2.Text = CStr(punkty)                    'aktualizacja punktacji
-        ElseIf Application.OpenForms.OfType(Of losowe_treningi).Any() Then
+        If Application.OpenForms.OfType(Of losowe_treningi).Any() Then
             _iloscLiterNaPlanszy -= 1
             _PozostaloLiterLabel.Text = _iloscLiterNaPlanszy.ToString
             If _iloscLiterNaPlanszy = 0 Then losowe_treningi.TreningMentalny_OdnajdowanieLiter.tworzNowezadanie()
@@ -181,6 +173,14 @@ Public Class OdnajdowanieLiter_Class
             _PozostaloLiterLabel.Text = _iloscLiterNaPlanszy.ToString
             If _iloscLiterNaPlanszy = 0 Then dzien18.dzien18_zadanie1.tworzNowezadanie()
             dzien18.dzien18_zadanie1.Label2.Text = CStr(punkty)
+        ElseIf Application.OpenForms.OfType(Of OdnajdowanieLiter).Any() Then             'sprawdzenie na ktorej formie dziala procedura
+            _iloscLiterNaPlanszy -= 1
+            _PozostaloLiterLabel.Text = _iloscLiterNaPlanszy.ToString
+            If _iloscLiterNaPlanszy = 0 Then
+                ' An empty target count starts the next round.
+                OdnajdowanieLiter.tworzNowezadanie()
+            End If
+            OdnajdowanieLiter.Label2.Text = CStr(punkty)                    'aktualizacja punktacji
         End If
         DirectCast(sender, Label).Enabled = False
     End Sub
@@ -199,12 +199,12 @@ Public Class OdnajdowanieLiter_Class
         End If
 
         ' Miss tiles stay enabled and visible, so each repeat click costs points again.
-        If Application.OpenForms.OfType(Of OdnajdowanieLiter).Any() Then
-            OdnajdowanieLiter.Label2.Text = CStr(punkty)
-        ElseIf Application.OpenForms.OfType(Of losowe_treningi).Any() Then
+        If Application.OpenForms.OfType(Of losowe_treningi).Any() Then
             losowe_treningi.TreningMentalny_OdnajdowanieLiter.Label2.Text = CStr(punkty)
         ElseIf Application.OpenForms.OfType(Of dzien18).Any() Then
             dzien18.dzien18_zadanie1.Label2.Text = CStr(punkty)
+        ElseIf Application.OpenForms.OfType(Of OdnajdowanieLiter).Any() Then
+            OdnajdowanieLiter.Label2.Text = CStr(punkty)
         End If
     End Sub
 

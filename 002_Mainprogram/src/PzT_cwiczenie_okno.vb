@@ -43,6 +43,8 @@ Public Class PzT_cwiczenie_okno
         Dim okno As Form = OknoPoziomu()
         If okno Is Nothing Then Exit Sub
         Me.Enabled = False
+        ' Some level dialogs keep the default start position, which is the screen's top left corner.
+        okno.StartPosition = FormStartPosition.CenterScreen
         okno.ShowDialog()
         Me.Enabled = True
     End Sub

@@ -34,6 +34,20 @@ Public Class TM_cwiczenie_baza
     End Sub
 
     ''' <summary>
+    ''' The exercise hosted (non-top-level) in random training's or a course day's exercise area:
+    ''' one round at the given level, without the top bar's Start and back buttons; its end is
+    ''' reported through losowe_dialog_baza.ZglosWynik.
+    ''' </summary>
+    Public Sub Start(poziom As Integer)
+        Me.Dock = DockStyle.Fill
+        Button_start.Visible = False
+        Button_koniec.Visible = False
+        Me.Show()
+        NumericUpDown_poziom.Value = Math.Max(NumericUpDown_poziom.Minimum, Math.Min(NumericUpDown_poziom.Maximum, poziom))
+        Button_start_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
     ''' Starts a new round at the chosen level.
     ''' </summary>
     Protected Overridable Sub Rozpocznij(poziom As Integer)

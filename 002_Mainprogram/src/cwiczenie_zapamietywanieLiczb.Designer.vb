@@ -385,6 +385,7 @@ Partial Class cwiczenie_zapamietywanieLiczb
         Me.Panel16.Controls.Add(Me.Panel28)
         Me.Panel16.Controls.Add(Me.Panel27)
         Me.Panel16.Controls.Add(Me.Panel24)
+        Me.Panel16.Enabled = False
         Me.Panel16.Location = New System.Drawing.Point(30, 420)
         Me.Panel16.Name = "Panel16"
         Me.Panel16.Size = New System.Drawing.Size(1040, 135)

@@ -5,9 +5,9 @@
 Public Class dzien19
     Inherits dzien_baza
 
-    ' No exercise control here has the members its intro and logic call (Start, createEndPanel),
-    ' so, as in losowe_treningi, the task stays empty and is reached late-bound.
-    Public dzien19_zadanie1 As Object
+    ' The symbols to remember: the standalone form, hosted non-top-level, which
+    ' ZapamietywanieZnaczkow_dialog starts and which reports to this day through createEndPanel.
+    Public dzien19_zadanie1 As New zapamietywanie_przedmiotow With {.TopLevel = False}
     Public dzien19_zadanie2 As New cwiczenie_RozsypaneSlowa
     Public dzien19_zadanie3 As New dzien1_zadanie4_nw
     Public dzien19_zadanie4 As New cwiczenie_literyNaOkregu

@@ -5,9 +5,9 @@
 Public Class dzien8
     Inherits dzien_baza
 
-    ' No exercise control here has the members its intro and logic call (Start, createEndPanel),
-    ' so, as in losowe_treningi, the task stays empty and is reached late-bound.
-    Public dzien8_zadanie1 As Object
+    ' The symbols to remember: the standalone form, hosted non-top-level, which
+    ' ZapamietywanieZnaczkow_dialog starts and which reports to this day through createEndPanel.
+    Public dzien8_zadanie1 As New zapamietywanie_przedmiotow With {.TopLevel = False}
     Public dzien8_zadanie2 As New dzien1_zadanie2
     Public dzien8_zadanie3 As New dzien1_zadanie2
     Public dzien8_zadanie4 As New dzien1_zadanie3

@@ -47,7 +47,9 @@ Public Class losowe_dialog_baza
             Dim poziom As Integer = DzienneCwiczenia_class.PoziomDnia(dzien.numerDnia)
             Dim zadanie As Object = CallByName(dzien, dzien.GetType().Name & "_zadanie1", CallType.Get)
             dzien.Enabled = True
-            If zadanie Is Nothing OrElse TypeOf zadanie Is Form Then
+            If TypeOf zadanie Is zapamietywanie_przedmiotow Then
+                zadanie.Start(poziom)
+            ElseIf zadanie Is Nothing OrElse TypeOf zadanie Is Form Then
                 ' An empty task, or a mental-training form that starts from its own Start button.
             ElseIf TypeOf zadanie Is dzien3_zapamietywanieciagow Then
                 zadanie.Start(poziom, rand.Next(2) = 0, False, New List(Of String))
@@ -86,6 +88,58 @@ Public Class losowe_dialog_baza
         losowe_treningi.PictureBox2.Image = My.Resources.nastepnecwi_nm_nc
         losowe_treningi.PictureBox2.SizeMode = PictureBoxSizeMode.StretchImage
     End Sub
+
+    ''' <summary>
+    ''' The window (random training or a course day) whose exercise area holds the exercise, or
+    ''' Nothing when the exercise runs on its own.
+    ''' </summary>
+    Public Shared Function Gospodarz(cwiczenie As Control) As Control
+        Dim c As Control = cwiczenie.Parent
+        While c IsNot Nothing AndAlso Not (TypeOf c Is losowe_treningi OrElse TypeOf c Is dzien_baza)
+            c = c.Parent
+        End While
+        Return c
+    End Function
+
+    ''' <summary>
+    ''' A standalone exercise form hosted by random training or a course day ends there the way the
+    ''' exercise controls do: its points go to the host's total and lists (with the best stored
+    ''' result), a positive score is saved in the exercise's table, and "next" is on. Run on its
+    ''' own, the exercise saves its result itself: nothing is done here and False is returned.
+    ''' </summary>
+    Public Shared Function ZglosWynik(cwiczenie As Control, punkty As Integer, tabela As String, poziom As Integer) As Boolean
+        Dim host As Control = Gospodarz(cwiczenie)
+        If host Is Nothing Then Return False
+        Dim Wykresy_postepu_Class As New Wykresy_postepu_Class
+        Dim rekord As Integer = Wykresy_postepu_Class.MaksymalnaIloscPkt(tabela)
+        Dim dalej As PictureBox
+        If TypeOf host Is dzien_baza Then
+            Dim dzien As dzien_baza = CType(host, dzien_baza)
+            dzien.punkty_suma += punkty
+            dzien.ListaPunktow.Add(punkty)
+            dzien.najlepszeWyniki.Add(rekord)
+            dzien.Label3.Text = dzien.punkty_suma.ToString
+            dalej = dzien.PictureBox2
+        Else
+            Dim trening As losowe_treningi = CType(host, losowe_treningi)
+            trening.punkty_suma += punkty
+            trening.ListaPunktow.Add(punkty)
+            trening.najlepszeWyniki.Add(rekord)
+            trening.Label3.Text = trening.punkty_suma.ToString
+            dalej = trening.PictureBox2
+        End If
+        If punkty > 0 Then
+            Dim daty As New List(Of Date)
+            Dim data_najwiekszaZBazy As Date
+            Dim poziommax As Integer = 0
+            Wykresy_postepu_Class.na_loadzie(tabela, daty, data_najwiekszaZBazy, poziommax)
+            Wykresy_postepu_Class.na_exicie(punkty, data_najwiekszaZBazy, tabela, poziom)
+        End If
+        dalej.Enabled = True
+        dalej.Image = My.Resources.nastepnecwi_nm
+        dalej.SizeMode = PictureBoxSizeMode.StretchImage
+        Return True
+    End Function
 
     ''' <summary>
     ''' For an exercise that reports no points to random training: "next" is on at once.

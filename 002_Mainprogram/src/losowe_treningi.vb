@@ -44,22 +44,22 @@ Public Class losowe_treningi
     Public PracaZTekstem_dopasowywanieslow As New dzien4_dopasowywanieSlow
     Public PracaZTekstem_listySlow As New PZT_listyslowDoZapamietania_cw
 
-    ' Their callers report to these, but no exercise control of the first commit has the members
-    ' they call, so they stay empty and Losuj leaves out the dialogs that would start them.
-    Public TechnikiPamieciowe_ZapamietywanieZnaczkow As Object
-    Public TechnikiPamieciowe_PolozenieKart As Object
-    Public NeuronGame As Object
-    Public TreningMentalny_wiekszeMniejsze As Object
-    Public TreningMentalny_OdnajdowanieLiter As Object
-    Public TreningMentalny_Segregacja As Object
+    ' The standalone exercise forms, hosted non-top-level; their Start hides their own buttons and
+    ' they report their points through losowe_dialog_baza.ZglosWynik.
+    Public TechnikiPamieciowe_ZapamietywanieZnaczkow As New zapamietywanie_przedmiotow With {.TopLevel = False}
+    Public TechnikiPamieciowe_PolozenieKart As New KartyPamieciowaGra_forma With {.TopLevel = False}
+    Public NeuronGame As New neuron With {.TopLevel = False}
+    Public TreningMentalny_wiekszeMniejsze As New trening_mentalny_cwiczenie2 With {.TopLevel = False}
+    Public TreningMentalny_OdnajdowanieLiter As New OdnajdowanieLiter With {.TopLevel = False}
+    Public TreningMentalny_Segregacja As New segregacja With {.TopLevel = False}
 
     ''' <summary>
-    ''' The numer values of each set (index zestaw - 1) that Losuj may draw: set 1 without 5 and 8,
-    ''' and set 2 without 1, 4 and 6, whose exercises have no host above.
+    ''' The numer values of each set (index zestaw - 1) that Losuj may draw: every branch of
+    ''' LosowyTrening_Class.WybierzGre.
     ''' </summary>
     Public Shared ReadOnly DoWylosowania As Integer()() = {
-        New Integer() {0, 1, 2, 3, 4, 6, 7},
-        New Integer() {0, 2, 3, 5, 7, 8, 9, 10, 11},
+        New Integer() {0, 1, 2, 3, 4, 5, 6, 7, 8},
+        New Integer() {0, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11},
         New Integer() {0, 1, 2, 3, 4, 5},
         New Integer() {0, 1, 2, 3, 4, 5, 6, 7}}
 

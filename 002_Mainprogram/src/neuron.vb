@@ -21,8 +21,9 @@ Public Class neuron
         Me.BringToFront()
         Wykresy_postepu_Class.na_loadzie(tabela, daty, data_najwiekszaZBazy, poziommax)
         If poziommax > 0 Then NumericUpDown1.Value = Math.Min(poziommax, NumericUpDown1.Maximum)
-        ' The description with the progress charts opens by itself on the first run.
-        If daty.Count = 0 Then Me.BeginInvoke(New MethodInvoker(AddressOf pokazOpis))
+        ' The description with the progress charts opens by itself on the first run (hosted in
+        ' random training, its dialog has shown it).
+        If daty.Count = 0 AndAlso losowe_dialog_baza.Gospodarz(Me) Is Nothing Then Me.BeginInvoke(New MethodInvoker(AddressOf pokazOpis))
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -45,6 +46,31 @@ Public Class neuron
         Wykresy_postepu_Class.na_exicie(wynik, data_najwiekszaZBazy, tabela, CInt(NumericUpDown1.Value))
         If punkty > 0 Then data_najwiekszaZBazy = Forma_podstawowa.data
         Button1.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Hosted (non-top-level) in random training: one board at the given level, started by
+    ''' Neuron_dialog, without the Start, description and back buttons.
+    ''' </summary>
+    Public Sub Start(poziom As Integer)
+        Me.Dock = DockStyle.Fill
+        Button2.Visible = False
+        Button4.Visible = False
+        Button5.Visible = False
+        Me.Show()
+        NumericUpDown1.Value = Math.Max(NumericUpDown1.Minimum, Math.Min(NumericUpDown1.Maximum, poziom))
+        Button2_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' The end of a hosted board: the score is shown and goes to random training. Giving up
+    ''' reports once per tile, so only the first report counts.
+    ''' </summary>
+    Public Sub koniecGry(punkty As Integer)
+        If Not Button1.Enabled Then Exit Sub
+        Button1.Enabled = False
+        Label2.Text = punkty.ToString
+        losowe_dialog_baza.ZglosWynik(Me, punkty, tabela, CInt(NumericUpDown1.Value))
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

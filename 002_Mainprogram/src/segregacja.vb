@@ -30,6 +30,7 @@ Public Class segregacja
         Panel1.Enabled = False
         punkty = CInt(Math.Floor((segregacja_Class._wielkoscplanszy + 1) * 60 / Math.Max(1, sekundy)))
         Wynik(punkty, segregacja_Class._lewel)
+        losowe_dialog_baza.ZglosWynik(Me, punkty, tabela, segregacja_Class._lewel)
         Label_koniec.Text = "Koniec gry: " & punkty.ToString & " pkt"
         Label_koniec.Visible = True
         Label_koniec.BringToFront()

@@ -155,11 +155,7 @@ Public Class segregacja_Class
                 'Zakoncz gre
                 DirectCast(sender, Label).Enabled = False
 
-                If (From x In Application.OpenForms.OfType(Of segregacja)() Select x).Any Then
-
-                    segregacja.koniecGry()
-
-                ElseIf (From x In Application.OpenForms.OfType(Of losowe_treningi)() Select x).Any Then
+                If (From x In Application.OpenForms.OfType(Of losowe_treningi)() Select x).Any Then
 
                     losowe_treningi.TreningMentalny_Segregacja.koniecGry()
 
@@ -174,6 +170,10 @@ Public Class segregacja_Class
                 ElseIf (From x In Application.OpenForms.OfType(Of dzien28)() Select x).Any Then
 
                     dzien28.dzien28_zadanie1.koniecGry()
+
+                ElseIf (From x In Application.OpenForms.OfType(Of segregacja)() Select x).Any Then
+
+                    segregacja.koniecGry()
 
                 End If
 

@@ -51,6 +51,7 @@ Public Class trening_mentalny_cwiczenie2
         If trening_mentalny_cwiczenie2_class.szanse <= 0 Then
             gra = False
             Wynik(punkty, CInt(NumericUpDown_poziom.Value))
+            losowe_dialog_baza.ZglosWynik(Me, punkty, tabela, CInt(NumericUpDown_poziom.Value))
             Label_koniec.Text = "Koniec gry: " & punkty.ToString & " pkt"
             Label_koniec.Visible = True
         Else

@@ -471,9 +471,7 @@ Public Class trening_mentalny_cwiczenie2_class
     ''' </summary>
     Sub PB_prawda(sender As Object, e As EventArgs)
         DirectCast(sender, Label).BackColor = Color.Green
-        If Application.OpenForms.OfType(Of trening_mentalny_cwiczenie2).Any Then
-            trening_mentalny_cwiczenie2.Prawda()
-        ElseIf Application.OpenForms.OfType(Of losowe_treningi).Any Then
+        If Application.OpenForms.OfType(Of losowe_treningi).Any Then
             losowe_treningi.TreningMentalny_wiekszeMniejsze.Prawda()
         ElseIf Application.OpenForms.OfType(Of dzien23).Any Then
             dzien23.dzien23_zadanie4.Prawda()
@@ -481,6 +479,8 @@ Public Class trening_mentalny_cwiczenie2_class
             dzien26.dzien26_zadanie4.Prawda()
         ElseIf Application.OpenForms.OfType(Of dzien29).Any Then
             dzien29.dzien29_zadanie4.Prawda()
+        ElseIf Application.OpenForms.OfType(Of trening_mentalny_cwiczenie2).Any Then
+            trening_mentalny_cwiczenie2.Prawda()
         End If
     End Sub
     ''' <summary>
@@ -488,9 +488,7 @@ Public Class trening_mentalny_cwiczenie2_class
     ''' </summary>
     Sub PB_falsz(sender As Object, e As EventArgs)
         DirectCast(sender, Label).BackColor = Color.Red
-        If Application.OpenForms.OfType(Of trening_mentalny_cwiczenie2).Any Then
-            trening_mentalny_cwiczenie2.falsz()
-        ElseIf Application.OpenForms.OfType(Of losowe_treningi).Any Then
+        If Application.OpenForms.OfType(Of losowe_treningi).Any Then
             losowe_treningi.TreningMentalny_wiekszeMniejsze.falsz()
         ElseIf Application.OpenForms.OfType(Of dzien23).Any Then
             dzien23.dzien23_zadanie4.falsz()
@@ -498,6 +496,8 @@ Public Class trening_mentalny_cwiczenie2_class
             dzien26.dzien26_zadanie4.falsz()
         ElseIf Application.OpenForms.OfType(Of dzien29).Any Then
             dzien29.dzien29_zadanie4.falsz()
+        ElseIf Application.OpenForms.OfType(Of trening_mentalny_cwiczenie2).Any Then
+            trening_mentalny_cwiczenie2.falsz()
         End If
     End Sub
     Sub mouseEnterGlow(sender As Object, e As EventArgs)

@@ -6,7 +6,7 @@ Public Class zadanie6_PZT_menu
 
     Sub New()
         tabela = "PzT_cwiczenie6"
-        Label1.Text = "ZADANIE 5 - Tachistoskop"
+        Label1.Text = "ZADANIE 8 - Tachistoskop"
         Label2.Text = "Słowa tekstu pojawiają się jedno po drugim w wybranym tempie. Patrz na znacznik i czytaj kątem oka, a na końcu odpowiedz, czy zrozumiałeś tekst."
     End Sub
 

@@ -60,6 +60,9 @@ Public Class zapamietywanie_przedmiotow
 
     Private Sub zapamietywanie_przedmiotow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.BringToFront()
+        ' A day shows it as soon as it is added after its intro (ZapamietywanieZnaczkow_dialog),
+        ' which has to stay in front.
+        If losowe_dialog_baza.Gospodarz(Me) IsNot Nothing Then Me.BeginInvoke(New MethodInvoker(AddressOf Me.SendToBack))
         Wykresy_postepu_Class.na_loadzie(tabela, daty, data_najwiekszaZBazy, poziommax)
         If poziommax > 0 Then NumericUpDown1.Value = Math.Min(poziommax, NumericUpDown1.Maximum)
     End Sub
@@ -88,6 +91,30 @@ Public Class zapamietywanie_przedmiotow
         Timer1.Stop()
         Button1.Enabled = False
         Panel4.Controls.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Hosted (non-top-level) in random training or day 8/19: a run from the given level, started
+    ''' by ZapamietywanieZnaczkow_dialog, without the Start and back buttons.
+    ''' </summary>
+    Public Sub Start(poziomStartowy As Integer)
+        Me.Dock = DockStyle.Fill
+        Button2.Visible = False
+        Button5.Visible = False
+        Me.Show()
+        NumericUpDown1.Value = Math.Max(NumericUpDown1.Minimum, Math.Min(NumericUpDown1.Maximum, poziomStartowy))
+        Button2_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' The end of a hosted run: the score is shown and goes to random training or the day.
+    ''' </summary>
+    Public Sub createEndPanel(punkty As Integer)
+        Label2.Text = punkty.ToString
+        Timer1.Stop()
+        Button1.Enabled = False
+        Panel4.Controls.Clear()
+        losowe_dialog_baza.ZglosWynik(Me, punkty, tabela, CInt(NumericUpDown1.Value))
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click

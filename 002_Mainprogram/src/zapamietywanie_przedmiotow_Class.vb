@@ -441,10 +441,7 @@ Public Class zapamietywanie_przedmiotow_Class
 
             ' Only the first open host form in this order is told about the result. With none
             ' open, only punkty and its label change.
-            If Application.OpenForms.OfType(Of zapamietywanie_przedmiotow).Any Then
-                zapamietywanie_przedmiotow.poziomUp = True
-                zapamietywanie_przedmiotow.refresher()
-            ElseIf Application.OpenForms.OfType(Of dzien8).Any Then
+            If Application.OpenForms.OfType(Of dzien8).Any Then
                 dzien8.dzien8_zadanie1.poziomUp = True
                 dzien8.dzien8_zadanie1.refresher()
             ElseIf Application.OpenForms.OfType(Of dzien19).Any Then
@@ -453,6 +450,9 @@ Public Class zapamietywanie_przedmiotow_Class
             ElseIf Application.OpenForms.OfType(Of losowe_treningi).Any Then
                 losowe_treningi.TechnikiPamieciowe_ZapamietywanieZnaczkow.poziomUp = True
                 losowe_treningi.TechnikiPamieciowe_ZapamietywanieZnaczkow.refresher()
+            ElseIf Application.OpenForms.OfType(Of zapamietywanie_przedmiotow).Any Then
+                zapamietywanie_przedmiotow.poziomUp = True
+                zapamietywanie_przedmiotow.refresher()
             End If
         Else
             ' The penalty is half the missed names, rounded down, and it is skipped if it would
@@ -466,21 +466,18 @@ Public Class zapamietywanie_przedmiotow_Class
 
             ' The game ends only when szanse reaches exactly 0, so it must start positive.
             If szanse = 0 Then
-                If Application.OpenForms.OfType(Of zapamietywanie_przedmiotow).Any Then
-                    zapamietywanie_przedmiotow.PrzydzielPunkty(punkty)
-                ElseIf Application.OpenForms.OfType(Of dzien8).Any Then
+                If Application.OpenForms.OfType(Of dzien8).Any Then
                     dzien8.dzien8_zadanie1.createEndPanel(punkty)
                 ElseIf Application.OpenForms.OfType(Of dzien19).Any Then
                     dzien19.dzien19_zadanie1.createEndPanel(punkty)
                 ElseIf Application.OpenForms.OfType(Of losowe_treningi).Any Then
                     losowe_treningi.TechnikiPamieciowe_ZapamietywanieZnaczkow.createEndPanel(punkty)
+                ElseIf Application.OpenForms.OfType(Of zapamietywanie_przedmiotow).Any Then
+                    zapamietywanie_przedmiotow.PrzydzielPunkty(punkty)
                 End If
 
             Else
-                If Application.OpenForms.OfType(Of zapamietywanie_przedmiotow).Any Then
-                    zapamietywanie_przedmiotow.poziomUp = False
-                    zapamietywanie_przedmiotow.refresher()
-                ElseIf Application.OpenForms.OfType(Of dzien8).Any Then
+                If Application.OpenForms.OfType(Of dzien8).Any Then
                     dzien8.dzien8_zadanie1.poziomUp = False
                     dzien8.dzien8_zadanie1.refresher()
                 ElseIf Application.OpenForms.OfType(Of dzien19).Any Then
@@ -489,6 +486,9 @@ Public Class zapamietywanie_przedmiotow_Class
                 ElseIf Application.OpenForms.OfType(Of losowe_treningi).Any Then
                     losowe_treningi.TechnikiPamieciowe_ZapamietywanieZnaczkow.poziomUp = False
                     losowe_treningi.TechnikiPamieciowe_ZapamietywanieZnaczkow.refresher()
+                ElseIf Application.OpenForms.OfType(Of zapamietywanie_przedmiotow).Any Then
+                    zapamietywanie_przedmiotow.poziomUp = False
+                    zapamietywanie_przedmiotow.refresher()
                 End If
             End If
         End If
