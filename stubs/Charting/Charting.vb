@@ -164,6 +164,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim p As New DataPoint With {.YValues = {Convert.ToDouble(yValue)}}
             If TypeOf xValue Is Date Then
                 p.XValue = CDate(xValue).ToOADate()
+                If seria.XValueType = ChartValueType.Auto Then seria.XValueType = ChartValueType.DateTime
             ElseIf TypeOf xValue Is String AndAlso Not IsNumeric(xValue) Then
                 p.XValue = Count + 1
                 p.AxisLabel = xValue
