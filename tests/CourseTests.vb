@@ -109,4 +109,22 @@ Public Class CourseTests
     Public Sub PoziomDnia_RosnieZDniami(numer As Integer, poziom As Integer)
         Assert.Equal(poziom, DzienneCwiczenia_class.PoziomDnia(numer))
     End Sub
+
+    ''' <summary>
+    ''' Day 1 ends with the week's reading, which starts from the last measured speed; a new user
+    ''' who has not taken the reading test yet gets it at 0 words a minute instead of a failed load.
+    ''' </summary>
+    <Fact>
+    Public Sub CzytankaDnia1_BezTestuSzybkosci_StartujeOdZera()
+        Uzytkownik(7303)
+        Dim okno As New Form With {.Size = New Size(1280, 800)}
+        okno.Show()
+        Dim czytanka As New Tydzien1_czytanka With {.TopLevel = False}
+        okno.Controls.Add(czytanka)
+        czytanka.Show()
+
+        Assert.False(czytanka.IsDisposed)
+        Assert.Equal("0 słów/minute", czytanka.Label4.Text)
+        okno.Dispose()
+    End Sub
 End Class
