@@ -103,7 +103,8 @@ Public Class Forma_podstawowa
         ' False switches to the sizable, centred window; True keeps the designer's maximized,
         ' borderless start.
         If formaOkienkowa = False Then
-            Okno()
+            ' Once shown: under Mono a state set in Load leaves the MDI area unpainted.
+            AddHandler Me.Shown, Sub() Okno()
         Else
             maximum = False
         End If
@@ -298,7 +299,8 @@ Public Class Forma_podstawowa
             ' is False while blokada holds the size during an exercise, and the toggle is refused
             ' then.
             If e.KeyCode = Keys.Enter Then
-                If Me.WindowState = FormWindowState.Maximized Then
+                ' Mono reports a maximized window as Normal; the borderless style marks full screen too.
+                If Me.WindowState = FormWindowState.Maximized OrElse Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None Then
                     Okno()
                 Else
                     If Me.MaximizeBox = False Then

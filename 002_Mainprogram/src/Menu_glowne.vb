@@ -93,7 +93,13 @@ Public Class Menu_glowne
     End Sub
 
     Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click
-        If sekcjaUstawienia Is Nothing Then sekcjaUstawienia = New Ustawienia
+        If sekcjaUstawienia Is Nothing Then
+            ' Ustawienia's InitializeComponent gives NumericUpDown1 its 3, which its ValueChanged
+            ' copies into DlugoscSekwencjiRytmu; the value read from ustawienia.cfg is kept.
+            Dim dlugosc As Integer = Forma_podstawowa.DlugoscSekwencjiRytmu
+            sekcjaUstawienia = New Ustawienia
+            Forma_podstawowa.DlugoscSekwencjiRytmu = dlugosc
+        End If
         PokazSekcje(sekcjaUstawienia)
     End Sub
 

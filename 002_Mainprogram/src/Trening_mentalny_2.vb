@@ -115,6 +115,8 @@ Public Class Trening_mentalny_2
 
         ' Add any initialization after the InitializeComponent() call.
         ShowScrollBar(Me.Panel3.Handle, SB_VERT, True)
+        ' Mono leaves the rows below Panel3's bottom out of the scroll extent, so it is given here.
+        Panel3.AutoScrollMinSize = New Size(0, Panel45.Bottom + Panel3.AutoScrollMargin.Height)
 
     End Sub
     ''' <summary>

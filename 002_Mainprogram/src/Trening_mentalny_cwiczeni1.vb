@@ -59,6 +59,7 @@ Public Class Trening_mentalny_cwiczeni1
             Wynik(punkty, CInt(NumericUpDown_poziom.Value))
             Label_koniec.Text = "Koniec gry: " & punkty.ToString & " pkt"
             Label_koniec.Visible = True
+            Label_koniec.BringToFront()
         Else
             Timer1.Start()
         End If

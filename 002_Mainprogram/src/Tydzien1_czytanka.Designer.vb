@@ -272,7 +272,7 @@ Partial Class Tydzien1_czytanka
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(39, 13)
         Me.Label4.TabIndex = 3
-        Me.Label4.Text = "Label4"
+        Me.Label4.Text = "0"
         '
         'Label2
         '

@@ -82,6 +82,10 @@ Public Class Ustawienia
     End Sub
 
     Private Sub Ustawienia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Stored values outside 3 to 8 here, or 500 to 2000 below, throw on assignment.
+        NumericUpDown1.Value = New Decimal(Forma_podstawowa.DlugoscSekwencjiRytmu)
+        TrackBar1.Value = Forma_podstawowa.MaksymalnyOdstep
+
         ' Setting Checked raises CheckedChanged when the value differs, which switches the window
         ' mode and saves the file.
         If Forma_podstawowa.formaOkienkowa Then
@@ -89,10 +93,6 @@ Public Class Ustawienia
         Else
             CheckBox1.Checked = True
         End If
-
-        ' Stored values outside 3 to 8 here, or 500 to 2000 below, throw on assignment.
-        NumericUpDown1.Value = New Decimal(Forma_podstawowa.DlugoscSekwencjiRytmu)
-        TrackBar1.Value = Forma_podstawowa.MaksymalnyOdstep
     End Sub
 
     Public Sub tworzNowyPlik()
