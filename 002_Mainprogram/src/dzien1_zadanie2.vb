@@ -531,6 +531,8 @@ Public Class dzien1_zadanie2
 		_buttonTak.Select()
 	End Sub
 	Private Sub ButtonTak_Click(sender As Object, e As EventArgs)
+		' Under Mono the hidden answer buttons can still take a key press once the panel is gone.
+		If Not panel_odpowiedzi.Visible Then Exit Sub
 		panel_odpowiedzi.Visible = False
 		Panel3.Visible = False
 		Panel3.Controls.Clear()
@@ -554,6 +556,8 @@ Public Class dzien1_zadanie2
 	End Sub
 
 	Private Sub ButtonNie_Click(sender As Object, e As EventArgs)
+		' Under Mono the hidden answer buttons can still take a key press once the panel is gone.
+		If Not panel_odpowiedzi.Visible Then Exit Sub
 		panel_odpowiedzi.Visible = False
 
 		' The first drop comes on the third No in a row (valey 0→1→2, then drop). After a drop

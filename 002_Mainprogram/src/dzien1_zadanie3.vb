@@ -428,6 +428,8 @@ Public Class dzien1_zadanie3
     End Sub
 
     Private Sub ButtonTak_Click(sender As Object, e As EventArgs)   'kliknięcie przycisku TAK odpowiedzi
+        ' Under Mono the hidden answer buttons can still take a key press once the panel is gone.
+        If Not panel_odpowiedzi.Visible Then Exit Sub
 
         panel_odpowiedzi.Visible = False
         Panel3.Visible = False
@@ -454,6 +456,8 @@ Public Class dzien1_zadanie3
     End Sub
 
     Private Sub ButtonNie_Click(sender As Object, e As EventArgs)   'kliknięcie przycisku NIE odpowiedzi
+        ' Under Mono the hidden answer buttons can still take a key press once the panel is gone.
+        If Not panel_odpowiedzi.Visible Then Exit Sub
 
         panel_odpowiedzi.Visible = False
         Panel3.Visible = False

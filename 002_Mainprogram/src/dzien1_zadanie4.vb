@@ -459,6 +459,8 @@ Public Class dzien1_zadanie4
     End Sub
 
     Private Sub ButtonTak_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Under Mono the hidden answer buttons can still take a key press once the panel is gone.
+        If Not panel_odpowiedzi.Visible Then Exit Sub
         panel_odpowiedzi.Visible = False
 
         poziom += 1
@@ -484,6 +486,8 @@ Public Class dzien1_zadanie4
     ''' "No" keeps the level and still adds that level's round score.
     ''' </summary>
     Private Sub ButtonNie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Under Mono the hidden answer buttons can still take a key press once the panel is gone.
+        If Not panel_odpowiedzi.Visible Then Exit Sub
         Label3.Text = poziom
         punkty += Math.Floor(poziom / 10) + 1 + poziom - (Math.Floor(poziom / 10) * 10)
         Label2.Text = punkty.ToString
