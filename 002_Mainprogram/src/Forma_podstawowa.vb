@@ -92,7 +92,7 @@ Public Class Forma_podstawowa
             Dim ms As StreamWriter = New StreamWriter(Sciezka & Nazwa, True)
             ms.WriteLine(True)
             ms.WriteLine(3)
-            ms.WriteLine(2000)
+            ms.WriteLine(800)
             ms.Close()
 
             formaOkienkowa = True

@@ -195,8 +195,9 @@ Public Class TekstySrednieEdytuj
 
         Else
 
-            ' When no new text is pending, the file is rewritten from listaTekstow and then
-            ' reloaded.
+            ' When no new text is pending, the selected text takes the box's text, and the file
+            ' is rewritten from listaTekstow and then reloaded.
+            If ListBox1.SelectedIndex >= 0 Then listaTekstow(ListBox1.SelectedIndex) = RichTextBox1.Text
             Dim scs As String = My.Application.Info.DirectoryPath + "\data\pliki txt\tekst_sredni\SzTe.txt"
 
             Using sw As StreamWriter = New StreamWriter(scs, False, System.Text.Encoding.Default)

@@ -89,17 +89,17 @@ Public Class dodajedytujzdania
             Return 0
         End If
 
-        text = Replace(text, Chr(10), "//n")
-        text = Replace(text, Chr(8), "//n")
-        text = Replace(text, Chr(13), "//n")
-        text = Replace(text, Chr(13) & Chr(10), "//n")
-        text = Replace(text, Chr(12), "//n")
-        text = Replace(text, Chr(13) & Chr(10), "//n")
-        text = Replace(text, Chr(0), "//n")
-        text = Replace(text, Chr(34), "//n")
-        text = Replace(text, Chr(9), "//n")
-        text = Replace(text, Chr(11), "//n")
-        text = Replace(text, System.Environment.NewLine, "//n")
+        text = Replace(text, Chr(10), "//")
+        text = Replace(text, Chr(8), "//")
+        text = Replace(text, Chr(13), "//")
+        text = Replace(text, Chr(13) & Chr(10), "//")
+        text = Replace(text, Chr(12), "//")
+        text = Replace(text, Chr(13) & Chr(10), "//")
+        text = Replace(text, Chr(0), "//")
+        text = Replace(text, Chr(34), "//")
+        text = Replace(text, Chr(9), "//")
+        text = Replace(text, Chr(11), "//")
+        text = Replace(text, System.Environment.NewLine, "//")
 
         Dim wyrazy() As String = text.Split(New Char() {"/"c})
         Dim szukany As String = ""
