@@ -3,7 +3,7 @@ Imports Main_program
 ''' <summary>
 ''' Reading: the weekly reading speed tests (Szybkosc_czytania_tydzienN, their question forms and
 ''' result forms), the reading room (CzytelniaForm, PDFs through the PDFBox stand-in, bookmarks),
-''' and the settings editors' word list and mail. The week test saves through the SQL Server
+''' and the settings editors' word list, medium texts, sentence sets and mail. The week test saves through the SQL Server
 ''' stand-in on 127.0.0.1:14330. Runs with the test runner in bin, so that
 ''' My.Application.Info.DirectoryPath is the program's folder. In the database collection, since
 ''' the program has one shared connection.
@@ -251,5 +251,42 @@ Public Class ReadingTests
         File.Delete(nowe(0))
 
         Assert.Throws(Of FormatException)(Sub() Poczt_wyslijmaila.Wyslij("nie adres", "x", "y"))
+    End Sub
+
+    ''' <summary>
+    ''' A text of SzTe.txt changed in TekstySrednieEdytuj and saved with "Zapisz Tekst" is in the file.
+    ''' </summary>
+    <Fact>
+    Public Sub AnEditedMediumTextIsSavedToItsFile()
+        Dim plik As String = Path.Combine(Katalog, "data", "pliki txt", "tekst_sredni", "SzTe.txt")
+        Dim dawny As Byte() = File.ReadAllBytes(plik)
+        Try
+            Dim edytor As New TekstySrednieEdytuj
+            edytor.Show()
+            edytor.ListBox1.SelectedIndex = 0
+            edytor.RichTextBox1.Text = "Zmieniony tekst o jeziorze."
+            edytor.Button2.PerformClick()
+            Assert.Contains("Zmieniony tekst o jeziorze.", File.ReadAllText(plik))
+        Finally
+            File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' dodajedytujzdania counts a sentence set's sentences as it splits them: one a line.
+    ''' </summary>
+    <Fact>
+    Public Sub TheSentenceCountIsOneALine()
+        Dim nazwa As String = "czytanie_" & Guid.NewGuid().ToString("N") & ".txt"
+        Dim plik As String = Path.Combine(Katalog, "data", "pliki txt", "zestawy_zdan", nazwa)
+        File.WriteAllText(plik, "Ala ma kota." & vbCrLf & "Kot ma Alę." & vbCrLf)
+        Try
+            Dim edytor As New dodajedytujzdania
+            edytor.Show()
+            edytor.ListBox1.SelectedIndex = edytor.ListBox1.Items.IndexOf(nazwa)
+            Assert.Equal("2 zdań", edytor.Label1.Text)
+        Finally
+            File.Delete(plik)
+        End Try
     End Sub
 End Class
