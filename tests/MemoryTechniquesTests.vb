@@ -65,6 +65,20 @@ Public Class MemoryTechniquesTests
     End Sub
 
     ''' <summary>
+    ''' A result saved while the section is open shows as its row's last date when the section is
+    ''' refreshed, as the exercises' back buttons do; row 11 (neuron) stands for rows 10 and 11.
+    ''' </summary>
+    <Fact>
+    Public Sub SectionRefreshShowsTheDateOfANewResult()
+        ZalogujTestowego()
+        Main_program.My.MyProject.Forms.Forma_podstawowa.data = Today
+        Dim sekcja As New Techniki_pamieciowe2
+        Call New Wykresy_postepu_Class().na_exicie(5, Date.MinValue, "Techniki_pamieciowe_cwiczenie11", 1)
+        sekcja.Refresh_form()
+        Assert.Equal(Today.ToString("dd-MM-yyyy", Globalization.CultureInfo.InvariantCulture), sekcja.Label33.Text)
+    End Sub
+
+    ''' <summary>
     ''' Level 1 draws 12 numbers; the test asks for them from the second one on. A right pick adds 3,
     ''' a wrong one takes 1 but never below 0.
     ''' </summary>

@@ -63,6 +63,10 @@ Public Class Menu_glowne
         If sekcjaTM IsNot Nothing Then sekcjaTM.Refresh_form()
     End Sub
 
+    Public Sub Refresh_form_techniki_pamieciowe()
+        If sekcjaTP IsNot Nothing Then sekcjaTP.Refresh_form()
+    End Sub
+
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         PokazSekcje(cwicz)
     End Sub

@@ -4,4 +4,11 @@
 ''' form puts its board. Each form sets its own title and highest level.
 ''' </summary>
 Public Class TP_cwiczenie_baza
+    ''' <summary>
+    ''' Back: the section shows the results saved in the exercise (each form's own handler
+    ''' unlocks the main window and closes the form).
+    ''' </summary>
+    Private Sub Powrot_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Menu_glowne.Refresh_form_techniki_pamieciowe()
+    End Sub
 End Class

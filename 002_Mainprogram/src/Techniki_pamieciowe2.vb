@@ -93,8 +93,10 @@ Public Class techniki_pamieciowe2
         cwiczenie5_Daty.Clear()
         cwiczenie6_Daty.Clear()
         cwiczenie9_Daty.Clear()
+        cwiczenie10_Daty.Clear()
+        cwiczenie11_Daty.Clear()
         ' Each call pairs a table name with a date list and the "-" label of one row. Label11 is
-        ' row 1, Label19 to Label26 are rows 2 to 9.
+        ' row 1, Label19 to Label26 are rows 2 to 9, Label29 and Label33 rows 10 and 11.
         Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_zapamietywanieCiagow", cwiczenie1_daty, Label11)
         Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_KwadratyPamieciowe", cwiczenie2_Daty, Label19)
         Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_LiczenieWPamieci", cwiczenie3_Daty, Label20)
@@ -104,6 +106,21 @@ Public Class techniki_pamieciowe2
         Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_cwiczenie7", cwiczenie7_Daty, Label24)
         Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_cwiczenie8", cwiczenie8_Daty, Label25)
         Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_cwiczenie9", cwiczenie9_Daty, Label26)
+        Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_cwiczenie10", cwiczenie10_Daty, Label29)
+        Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_cwiczenie11", cwiczenie11_Daty, Label33)
+
+        ' These description panels read their charts only when first shown, so new ones take
+        ' their place.
+        zadanie3_PZT_menu.Dispose()
+        zadanie3_PZT_menu = New zadanie2_TP
+        zadanie7_PZT_menu.Dispose()
+        zadanie7_PZT_menu = New zadanie6_TP
+        zadanie10_PZT_menu.Dispose()
+        zadanie10_PZT_menu = New cwiczenie9_pam_memory_menu
+        zadanie11_PZT_menu.Dispose()
+        zadanie11_PZT_menu = New SzukaniekartOpis
+        zadanie12_PZT_menu.Dispose()
+        zadanie12_PZT_menu = New neuron_opis
 
         ' Empties the description area. The MouseEnter handlers then see the description missing,
         ' so the next hover calls refreshMe again. Clear does not dispose the removed controls,
@@ -131,6 +148,8 @@ Public Class techniki_pamieciowe2
     Private cwiczenie7_Daty As New List(Of Date)
     Private cwiczenie8_Daty As New List(Of Date)
     Private cwiczenie9_Daty As New List(Of Date)
+    Private cwiczenie10_Daty As New List(Of Date)
+    Private cwiczenie11_Daty As New List(Of Date)
     Private Wykresy_postepu_Class As New Wykresy_postepu_Class
 
 

@@ -119,6 +119,7 @@ Public Class zapamietywanie_przedmiotow
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\data\sounds\Switch19-intermed-5267_hifi.wav")
+        Menu_glowne.Refresh_form_techniki_pamieciowe()
         Forma_podstawowa.odblokuj()
         Me.Close()
     End Sub
