@@ -2,7 +2,7 @@ Public Class KolejnoscElementow_cwiczenie
     Dim _lastParent As Control       'use for resize to parent client area
     Dim najwiecejPunktow As Integer
 
-    Dim kolejnosc_zapamietywanie_class As New kolejnosc_zapamietywanie_class
+    Public kolejnosc_zapamietywanie_class As New kolejnosc_zapamietywanie_class
     Dim poziom As Integer
     Dim poziom_startowy As Integer
     Dim Wykresy_postepu_Class As New Wykresy_postepu_Class

@@ -159,6 +159,7 @@ Public Class Liczenie_w_pamieci_Class
             End If
 
             AddHandler _PictureBox2.DragEnter, AddressOf _PictureBox2_DragEnter
+            AddHandler _PictureBox2.DragOver, AddressOf _PictureBox2_DragEnter
             AddHandler _PictureBox2.DragDrop, AddressOf _PictureBox2_DragDrop
             AddHandler _PictureBox2.MouseDoubleClick, AddressOf _PictureBox2_MouseDoubleClick
 

@@ -121,7 +121,7 @@ Public Class Neuron_class
                 listawylosowanych(i).Enabled = False
             Next
             Timer1.Start()
-        Else
+        ElseIf Not listazlapanych.Contains(sender) Then
             DirectCast(sender, Panel).BackColor = Color.FromArgb(30, Color.White)
             listazlapanych.Add(sender)
             publicznylabelosiagniec.Text = listazlapanych.Count.ToString & "/" & iloscelementow.ToString

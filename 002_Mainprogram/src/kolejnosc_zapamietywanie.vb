@@ -49,7 +49,7 @@ Public Class kolejnosc_zapamietywanie
 
     ''' <summary>
     ''' The exercise control ends a run by covering itself with its result panel (a Fill-docked
-    ''' panel); the score is read from its points label once that has been filled in.
+    ''' panel); the score is the one that panel shows, its class's points rounded.
     ''' </summary>
     Private Sub cwiczenie_ControlAdded(sender As Object, e As ControlEventArgs) Handles cwiczenie.ControlAdded
         If e.Control.Dock = DockStyle.Fill Then
@@ -59,7 +59,7 @@ Public Class kolejnosc_zapamietywanie
     End Sub
 
     Private Sub koniec()
-        PrzydzielPunkty(CInt(Math.Floor(Val(cwiczenie.Label5.Text))))
+        PrzydzielPunkty(CInt(cwiczenie.kolejnosc_zapamietywanie_class.punkty))
     End Sub
 
     ''' <summary>

@@ -30,6 +30,8 @@ Public Class techniki_pamieciowe_kwadraty_class
         'czyszczenie poprzedniego stworzonego widoku
         _panel.Controls.Clear()
         _TableLayoutPanel.Controls.Clear()
+        _TableLayoutPanel.ColumnStyles.Clear()
+        _TableLayoutPanel.RowStyles.Clear()
 
 
 

@@ -476,7 +476,7 @@ Public Class zapamietywanie_kart_Class
         If kartyPoPrzetasowaniu.Count <= 9 Then
             MsgBox(kartyPoPrzetasowaniu.Count.ToString)
             ' Random.Next excludes its upper bound, so the target lands only in slots 0 to Count -
-            ' 2 here. The rebuild in reorganizuj passes Count and allows every slot.
+            ' 2, the slots the animation moves in; the rebuild in reorganizuj does the same.
             i2 = RandomNum.Next(0, kartyPoPrzetasowaniu.Count - 1)
             For i As Integer = 0 To kartyPoPrzetasowaniu.Count - 1
                 Dim panel As New Panel
@@ -796,8 +796,8 @@ Public Class zapamietywanie_kart_Class
         Dim i2 As Integer
         Dim i3 As Integer = 0
         If kartyPoPrzetasowaniu.Count <= 9 Then
-            ' Next(0, Count) lets the target take any slot, including the last.
-            i2 = RandomNum.Next(0, kartyPoPrzetasowaniu.Count)
+            ' As in the first row, the target stays out of the last slot, which is never shown.
+            i2 = RandomNum.Next(0, kartyPoPrzetasowaniu.Count - 1)
             For i As Integer = 0 To kartyPoPrzetasowaniu.Count - 1
                 Dim panel As New Panel
                 ' Uses the _proc stored by zaczynamy, so rebuilt rows keep the first row's size
