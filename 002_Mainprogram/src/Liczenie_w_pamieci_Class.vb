@@ -159,7 +159,6 @@ Public Class Liczenie_w_pamieci_Class
             End If
 
             AddHandler _PictureBox2.DragEnter, AddressOf _PictureBox2_DragEnter
-            AddHandler _PictureBox2.DragOver, AddressOf _PictureBox2_DragEnter
             AddHandler _PictureBox2.DragDrop, AddressOf _PictureBox2_DragDrop
             AddHandler _PictureBox2.MouseDoubleClick, AddressOf _PictureBox2_MouseDoubleClick
 
@@ -188,11 +187,13 @@ Public Class Liczenie_w_pamieci_Class
     End Sub
     Private Sub _PictureBox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If CType(sender, PictureBox).Image IsNot Nothing Then
-            CType(sender, PictureBox).DoDragDrop(CType(sender, PictureBox).Image, DragDropEffects.Move)
+            ' The source is kept before the drag, since the drop runs inside DoDragDrop; the image
+            ' goes under the Bitmap format, which Mono's DataObject does not give a bare Bitmap.
             pic = CType(sender, PictureBox)
             If listaPCBox1.Contains(CType(sender, PictureBox)) Then
                 liczbaPrzetrzymanie = listaPCBox1.IndexOf(CType(sender, PictureBox))
             End If
+            CType(sender, PictureBox).DoDragDrop(New DataObject(DataFormats.Bitmap, CType(sender, PictureBox).Image), DragDropEffects.Move)
 
         End If
     End Sub
