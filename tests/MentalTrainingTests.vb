@@ -116,4 +116,15 @@ Public Class MentalTrainingTests
         Assert.Equal(22, s.punkty, 6)
         Zatrzymaj(s)
     End Sub
+
+    <Fact>
+    Public Sub ColoursGameStartedAgainChecksTheNewSequenceFromItsFirstSquare()
+        Dim gra As New gra_w_kolory_Class
+        gra.start(New Label, New Label, 1)
+        gra.sprawdzLiczbe(gra.losowaLista(0), New Label, New Label)
+        gra.start(New Label, New Label, 1)
+        ' The new sequence's first square is right: no chance is lost.
+        gra.sprawdzLiczbe(gra.losowaLista(0), New Label, New Label)
+        Assert.Equal(3, gra.zycia)
+    End Sub
 End Class

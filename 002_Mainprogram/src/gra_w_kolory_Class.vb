@@ -48,6 +48,7 @@ Public Class gra_w_kolory_Class
         Wpoziomu = poziom
         Me.enableMouseClickPanel = False
         Wpunkty = 0
+        listaUzytkownika.Clear()
 
         losujKolory(Wpoziomu)
 
