@@ -275,7 +275,7 @@ Public Class Cwiczenie_nowyWkolekcji
 
         ' The shown result uses Math.Round, which rounds half to even, while the totals below use
         ' Math.Floor. So 7.5 shows 8 but adds 7.
-        DzienneCwiczenia_class.DodajTresc(Math.Round(punkty), panel_odpowiedzi2, "dzialania_matematyczne_cwiczenie7")
+        DzienneCwiczenia_class.DodajTresc(Math.Round(punkty), panel_odpowiedzi2, "TM_cwiczenie9")
    
 
         Panel7.BringToFront()
@@ -287,14 +287,14 @@ Public Class Cwiczenie_nowyWkolekcji
                 losowe_treningi.punkty_suma += Math.Floor(punkty)
                 losowe_treningi.ListaPunktow.Add(Math.Floor(punkty))
                 losowe_treningi.Label3.Text = losowe_treningi.punkty_suma
-                losowe_treningi.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("dzialania_matematyczne_cwiczenie7"))
+                losowe_treningi.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("TM_cwiczenie9"))
                 ' A zero score is never written to the history; only a score above 0 reaches
                 ' na_loadzie and na_exicie. na_loadzie runs before na_exicie with the same date
                 ' and level fields, so keep that order.
-                Wykresy_postepu_Class.na_loadzie("dzialania_matematyczne_cwiczenie7", zapamietywanie_liczb_Daty, data_najwiekszaZBazy, poziommax)
-                Wykresy_postepu_Class.na_exicie(Math.Floor(punkty), data_najwiekszaZBazy, "dzialania_matematyczne_cwiczenie7", poziom)
+                Wykresy_postepu_Class.na_loadzie("TM_cwiczenie9", zapamietywanie_liczb_Daty, data_najwiekszaZBazy, poziommax)
+                Wykresy_postepu_Class.na_exicie(Math.Floor(punkty), data_najwiekszaZBazy, "TM_cwiczenie9", poziom)
             Else
-                losowe_treningi.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("dzialania_matematyczne_cwiczenie7"))
+                losowe_treningi.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("TM_cwiczenie9"))
                 losowe_treningi.punkty_suma += 0
                 losowe_treningi.Label3.Text = losowe_treningi.punkty_suma
                 losowe_treningi.ListaPunktow.Add(0)
@@ -310,11 +310,11 @@ Public Class Cwiczenie_nowyWkolekcji
                 dzien13.punkty_suma += Math.Floor(punkty)
                 dzien13.ListaPunktow.Add(Math.Floor(punkty))
                 dzien13.Label3.Text = dzien13.punkty_suma
-                dzien13.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("dzialania_matematyczne_cwiczenie7"))
-                Wykresy_postepu_Class.na_loadzie("dzialania_matematyczne_cwiczenie7", zapamietywanie_liczb_Daty, data_najwiekszaZBazy, poziommax)
-                Wykresy_postepu_Class.na_exicie(Math.Floor(punkty), data_najwiekszaZBazy, "dzialania_matematyczne_cwiczenie7", poziom)
+                dzien13.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("TM_cwiczenie9"))
+                Wykresy_postepu_Class.na_loadzie("TM_cwiczenie9", zapamietywanie_liczb_Daty, data_najwiekszaZBazy, poziommax)
+                Wykresy_postepu_Class.na_exicie(Math.Floor(punkty), data_najwiekszaZBazy, "TM_cwiczenie9", poziom)
             Else
-                dzien13.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("dzialania_matematyczne_cwiczenie7"))
+                dzien13.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("TM_cwiczenie9"))
                 dzien13.punkty_suma += 0
                 dzien13.Label3.Text = dzien13.punkty_suma
                 dzien13.ListaPunktow.Add(0)
@@ -330,11 +330,11 @@ Public Class Cwiczenie_nowyWkolekcji
                 dzien24.punkty_suma += Math.Floor(punkty)
                 dzien24.ListaPunktow.Add(Math.Floor(punkty))
                 dzien24.Label3.Text = dzien24.punkty_suma
-                dzien24.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("dzialania_matematyczne_cwiczenie7"))
-                Wykresy_postepu_Class.na_loadzie("dzialania_matematyczne_cwiczenie7", zapamietywanie_liczb_Daty, data_najwiekszaZBazy, poziommax)
-                Wykresy_postepu_Class.na_exicie(Math.Floor(punkty), data_najwiekszaZBazy, "dzialania_matematyczne_cwiczenie7", poziom)
+                dzien24.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("TM_cwiczenie9"))
+                Wykresy_postepu_Class.na_loadzie("TM_cwiczenie9", zapamietywanie_liczb_Daty, data_najwiekszaZBazy, poziommax)
+                Wykresy_postepu_Class.na_exicie(Math.Floor(punkty), data_najwiekszaZBazy, "TM_cwiczenie9", poziom)
             Else
-                dzien24.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("dzialania_matematyczne_cwiczenie7"))
+                dzien24.najlepszeWyniki.Add(Wykresy_postepu_Class.MaksymalnaIloscPkt("TM_cwiczenie9"))
                 dzien24.punkty_suma += 0
                 dzien24.Label3.Text = dzien24.punkty_suma
                 dzien24.ListaPunktow.Add(0)

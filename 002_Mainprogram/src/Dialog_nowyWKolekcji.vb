@@ -10,7 +10,7 @@ Public Class Dialog_nowyWKolekcji
     End Sub
 
     Protected Overrides Sub Uruchom()
-        Dim poziom As Integer = PoziomStartowy("dzialania_matematyczne_cwiczenie7", 1)
+        Dim poziom As Integer = PoziomStartowy("TM_cwiczenie9", 1)
         DodajDoLosowego(losowe_treningi.TreningMentalny_NowyWkolekcji)
         losowe_treningi.TreningMentalny_NowyWkolekcji.start(poziom)
     End Sub
