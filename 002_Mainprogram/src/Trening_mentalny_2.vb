@@ -138,8 +138,7 @@ Public Class Trening_mentalny_2
         cwiczenie11_Daty.Clear()
 
         ' Each call pairs a name string with that exercise's date list and the "-" label shown
-        ' after "Ostatnio:" in its row. Rows 11 to 13 (Label32, Label35, Label38) are not passed
-        ' here.
+        ' after "Ostatnio:" in its row.
         Wykresy_postepu_Class.polaczenie2("dzialania_matematyczne", cwiczenie1_daty, Label11)
         Wykresy_postepu_Class.polaczenie2("dzialania_matematyczne_WiekszeMniejszeRowne", cwiczenie2_Daty, Label19)
         Wykresy_postepu_Class.polaczenie2("dzialania_matematyczne_sekwencje", cwiczenie3_Daty, Label20)
@@ -150,6 +149,9 @@ Public Class Trening_mentalny_2
         Wykresy_postepu_Class.polaczenie2("Techniki_pamieciowe_UkladyKwadratow", cwiczenie8_Daty, Label25)
         Wykresy_postepu_Class.polaczenie2("TM_cwiczenie9", cwiczenie9_Daty, Label26)
         Wykresy_postepu_Class.polaczenie2("TM_cwiczenie11", cwiczenie11_Daty, Label29)
+        Wykresy_postepu_Class.polaczenie2("TM_cwiczenie12", New List(Of Date), Label32)
+        Wykresy_postepu_Class.polaczenie2("TM_cwiczenie13", New List(Of Date), Label35)
+        Wykresy_postepu_Class.polaczenie2("TM_cwiczenie14", New List(Of Date), Label38)
 
 
         ' Removes the description shown on the right. The next hover then fails the Contains
