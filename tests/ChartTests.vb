@@ -32,4 +32,26 @@ Public Class ChartTests
             Assert.True(niebieskie > 20)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' WYKRES (wykresDoosiagniec): two work-with-text exercises saved on one day count together.
+    ''' Needs the SQL Server stand-in, as DatabaseTests.
+    ''' </summary>
+    <Fact>
+    Public Sub AchievementsAddTheResultsOfOneAreaSavedOnOneDay()
+        Main_program.My.MyProject.Forms.Forma_podstawowa.id_uzytkownika = New Random().Next(1000000, Integer.MaxValue)
+        Main_program.My.MyProject.Forms.Forma_podstawowa.data = Today
+        Dim wykresy As New Wykresy_postepu_Class
+        wykresy.na_exicie(3, Nothing, "PzT_cwiczenie1", 1)
+        wykresy.na_exicie(8, Nothing, "PzT_cwiczenie2", 1)
+        Dim wykres As New Chart()
+        wykres.ChartAreas.Add(New ChartArea("a"))
+        For Each nazwa In {"Pamięć", "Koncentracja", "Pole widzenia", "Praca z tekstem"}
+            wykres.Series.Add(New Series(nazwa))
+        Next
+        Dim dane As New wykresDoosiagniec
+        dane.zliczDatyPunkty()
+        dane.wygenerujWykres(wykres)
+        Assert.Equal(11.0, wykres.Series("Praca z tekstem").Points.Last().YValues(0))
+    End Sub
 End Class

@@ -88,12 +88,11 @@ Public Class wykresDoosiagniec
                 _tempListaZrobionePkt.Add(_lista(a).Item3)
             Else
                 ' DateTime equality includes the time of day, so only identical timestamps are
-                ' merged. A later entry with the same timestamp overwrites the earlier points
-                ' instead of adding to them.
+                ' merged. A later entry with the same timestamp adds its points to the earlier ones.
                 If _tempListaDat.Contains(_lista(a).Item1) Then
                     Dim temp1 = _tempListaDat.IndexOf(_lista(a).Item1)
-                    _tempListaMaxPkt(temp1) = _lista(a).Item2
-                    _tempListaZrobionePkt(temp1) = _lista(a).Item3
+                    _tempListaMaxPkt(temp1) += _lista(a).Item2
+                    _tempListaZrobionePkt(temp1) += _lista(a).Item3
                 Else
                     _tempListaDat.Add(_lista(a).Item1)
                     _tempListaMaxPkt.Add(_lista(a).Item2)
