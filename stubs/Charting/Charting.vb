@@ -1,7 +1,8 @@
 ' Stand-in for System.Windows.Forms.DataVisualization.Charting (Mono ships that assembly with its
 ' members unimplemented). It keeps the chart's data with only the types and members the program uses
 ' and paints a plain chart: each series' points as a line, columns or points, axes with their
-' minimum, maximum and interval, and the values as labels where IsValueShownAsLabel is set.
+' minimum, maximum and interval, the values as labels where IsValueShownAsLabel is set, and the
+' series' names on the right where the chart has a legend.
 Imports System.Collections.ObjectModel
 
 Namespace System.Windows.Forms.DataVisualization.Charting
@@ -159,13 +160,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Me.seria = seria
         End Sub
 
-        ''' <summary>Adds a point; dates are kept as OLE dates, text as the point's label at its index.</summary>
+        ''' <summary>Adds a point; dates are kept as OLE dates, text as the point's label at its index (a category, in the order added).</summary>
         Public Function AddXY(ByVal xValue As Object, ByVal yValue As Object) As Integer
             Dim p As New DataPoint With {.YValues = {Convert.ToDouble(yValue)}}
             If TypeOf xValue Is Date Then
                 p.XValue = CDate(xValue).ToOADate()
                 If seria.XValueType = ChartValueType.Auto Then seria.XValueType = ChartValueType.DateTime
-            ElseIf TypeOf xValue Is String AndAlso Not IsNumeric(xValue) Then
+            ElseIf TypeOf xValue Is String Then
                 p.XValue = Count + 1
                 p.AxisLabel = xValue
             Else
@@ -205,7 +206,18 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property ChartArea As String = ""
         Public Property Legend As String = ""
         Public Property ChartType As SeriesChartType = SeriesChartType.Column
-        Public Property Color As Color = Color.SteelBlue
+        ''' <summary>Unset, a series takes the colour of its place in the chart.</summary>
+        Public Property Color As Color
+            Get
+                If Not kolor.IsEmpty Then Return kolor
+                Return Paleta(If(Owner Is Nothing, 0, Math.Max(0, Owner.Series.IndexOf(Me))) Mod Paleta.Length)
+            End Get
+            Set(ByVal value As Color)
+                kolor = value
+            End Set
+        End Property
+        Private kolor As Color = Color.Empty
+        Private Shared ReadOnly Paleta As Color() = {Color.SteelBlue, Color.DarkOrange, Color.SeaGreen, Color.Crimson, Color.MediumPurple, Color.SaddleBrown}
         Public Property BorderWidth As Integer = 1
         Public Property MarkerStyle As MarkerStyle = MarkerStyle.None
         Public Property MarkerSize As Integer = 5
@@ -257,11 +269,16 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim g = e.Graphics
+            Dim legenda = If(Legends.Any(Function(l) l.Enabled), Series.Select(Function(s) g.MeasureString(s.Name, Font).Width + 24).DefaultIfEmpty(0).Max(), 0)
+            For i = 0 To If(legenda > 0, Series.Count - 1, -1)
+                g.FillRectangle(New SolidBrush(Series(i).Color), Width - legenda + 4, 14 + i * 18, 10, 10)
+                g.DrawString(Series(i).Name, Font, New SolidBrush(ForeColor), Width - legenda + 18, 12 + i * 18)
+            Next
             For Each obszar In ChartAreas
                 Dim serie = Series.Where(Function(s) s.ChartArea = "" OrElse s.ChartArea = obszar.Name OrElse ChartAreas.Count = 1).ToList()
-                Dim ramka As New RectangleF(0, 0, Width, Height)
+                Dim ramka As New RectangleF(0, 0, Width - legenda, Height)
                 If Not obszar.Position.Auto Then
-                    ramka = New RectangleF(Width * obszar.Position.X / 100, Height * obszar.Position.Y / 100, Width * obszar.Position.Width / 100, Height * obszar.Position.Height / 100)
+                    ramka = New RectangleF(ramka.Width * obszar.Position.X / 100, Height * obszar.Position.Y / 100, ramka.Width * obszar.Position.Width / 100, Height * obszar.Position.Height / 100)
                 End If
                 Dim rect As New RectangleF(ramka.X + 40, ramka.Y + 10, ramka.Width - 50, ramka.Height - 50)
                 If rect.Width < 10 OrElse rect.Height < 10 Then Continue For
@@ -281,7 +298,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                     If obszar.AxisY.LabelStyle.Enabled Then g.DrawString(Math.Round(y, 2).ToString(), Font, New SolidBrush(obszar.AxisY.LabelStyle.ForeColor), ramka.X, py(y) - 7)
                     y += krokY
                 Loop
-                Dim krokX = If(obszar.AxisX.Interval > 0, obszar.AxisX.Interval, If(daty, Math.Max(1, Math.Ceiling((zx(1) - zx(0)) / 5)), (zx(1) - zx(0)) / 5))
+                Dim krokX = If(obszar.AxisX.Interval > 0, obszar.AxisX.Interval, If(daty, Math.Max(1, Math.Ceiling((zx(1) - zx(0)) / 5)), If(punkty.Any(Function(p) p.AxisLabel <> ""), 1, (zx(1) - zx(0)) / 5)))
                 Dim x = zx(0)
                 Do While x <= zx(1) + krokX / 1000
                     If obszar.AxisX.MajorGrid.Enabled Then g.DrawLine(New Pen(obszar.AxisX.MajorGrid.LineColor), px(x), rect.Top, px(x), rect.Bottom)
