@@ -25,6 +25,7 @@ Public Class AssistantTests
         Assert.Equal(19, File.ReadAllLines(plik).Length)
         Assert.Equal(240, f.interwal)
 
+        f.interwal = 60000 ' the slowest the flash reader's "-" goes
         Dim u = RaldeRaUp_asystent.My.MyProject.Forms.Ustawienia
         u.Show()
         u.NumericInterwal.Value = 120
@@ -67,7 +68,7 @@ Public Class AssistantTests
         wklej.Invoke(f, Nothing)
         Assert.Empty(f.listaslow2)
 
-        Clipboard.SetText("a to jest kot domowy.Koniec")
+        Clipboard.SetText("a to jest kot" & vbCrLf & "domowy.Koniec")
         wklej.Invoke(f, Nothing)
         Assert.Equal({"a", "to", "jest", "kot", "domowy.", "Koniec"}, f.listaslow2.ToArray())
         Assert.Equal({"a to ", "jest", "kot domowy.", "Koniec"}, f.listaslow.ToArray())

@@ -611,17 +611,17 @@ Public Class Form1
             slowo = Replace(slowo, ",", ", ")
 
 
-            ' Unlike the drop handler, line breaks are removed rather than turned into spaces. The
-            ' last word of one line is therefore joined to the first word of the next.
-            slowo = Replace(slowo, vbLf, "")
-            slowo = Replace(slowo, vbBack, "")
-            slowo = Replace(slowo, vbCr, "")
-            slowo = Replace(slowo, vbCrLf, "")
-            slowo = Replace(slowo, vbFormFeed, "")
-            slowo = Replace(slowo, vbCrLf, "")
-            slowo = Replace(slowo, vbNullChar, "")
-            slowo = Replace(slowo, vbTab, "")
-            slowo = Replace(slowo, vbVerticalTab, "")
+            ' As in the drop handler, line breaks and control characters become spaces so that
+            ' words on adjacent lines stay apart.
+            slowo = Replace(slowo, vbLf, " ")
+            slowo = Replace(slowo, vbBack, " ")
+            slowo = Replace(slowo, vbCr, " ")
+            slowo = Replace(slowo, vbCrLf, " ")
+            slowo = Replace(slowo, vbFormFeed, " ")
+            slowo = Replace(slowo, vbCrLf, " ")
+            slowo = Replace(slowo, vbNullChar, " ")
+            slowo = Replace(slowo, vbTab, " ")
+            slowo = Replace(slowo, vbVerticalTab, " ")
             slowo = Replace(slowo, "  ", " ")
             slowo = Replace(slowo, "   ", " ")
 

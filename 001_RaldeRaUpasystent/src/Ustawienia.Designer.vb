@@ -127,8 +127,8 @@ Partial Class Ustawienia
         Me.NumericInterwal.Location = New System.Drawing.Point(200, 124)
         Me.NumericInterwal.Name = "NumericInterwal"
         Me.NumericInterwal.Size = New System.Drawing.Size(150, 23)
-        Me.NumericInterwal.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
-        Me.NumericInterwal.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
+        Me.NumericInterwal.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericInterwal.Maximum = New Decimal(New Integer() {60000, 0, 0, 0})
         '
         'Label6
         '

@@ -391,9 +391,7 @@ Public Class Czytelnia
                 ' Otherwise nothing is added.
                 If Not Directory.Exists(My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia)) Then
                     Directory.CreateDirectory(My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia))
-                    ' AllDialogs shows the shell copy progress and overwrite prompts. DoNothing
-                    ' makes a cancel by the user return quietly instead of throwing.
-                    My.Computer.FileSystem.CopyFile(Forma_podstawowa.sciezkadoczytelnia, My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + "\" + Path.GetFileName(Forma_podstawowa.sciezkadoczytelnia), Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                    My.Computer.FileSystem.CopyFile(Forma_podstawowa.sciezkadoczytelnia, My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + "\" + Path.GetFileName(Forma_podstawowa.sciezkadoczytelnia))
 
 
                     Dim sciezkatxt As String = My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + "\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + ".txt"
@@ -424,7 +422,7 @@ Public Class Czytelnia
             Else
                 If Not Directory.Exists(My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia)) Then
                     Directory.CreateDirectory(My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia))
-                    My.Computer.FileSystem.CopyFile(Forma_podstawowa.sciezkadoczytelnia, My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + "\" + Path.GetFileName(Forma_podstawowa.sciezkadoczytelnia), Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                    My.Computer.FileSystem.CopyFile(Forma_podstawowa.sciezkadoczytelnia, My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + "\" + Path.GetFileName(Forma_podstawowa.sciezkadoczytelnia))
                     Dim resultdokuj = MessageBox.Show("Czy chcesz wpisać dane o autorze i opis swojej książki?", "Uwaga!", MessageBoxButtons.YesNo)
 
                     wyborindexaAs = My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + "\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + ".txt"
@@ -455,7 +453,7 @@ Public Class Czytelnia
                         'Trzeba pozwolić na znalezienie krótszej sciezki
                         Dim nowanazwa = InputBox("Tytuł twojej pozycjii jest zbyt dłubi, musisz go zmienić.", "Uwaga!")
                         Directory.CreateDirectory(My.Application.Info.DirectoryPath + "\Książki\" + nowanazwa)
-                        My.Computer.FileSystem.CopyFile(Forma_podstawowa.sciezkadoczytelnia, My.Application.Info.DirectoryPath + "\Książki\" + nowanazwa + "\" + Path.GetFileName(Forma_podstawowa.sciezkadoczytelnia), Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                        My.Computer.FileSystem.CopyFile(Forma_podstawowa.sciezkadoczytelnia, My.Application.Info.DirectoryPath + "\Książki\" + nowanazwa + "\" + Path.GetFileName(Forma_podstawowa.sciezkadoczytelnia))
 
                         Dim resultdokuj = MessageBox.Show("Czy chcesz wpisać dane o autorze i opis swojej książki?", "Uwaga!", MessageBoxButtons.YesNo)
 
@@ -476,7 +474,7 @@ Public Class Czytelnia
                         End If
                     Else
                         Directory.CreateDirectory(My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + " - " + datainfolderzek)
-                        My.Computer.FileSystem.CopyFile(Forma_podstawowa.sciezkadoczytelnia, My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + " - " + datainfolderzek + "\" + Path.GetFileName(Forma_podstawowa.sciezkadoczytelnia), Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                        My.Computer.FileSystem.CopyFile(Forma_podstawowa.sciezkadoczytelnia, My.Application.Info.DirectoryPath + "\Książki\" + Path.GetFileNameWithoutExtension(Forma_podstawowa.sciezkadoczytelnia) + " - " + datainfolderzek + "\" + Path.GetFileName(Forma_podstawowa.sciezkadoczytelnia))
 
 
                         Dim resultdokuj = MessageBox.Show("Czy chcesz wpisać dane o autorze i opis swojej książki?", "Uwaga!", MessageBoxButtons.YesNo)

@@ -102,6 +102,8 @@ Public Class CzytelniaForm
         For wiersz As Integer = 0 To czytelnia.listaLabeli.Count - 1
             czytelnia.listaLabeli(wiersz).Text = ""
             czytelnia.listaLabeli(wiersz).BackColor = Color.Transparent
+            ' The grey row was added first and lies above the black one.
+            czytelnia.listaLabeli_szare(wiersz).SendToBack()
             Dim przed As Integer = fiksacjeStrony.Count
             czytelnia.fiksacje(NumericUpDown7, fiksacjeStrony, wiersz)
             For i As Integer = przed To fiksacjeStrony.Count - 1

@@ -245,11 +245,12 @@ Public Class Tydzien1_czytanka
         Timer3.Interval = interval_slow_na_minute
 
         ' The black labels are cleared and raised above the gray ones so the reveal covers the
-        ' preview.
+        ' preview; under Mono only sending the gray one back raises the black one.
         For licznikLabeli = 0 To czytelnia.listaLabeli.Count - 1
             czytelnia.listaLabeli(licznikLabeli).Text = ""
             czytelnia.listaLabeli(licznikLabeli).ForeColor = Color.Black
             czytelnia.listaLabeli(licznikLabeli).BringToFront()
+            czytelnia.listaLabeli_szare(licznikLabeli).SendToBack()
         Next
 
 
