@@ -77,6 +77,63 @@ Public Class AssistantTests
         f.Close()
     End Sub
 
+    ''' <summary>
+    ''' Runs on a thread of its own: under Mono, after the reader was opened and Form1 closed on a
+    ''' thread, a message box on that thread closes at once.
+    ''' </summary>
+    <Fact>
+    Public Sub StartsTheMainProgramBesideItOrOffersTheWindowThatAddsIt()
+        Dim blad As Exception = Nothing
+        Dim watek As New Threading.Thread(Sub()
+                                              Try
+                                                  StartLubAktualizacja()
+                                              Catch ex As Exception
+                                                  blad = ex
+                                              End Try
+                                          End Sub)
+        watek.SetApartmentState(Threading.ApartmentState.STA)
+        watek.Start()
+        watek.Join()
+        If blad IsNot Nothing Then Throw blad
+    End Sub
+
+    Private Sub StartLubAktualizacja()
+        Dim f = NowyForm1()
+        Dim menu = GetType(Form1).GetMethod("menuChoice2", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim program As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RaldeRa up.exe")
+        Dim pytania As Integer = 0
+        Dim zegar As New Timer With {.Interval = 100}
+        AddHandler zegar.Tick, Sub()
+                                   For Each okno In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name.Contains("MessageBox")).ToList()
+                                       pytania += 1
+                                       okno.DialogResult = DialogResult.Yes
+                                       okno.Close()
+                                   Next
+                               End Sub
+        zegar.Start()
+        ' Moved, not overwritten: this process has the main program's assembly loaded.
+        File.Delete(program & ".bak")
+        File.Move(program, program & ".bak")
+        Try
+            ' A program that ends at once stands under the main program's name.
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "xunit.console.exe"), program)
+            menu.Invoke(f, {New ToolStripMenuItem With {.Tag = 3}, EventArgs.Empty})
+            Assert.Equal(0, pytania)
+            Assert.False(Application.OpenForms().OfType(Of aktualizacja).Any)
+
+            File.Delete(program)
+            menu.Invoke(f, {New ToolStripMenuItem With {.Tag = 3}, EventArgs.Empty})
+            Assert.Equal(1, pytania)
+            Assert.True(Application.OpenForms().OfType(Of aktualizacja).Any)
+        Finally
+            zegar.Stop()
+            File.Delete(program)
+            File.Move(program & ".bak", program)
+            RaldeRaUp_asystent.My.MyProject.Forms.aktualizacja.Close()
+            f.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub HidesToTheTrayAndComesBackOnItsIcon()
         Dim f = NowyForm1()
