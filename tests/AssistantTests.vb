@@ -25,6 +25,7 @@ Public Class AssistantTests
         Assert.Equal(19, File.ReadAllLines(plik).Length)
         Assert.Equal(240, f.interwal)
 
+        f.interwal = 60000 ' the slowest the flash reader's "-" goes
         Dim u = RaldeRaUp_asystent.My.MyProject.Forms.Ustawienia
         u.Show()
         u.NumericInterwal.Value = 120
@@ -67,13 +68,70 @@ Public Class AssistantTests
         wklej.Invoke(f, Nothing)
         Assert.Empty(f.listaslow2)
 
-        Clipboard.SetText("a to jest kot domowy.Koniec")
+        Clipboard.SetText("a to jest kot" & vbCrLf & "domowy.Koniec")
         wklej.Invoke(f, Nothing)
         Assert.Equal({"a", "to", "jest", "kot", "domowy.", "Koniec"}, f.listaslow2.ToArray())
         Assert.Equal({"a to ", "jest", "kot domowy.", "Koniec"}, f.listaslow.ToArray())
         Assert.True(Application.OpenForms().OfType(Of Tahistoskop).Any)
         RaldeRaUp_asystent.My.MyProject.Forms.Tahistoskop.Close()
         f.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Runs on a thread of its own: under Mono, after the reader was opened and Form1 closed on a
+    ''' thread, a message box on that thread closes at once.
+    ''' </summary>
+    <Fact>
+    Public Sub StartsTheMainProgramBesideItOrOffersTheWindowThatAddsIt()
+        Dim blad As Exception = Nothing
+        Dim watek As New Threading.Thread(Sub()
+                                              Try
+                                                  StartLubAktualizacja()
+                                              Catch ex As Exception
+                                                  blad = ex
+                                              End Try
+                                          End Sub)
+        watek.SetApartmentState(Threading.ApartmentState.STA)
+        watek.Start()
+        watek.Join()
+        If blad IsNot Nothing Then Throw blad
+    End Sub
+
+    Private Sub StartLubAktualizacja()
+        Dim f = NowyForm1()
+        Dim menu = GetType(Form1).GetMethod("menuChoice2", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim program As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RaldeRa up.exe")
+        Dim pytania As Integer = 0
+        Dim zegar As New Timer With {.Interval = 100}
+        AddHandler zegar.Tick, Sub()
+                                   For Each okno In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name.Contains("MessageBox")).ToList()
+                                       pytania += 1
+                                       okno.DialogResult = DialogResult.Yes
+                                       okno.Close()
+                                   Next
+                               End Sub
+        zegar.Start()
+        ' Moved, not overwritten: this process has the main program's assembly loaded.
+        File.Delete(program & ".bak")
+        File.Move(program, program & ".bak")
+        Try
+            ' A program that ends at once stands under the main program's name.
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "xunit.console.exe"), program)
+            menu.Invoke(f, {New ToolStripMenuItem With {.Tag = 3}, EventArgs.Empty})
+            Assert.Equal(0, pytania)
+            Assert.False(Application.OpenForms().OfType(Of aktualizacja).Any)
+
+            File.Delete(program)
+            menu.Invoke(f, {New ToolStripMenuItem With {.Tag = 3}, EventArgs.Empty})
+            Assert.Equal(1, pytania)
+            Assert.True(Application.OpenForms().OfType(Of aktualizacja).Any)
+        Finally
+            zegar.Stop()
+            File.Delete(program)
+            File.Move(program & ".bak", program)
+            RaldeRaUp_asystent.My.MyProject.Forms.aktualizacja.Close()
+            f.Close()
+        End Try
     End Sub
 
     <Fact>
