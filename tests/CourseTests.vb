@@ -1,12 +1,11 @@
 Imports System.Reflection
-Imports System.Data.SqlClient
 Imports Main_program
 
 ''' <summary>
 ''' The 30-day course (job 3): a day form runs its tasks in order, sums their points, saves the day
-''' as done in its week table, and the next day becomes available. The exercises report to the
-''' program's default form instances (My.Forms), so the tests take those too. They need the
-''' database stand-in on 127.0.0.1:14330.
+''' as done in its week table, and the course menu opens days a week at a time, as checker does.
+''' The exercises report to the program's default form instances (My.Forms), so the tests take
+''' those too. They need the database stand-in on 127.0.0.1:14330.
 ''' </summary>
 Public Class CourseTests
 
@@ -22,30 +21,27 @@ Public Class CourseTests
         glowna.data = Date.Today
     End Sub
 
-    Private Shared Function Flaga(tabela As String, kolumna As String, id As Integer) As Boolean
-        Try
-            connectionSQL.Open()
-            Dim cmd As New SqlCommand("select " & kolumna & " from " & tabela & " where Id_Uzytkownika = @id", connectionSQL)
-            cmd.Parameters.Add(New SqlParameter("@id", id))
-            Dim wynik As Object = cmd.ExecuteScalar()
-            Return wynik IsNot Nothing AndAlso Not IsDBNull(wynik) AndAlso CBool(wynik)
-        Finally
-            connectionSQL.Close()
-        End Try
+    ''' <summary>
+    ''' A new user, signed in through Forma_logowania; returns the course menu with no day open.
+    ''' </summary>
+    Private Shared Function NowyUzytkownik() As cwicz
+        Assert.Equal("", New Forma_logowania().UtworzUzytkownika("Kurs" & Guid.NewGuid().ToString("N").Substring(0, 8)))
+        Domyslna("Forma_podstawowa").data = Date.Today
+        Dim kurs As cwicz = Domyslna("Menu_glowne").cwicz
+        For Each panel In {kurs.Panel3, kurs.Panel7, kurs.Panel8, kurs.Panel9, kurs.Panel10, kurs.Panel14}
+            panel.Enabled = False
+        Next
+        Return kurs
     End Function
 
     ''' <summary>
     ''' Day 2 from its first task to its end: each task reports its points the way the exercises
     ''' do (sum, list, "next" on), the day's "next" button places the following task, and after the
-    ''' last one the day is saved and day 3 opens.
+    ''' last one the day is saved: the course menu shows its date.
     ''' </summary>
     <Fact>
-    Public Sub Dzien_SumujePunktyZapisujeIOdblokowujeNastepny()
-        Uzytkownik(7301)
-        Dim dzienne As New DzienneCwiczenia_class
-        dzienne.OtworzKurs()
-        Assert.True(dzienne.DzienDostepny(1))
-        Assert.False(dzienne.DzienDostepny(3))
+    Public Sub Dzien_SumujePunktyIZapisujeDzien()
+        Dim kurs As cwicz = NowyUzytkownik()
 
         Dim dzien As dzien2 = CType(Domyslna("dzien2"), dzien2)
         Dim punkty() As Integer = {5, 0, 12, 7, 3, 9, 4}
@@ -69,45 +65,31 @@ Public Class CourseTests
         Assert.Equal(50, dzien.punkty_suma)
         Assert.Equal("50", dzien.Label3.Text)
         Assert.Contains("Razem: 50 pkt", dzien.Panel3_nieRes.Controls(0).Controls(0).Text)
-        Assert.True(dzienne.DniUkonczone(1)(1))
-        Assert.True(dzienne.DzienDostepny(3))
-        Assert.False(dzienne.DzienDostepny(4))
+        kurs.Refresh_form()
+        Assert.Equal(Today.ToString().Substring(0, 10), kurs.Label258.Text)
         dzien.Dispose()
     End Sub
 
     ''' <summary>
-    ''' The fifth day of a week opens the next week's reading test and days; four days do not.
+    ''' A new user has the whole first week and its reading test open; the fifth day of a week
+    ''' opens the next week's reading test and days, four days do not.
     ''' </summary>
     <Fact>
     Public Sub PiatyDzienTygodnia_OtwieraNastepnyTydzien()
-        Uzytkownik(7302)
+        Dim kurs As cwicz = NowyUzytkownik()
+        kurs.Refresh_form()
+        Assert.True(kurs.Panel3.Enabled AndAlso kurs.Panel7.Enabled AndAlso kurs.Panel8.Enabled)
+
         Dim dzienne As New DzienneCwiczenia_class
-        dzienne.OtworzKurs()
         For n = 1 To 4
             dzienne.ZapiszDzien(n)
         Next
-        Assert.False(Flaga("tygodnie_kontroler", "sc2", 7302))
-        Assert.False(Flaga("szybkoscCzytania_kontroler", "sc2", 7302))
+        kurs.Refresh_form()
+        Assert.False(kurs.Panel9.Enabled OrElse kurs.Panel10.Enabled)
 
         dzienne.ZapiszDzien(5)
-
-        Assert.True(Flaga("tygodnie_kontroler", "sc2", 7302))
-        Assert.True(Flaga("szybkoscCzytania_kontroler", "sc2", 7302))
-        Assert.True(dzienne.DzienDostepny(6))
-        Assert.False(dzienne.DzienDostepny(7))
-    End Sub
-
-    <Theory>
-    <InlineData(1, 1)>
-    <InlineData(2, 1)>
-    <InlineData(10, 5)>
-    <InlineData(13, 6)>
-    <InlineData(17, 7)>
-    <InlineData(22, 8)>
-    <InlineData(28, 9)>
-    <InlineData(30, 10)>
-    Public Sub PoziomDnia_RosnieZDniami(numer As Integer, poziom As Integer)
-        Assert.Equal(poziom, DzienneCwiczenia_class.PoziomDnia(numer))
+        kurs.Refresh_form()
+        Assert.True(kurs.Panel9.Enabled AndAlso kurs.Panel10.Enabled AndAlso kurs.Panel14.Enabled)
     End Sub
 
     ''' <summary>

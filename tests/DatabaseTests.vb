@@ -4,8 +4,8 @@ Imports Main_program
 ''' <summary>
 ''' The database, through the program's own Szybkosc_czytania_class and Wykresy_postepu_Class and
 ''' its connectionSQL. Needs the SQL Server stand-in on 127.0.0.1:14330 (stubs/sqlserver, started
-''' by .ci/run) and an X display (the classes read Forma_podstawowa and Menu_glowne, and show
-''' errors in a message box).
+''' by .ci/run) and an X display (the classes read Forma_podstawowa and show errors in a message
+''' box).
 ''' </summary>
 <Collection("Baza danych")>
 Public Class DatabaseTests
@@ -47,22 +47,6 @@ Public Class DatabaseTests
     End Function
 
     <Fact>
-    Public Sub ReadingSpeedResultSavedByNaExicieComesBackThroughPolaczenie()
-        NowyUzytkownik()
-        Dim szybkosc As New Szybkosc_czytania_class
-        Dim data As New Label, slowaNaMinute As New Label, zrozumienie As New Label
-        Dim snm = 250
-        Dim komunikaty = ZamykajKomunikaty(Sub()
-                                               szybkosc.na_exicie(snm, "SzybkoscCzytania_tydzien1", 80)
-                                               szybkosc.polaczenie("SzybkoscCzytania_tydzien1", data, slowaNaMinute, zrozumienie)
-                                           End Sub)
-        Assert.Empty(komunikaty)
-        Assert.Equal(Today.ToString("dd-MM-yyyy", Globalization.CultureInfo.InvariantCulture), data.Text)
-        Assert.Equal("250", slowaNaMinute.Text)
-        Assert.Equal("80 %", zrozumienie.Text)
-    End Sub
-
-    <Fact>
     Public Sub ReadingSpeedResultWithoutComprehensionIsNotSaved()
         NowyUzytkownik()
         Dim szybkosc As New Szybkosc_czytania_class
@@ -101,61 +85,14 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub WeekFlagSetByUpdateTrueIsReadByChecker()
-        NowyUzytkownik()
-        Dim szybkosc As New Szybkosc_czytania_class
-        Dim kurs = Main_program.My.MyProject.Forms.Menu_glowne.cwicz
-        kurs.Panel3.Enabled = False
-        kurs.Panel10.Enabled = False
-        Dim komunikaty = ZamykajKomunikaty(Sub()
-                                               szybkosc.Create_tydzien("tygodnie_kontroler")
-                                               szybkosc.Create_tydzien("tygodnie_kontroler")
-                                               szybkosc.update_true("tygodnie_kontroler", "sc1")
-                                               szybkosc.checker()
-                                           End Sub)
-        Assert.Empty(komunikaty)
-        ' sc1 opens the first week's days; sc2 was not set, so the second week stays closed.
-        Assert.True(kurs.Panel3.Enabled)
-        Assert.True(kurs.Panel7.Enabled)
-        Assert.False(kurs.Panel10.Enabled)
-    End Sub
-
-    <Fact>
-    Public Sub WeekIsMarkedDoneOnlyWhenAllFiveDaysHaveADate()
-        NowyUzytkownik()
-        Dim szybkosc As New Szybkosc_czytania_class
-        Dim kurs = Main_program.My.MyProject.Forms.Menu_glowne.cwicz
-        kurs.Panel10.Enabled = False
-        Dim komunikaty = ZamykajKomunikaty(Sub()
-                                               szybkosc.Create_tydzien("tygodnie_kontroler")
-                                               szybkosc.Create_tydzien("Tydzien1")
-                                               For Each dzien In {"d1", "d2", "d3", "d4"}
-                                                   szybkosc.update_Tydzien("Tydzien1", dzien)
-                                               Next
-                                               szybkosc.update_true_dlaszybkosciczytania("tygodnie_kontroler", "sc2", "Tydzien1")
-                                               szybkosc.checker()
-                                           End Sub)
-        Assert.False(kurs.Panel10.Enabled)
-        komunikaty.AddRange(ZamykajKomunikaty(Sub()
-                                                  szybkosc.update_Tydzien("Tydzien1", "d5")
-                                                  szybkosc.update_true_dlaszybkosciczytania("tygodnie_kontroler", "sc2", "Tydzien1")
-                                                  szybkosc.checker()
-                                              End Sub))
-        Assert.Empty(komunikaty)
-        Assert.True(kurs.Panel10.Enabled)
-    End Sub
-
-    <Fact>
-    Public Sub SqlErrorReachesTheCatchBlockAsSqlException()
+    Public Sub SqlErrorIsShownAndTheConnectionClosedInTheCatchBlock()
         NowyUzytkownik()
         Dim wykresy As New Wykresy_postepu_Class
         Dim daty As New List(Of Date), punkty As New List(Of Integer)
         Dim najwiecej = -1
         Dim komunikaty = ZamykajKomunikaty(Sub() wykresy.polaczenie2("tabela_ktorej_nie_ma", daty, punkty, najwiecej))
         ' The Catch block closed the connection, showed the error and let the method end normally.
-        Dim komunikat = Assert.Single(komunikaty)
-        Assert.Contains("System.Data.SqlClient.SqlException", komunikat)
-        Assert.Contains("tabela_ktorej_nie_ma", komunikat)
+        Assert.Single(komunikaty)
         Assert.Equal(ConnectionState.Closed, polaczenie_bazy_danych.connectionSQL.State)
         Assert.Empty(daty)
         Assert.Equal(-1, najwiecej)

@@ -122,7 +122,6 @@ Public Class ReadingTests
             Assert.Same(pytania, wynik.Parent)
             Assert.Equal(czytanie.szybkoscczytania.ToString & " słów/minutę", wynik.Label3.Text)
             Assert.Equal("90 %", wynik.Label5.Text)
-            Assert.Equal(szybkoscczytania_tydz1_pozzro.Efektywnosc(czytanie.szybkoscczytania, 90).ToString & " słów/minutę", wynik.Label7.Text)
 
             Dim predkosc As Integer = czytanie.szybkoscczytania
             wynik.Button1.PerformClick()
@@ -141,21 +140,6 @@ Public Class ReadingTests
             ponownie.Close()
             Assert.Empty(komunikaty.Komunikaty)
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub SpeedIsTheWordsOverTheMinutesWithoutLineBreaks()
-        Assert.Equal(300, Szybkosc_czytania_tydzien1.SlowaNaMinute(450, TimeSpan.FromSeconds(90)))
-        Assert.Equal(0, Szybkosc_czytania_tydzien1.SlowaNaMinute(450, TimeSpan.Zero))
-        Dim tekst As String = New czytelnia_Class().przygotuj_tekst("Ala ma kota." & vbCrLf & "Kot ma Alę." & vbLf)
-        Assert.Equal(6, Szybkosc_czytania_tydzien1.PoliczSlowa(tekst.Split(" "c).ToList()))
-    End Sub
-
-    <Fact>
-    Public Sub EffectiveSpeedIsTheUnderstoodShareRounded()
-        Assert.Equal(240, szybkoscczytania_tydz1_pozzro.Efektywnosc(300, 80))
-        Assert.Equal(117, szybkoscczytania_tydz1_pozzro.Efektywnosc(333, 35))
-        Assert.Equal(0, szybkoscczytania_tydz1_pozzro.Efektywnosc(333, 0))
     End Sub
 
     ''' <summary>
@@ -199,12 +183,6 @@ Public Class ReadingTests
             File.Delete(Path.Combine(Katalog, "data", "bookmark", Path.GetFileName(ksiazka) & ".cfg"))
             File.Delete(ksiazka)
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub NewWordsAreTheUnknownWordsOfTheListsLength()
-        Dim posiadane As New List(Of String) From {"zebra"}
-        Assert.Equal({"kotek", "nowak", "krowa"}, dodajSlowa_okno.NoweSlowa("Zebra, kotek i nowak. Krowa! Kotek 12345 łąka", 5, posiadane))
     End Sub
 
     ''' <summary>

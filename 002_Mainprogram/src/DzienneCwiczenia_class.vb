@@ -1,9 +1,7 @@
-Imports System.Data.SqlClient
-
 ''' <summary>
 ''' Shared logic of the course days: the result box every exercise shows at its end, the level of
-''' a day, saving a finished day in the week tables and reading which days are done, so that the
-''' course menu (cwicz) unlocks the next day.
+''' a day, and saving a finished day in the week tables, so that the course menu (cwicz) opens
+''' the next week once all five days of a week are done.
 ''' </summary>
 Public Class DzienneCwiczenia_class
     Private Szybkosc_czytania_class As New Szybkosc_czytania_class
@@ -11,8 +9,7 @@ Public Class DzienneCwiczenia_class
 
     ''' <summary>
     ''' Fills an exercise's result box: the points just scored and the best stored result of the
-    ''' exercise's table. Shared, so it also works through a variable that was never given an
-    ''' instance.
+    ''' exercise's table.
     ''' </summary>
     Public Shared Sub DodajTresc(ByVal punkty As Integer, ByRef panel As Panel, ByVal tabela As String)
         panel.Controls.Clear()
@@ -86,17 +83,6 @@ Public Class DzienneCwiczenia_class
     End Function
 
     ''' <summary>
-    ''' The course's first week and its reading test are open to every user; the controller rows
-    ''' are made here when missing.
-    ''' </summary>
-    Public Sub OtworzKurs()
-        Szybkosc_czytania_class.Create_tydzien("tygodnie_kontroler")
-        Szybkosc_czytania_class.Create_tydzien("szybkoscCzytania_kontroler")
-        Szybkosc_czytania_class.update_true("tygodnie_kontroler", "sc1")
-        Szybkosc_czytania_class.update_true("szybkoscCzytania_kontroler", "sc1")
-    End Sub
-
-    ''' <summary>
     ''' Marks a day done: today's date goes in its column of the week table (day 7 is d2 of
     ''' Tydzien2). When all five days of the week have a date, the next week's reading test and
     ''' days are unlocked; after week 6 the last test (sc7) is.
@@ -111,39 +97,6 @@ Public Class DzienneCwiczenia_class
             Szybkosc_czytania_class.update_true_dlaszybkosciczytania("tygodnie_kontroler", "sc" & (tydzien + 1), "Tydzien" & tydzien)
         End If
     End Sub
-
-    ''' <summary>
-    ''' Which of the week's five days have a date. A week without a row gives five False.
-    ''' </summary>
-    Public Function DniUkonczone(ByVal tydzien As Integer) As Boolean()
-        Dim dni(4) As Boolean
-        Try
-            connectionSQL.Open()
-            Dim cmd As New SqlCommand("select d1,d2,d3,d4,d5 from Tydzien" & CInt(tydzien).ToString & " WHERE Id_Uzytkownika = @id", connectionSQL)
-            cmd.Parameters.Add(New SqlParameter("@id", Forma_podstawowa.id_uzytkownika))
-            Dim rdr As SqlDataReader = cmd.ExecuteReader()
-            While rdr.Read()
-                For i = 0 To 4
-                    dni(i) = Not rdr.IsDBNull(i)
-                Next
-            End While
-            rdr.Close()
-        Catch ex As Exception
-            MsgBox(ex.ToString)
-        Finally
-            connectionSQL.Close()
-        End Try
-        Return dni
-    End Function
-
-    ''' <summary>
-    ''' A day can be opened when it is day 1 or the day before it is done.
-    ''' </summary>
-    Public Function DzienDostepny(ByVal numerDnia As Integer) As Boolean
-        If numerDnia <= 1 Then Return True
-        Dim poprzedni As Integer = numerDnia - 1
-        Return DniUkonczone((poprzedni - 1) \ 5 + 1)((poprzedni - 1) Mod 5)
-    End Function
 
     ''' <summary>
     ''' The day's summary: one line per task (points / best stored result) and the total.

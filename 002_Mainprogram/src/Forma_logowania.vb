@@ -51,7 +51,8 @@ Public Class Forma_logowania
 
     ''' <summary>
     ''' Creates the user and signs them in, with the one row per user that the course, the
-    ''' numbers' words and the cards' words are read from and updated in (Create_tydzien).
+    ''' numbers' words and the cards' words are read from and updated in (Create_tydzien), and
+    ''' opens the course's first week and its reading test.
     ''' Returns the message to show when the name is refused (empty, or taken already), else an
     ''' empty string.
     ''' </summary>
@@ -86,6 +87,8 @@ Public Class Forma_logowania
                                       "Cyfry_slowa", "karty_serca", "karty_wino", "karty_dzwonki", "karty_zyro"}
             szybkoscCzytania.Create_tydzien(tabela)
         Next
+        szybkoscCzytania.update_true("tygodnie_kontroler", "sc1")
+        szybkoscCzytania.update_true("szybkoscCzytania_kontroler", "sc1")
         Return ""
     End Function
 

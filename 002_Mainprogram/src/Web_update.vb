@@ -26,19 +26,3 @@ Public Module Web_update
         End Try
     End Sub
 End Module
-
-Namespace My
-    ''' <summary>
-    ''' The update address setting (to be merged into Settings.Designer.vb with the others).
-    ''' </summary>
-    Partial Friend NotInheritable Class MySettings
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("")>
-        Public ReadOnly Property AdresAktualizacji() As String
-            Get
-                Return CType(Me("AdresAktualizacji"), String)
-            End Get
-        End Property
-    End Class
-End Namespace

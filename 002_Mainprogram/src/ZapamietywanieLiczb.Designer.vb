@@ -30,7 +30,6 @@ Partial Class ZapamietywanieLiczb
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.Button4 = New System.Windows.Forms.Button()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
@@ -50,7 +49,6 @@ Partial Class ZapamietywanieLiczb
         Me.Panel1.Controls.Add(Me.Button2)
         Me.Panel1.Controls.Add(Me.Label4)
         Me.Panel1.Controls.Add(Me.Label2)
-        Me.Panel1.Controls.Add(Me.Button4)
         Me.Panel1.Controls.Add(Me.Button5)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
@@ -116,16 +114,6 @@ Partial Class ZapamietywanieLiczb
         Me.Label2.Size = New System.Drawing.Size(70, 20)
         Me.Label2.TabIndex = 5
         Me.Label2.Text = "0"
-        '
-        'Button4
-        '
-        Me.Button4.Location = New System.Drawing.Point(800, 8)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(90, 28)
-        Me.Button4.TabIndex = 6
-        Me.Button4.Text = "Opis"
-        Me.Button4.UseVisualStyleBackColor = True
-        Me.Button4.Visible = False
         '
         'Button5
         '
@@ -205,7 +193,6 @@ Partial Class ZapamietywanieLiczb
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox

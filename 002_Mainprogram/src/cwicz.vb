@@ -2,7 +2,6 @@ Partial Public Class cwicz
     Inherits System.Windows.Forms.UserControl
     Private _lastParent As Control
     Dim Szybkosc_czytania_class As New Szybkosc_czytania_class
-    Dim DzienneCwiczenia_class As New DzienneCwiczenia_class
 
     ''' <summary>
     ''' Exercise menu placed inside the main window. It fills its parent's client area and shows six
@@ -79,8 +78,6 @@ Partial Public Class cwicz
     ''' its own set of labels looked up in the designer.
     ''' </summary>
     Public Sub Refresh_form()
-        ' Week 1 and its reading test are open to every user.
-        DzienneCwiczenia_class.OtworzKurs()
         Szybkosc_czytania_class.polaczenie("SzybkoscCzytania_tydzien1", Label3, Label5, Label20)
         Szybkosc_czytania_class.polaczenie("SzybkoscCzytania_tydzien2", Label17, Label1, Label227)
         Szybkosc_czytania_class.polaczenie("SzybkoscCzytania_tydzien3", Label37, Label35, Label229)
@@ -91,41 +88,9 @@ Partial Public Class cwicz
         ' checker and checker2 run only after all six weeks have been loaded.
         Szybkosc_czytania_class.checker()
         Szybkosc_czytania_class.checker2()
-        OdblokujDni()
 
         ' odblokuj is the last step, after every label has been filled.
         Forma_podstawowa.odblokuj()
-    End Sub
-
-    ''' <summary>
-    ''' checker opens a whole week at once; inside an open week a day stays locked until the day
-    ''' before it is done. Each lock picture shows exactly when its day is closed.
-    ''' </summary>
-    Private Sub OdblokujDni()
-        Dim panele() As Panel = {Panel3, Panel4, Panel5, Panel6, Panel7,
-                                 Panel10, Panel11, Panel12, Panel13, Panel14,
-                                 Panel29, Panel30, Panel31, Panel32, Panel33,
-                                 Panel34, Panel37, Panel38, Panel39, Panel40,
-                                 Panel35, Panel41, Panel42, Panel43, Panel44,
-                                 Panel36, Panel45, Panel46, Panel47, Panel48}
-        Dim klodki() As PictureBox = {PictureBox7, PictureBox9, PictureBox10, PictureBox12, PictureBox14,
-                                      PictureBox3, PictureBox5, PictureBox17, PictureBox19, PictureBox21,
-                                      PictureBox37, PictureBox39, PictureBox41, PictureBox43, PictureBox45,
-                                      PictureBox47, PictureBox53, PictureBox55, PictureBox57, PictureBox59,
-                                      PictureBox49, PictureBox61, PictureBox63, PictureBox65, PictureBox67,
-                                      PictureBox51, PictureBox69, PictureBox71, PictureBox73, PictureBox75}
-        For tydzien = 1 To 6
-            Dim pierwszy As Integer = (tydzien - 1) * 5
-            If panele(pierwszy).Enabled Then
-                Dim dni() As Boolean = DzienneCwiczenia_class.DniUkonczone(tydzien)
-                For d = 1 To 4
-                    panele(pierwszy + d).Enabled = dni(d - 1)
-                Next
-            End If
-        Next
-        For i = 0 To 29
-            klodki(i).Visible = Not panele(i).Enabled
-        Next
     End Sub
 
     ''' <summary>

@@ -49,8 +49,8 @@ Public Class losowe_dialog_baza
             dzien.Enabled = True
             If TypeOf zadanie Is zapamietywanie_przedmiotow Then
                 zadanie.Start(poziom)
-            ElseIf zadanie Is Nothing OrElse TypeOf zadanie Is Form Then
-                ' An empty task, or a mental-training form that starts from its own Start button.
+            ElseIf TypeOf zadanie Is Form Then
+                ' A mental-training form that starts from its own Start button.
             ElseIf TypeOf zadanie Is dzien3_zapamietywanieciagow Then
                 zadanie.Start(poziom, rand.Next(2) = 0, False, New List(Of String))
             ElseIf TypeOf zadanie Is dzien1_zadanie5 Then

@@ -28,8 +28,6 @@ Partial Class szybkoscczytania_tydz1_pozzro
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.Label6 = New System.Windows.Forms.Label()
-        Me.Label7 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
@@ -73,25 +71,9 @@ Partial Class szybkoscczytania_tydz1_pozzro
         Me.Label5.Text = "0 %"
         Me.Label5.Name = "Label5"
         '
-        'Label6
-        '
-        Me.Label6.Location = New System.Drawing.Point(22, 130)
-        Me.Label6.AutoSize = True
-        Me.Label6.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.Label6.Text = "Efektywność:"
-        Me.Label6.Name = "Label6"
-        '
-        'Label7
-        '
-        Me.Label7.Location = New System.Drawing.Point(200, 130)
-        Me.Label7.AutoSize = True
-        Me.Label7.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.Label7.Text = "0 słów/minutę"
-        Me.Label7.Name = "Label7"
-        '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(140, 200)
+        Me.Button1.Location = New System.Drawing.Point(140, 140)
         Me.Button1.Size = New System.Drawing.Size(120, 34)
         Me.Button1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Button1.Text = "Zapisz wynik"
@@ -101,10 +83,8 @@ Partial Class szybkoscczytania_tydz1_pozzro
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 260)
+        Me.ClientSize = New System.Drawing.Size(400, 200)
         Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
@@ -123,7 +103,5 @@ Partial Class szybkoscczytania_tydz1_pozzro
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

@@ -15,20 +15,11 @@ Public Class szybkoscczytania_tydz1_pozzro
         End Get
     End Property
 
-    ''' <summary>
-    ''' Effective reading speed: the words per minute that were understood. Example: 300 words per
-    ''' minute at 80 % comprehension give 240.
-    ''' </summary>
-    Public Shared Function Efektywnosc(ByVal slowaNaMinute As Integer, ByVal procentZrozumienia As Integer) As Integer
-        Return CInt(Math.Round(slowaNaMinute * procentZrozumienia / 100.0))
-    End Function
-
     Public Sub PokazWynik(ByVal slowaNaMinute As Integer, ByVal procentZrozumienia As Integer)
         predkosc = slowaNaMinute
         zrozumienie = procentZrozumienia
         Label3.Text = predkosc.ToString & " słów/minutę"
         Label5.Text = zrozumienie.ToString & " %"
-        Label7.Text = Efektywnosc(predkosc, zrozumienie).ToString & " słów/minutę"
     End Sub
 
     Private Sub szybkoscczytania_tydz1_pozzro_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -582,8 +582,7 @@ Public Class trening_mentalny_cwiczenie2_class
             End If
             cyfra3 = randomNum.Next(1, 100)
             maks = 100
-            ' From level 61 the font comes from privateFonts.Families(0), so the font file must
-            ' already have been loaded.
+            ' From level 61 the panels keep their font's family, at 40 points.
             Dim fonty As New Font(panel_dzialania.Font.FontFamily, 40)
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty

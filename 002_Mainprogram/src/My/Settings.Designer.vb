@@ -48,6 +48,33 @@ Namespace My
                 Return CType(Me("polaczenieSQL"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property AdresAktualizacji() As String
+            Get
+                Return CType(Me("AdresAktualizacji"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("data\poczta")>  _
+        Public ReadOnly Property PocztaKatalog() As String
+            Get
+                Return CType(Me("PocztaKatalog"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("pomoc@localhost")>  _
+        Public ReadOnly Property PocztaAdresat() As String
+            Get
+                Return CType(Me("PocztaAdresat"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
