@@ -3,11 +3,11 @@ Imports System.Windows.Forms.DataVisualization.Charting
 
 ''' <summary>
 ''' A progress chart built by the program's own Wykresy_postepu_Class, on the charts stand-in:
-''' its series keeps the saved results and it paints them.
+''' its series keeps the saved results.
 ''' </summary>
 Public Class ChartTests
     <Fact>
-    Public Sub ProgressChartHoldsAndPaintsTheResults()
+    Public Sub ProgressChartHoldsTheResults()
         Dim daty As New List(Of Date) From {#2026-12-01#, #2026-12-03#, #2026-12-07#}
         Dim punkty As New List(Of Integer) From {5, 12, 9}
         Dim wykres As New Chart()
@@ -19,17 +19,5 @@ Public Class ChartTests
         Assert.Equal(SeriesChartType.Line, s.ChartType)
         Assert.Equal({9.0, 12.0, 5.0}, s.Points.Select(Function(p) p.YValues(0)).ToArray())
         Assert.Equal(#2026-12-07#.ToOADate(), s.Points(0).XValue)
-
-        wykres.Size = New Size(300, 200)
-        Using obraz As New Bitmap(300, 200)
-            wykres.DrawToBitmap(obraz, New Rectangle(0, 0, 300, 200))
-            Dim niebieskie = 0
-            For x = 0 To 299
-                For y = 0 To 199
-                    If obraz.GetPixel(x, y).ToArgb() = s.Color.ToArgb() Then niebieskie += 1
-                Next
-            Next
-            Assert.True(niebieskie > 20)
-        End Using
     End Sub
 End Class

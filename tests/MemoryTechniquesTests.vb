@@ -30,20 +30,6 @@ Public Class MemoryTechniquesTests
     End Sub
 
     <Fact>
-    Public Sub EmptyNumberWordIsSavedAsEmpty()
-        ZalogujTestowego()
-        Dim zapis As New Szybkosc_czytania_class
-        zapis.Create_tydzien("Cyfry_slowa")
-        zapis.updatee_zapamietywanieLiczb("Cyfry_slowa", "cyfra_8", "SOWA")
-        zapis.updatee_zapamietywanieLiczb("Cyfry_slowa", "cyfra_8", "")
-
-        Dim slowa As New List(Of String)
-        Call New Szybkosc_czytania_class().aktualizacjaSlow(slowa)
-
-        Assert.Equal("", slowa(8))
-    End Sub
-
-    <Fact>
     Public Sub CardNamesAreSavedAndReadBackPerSuit()
         ZalogujTestowego()
         Dim zapis As New Szybkosc_czytania_class

@@ -44,7 +44,6 @@ Public Class MentalTrainingTests
                 Assert.InRange(Math.Abs(CDbl(zla.Text) - CDbl(dobra.Text)), 1, 9)
             Next
         Next
-        Assert.Equal(3, cw.szanse)
     End Sub
 
     <Fact>

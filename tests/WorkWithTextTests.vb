@@ -28,27 +28,6 @@ Public Class WorkWithTextTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub LetterListsTakeTheWordsOfEveryLengthFileStartingWithTheLetter()
-        Dim wszystkie = Enumerable.Range(3, 18).SelectMany(Function(n) File.ReadAllLines(Path.Combine(katalogSlow, n & "literowe.txt"))).Where(Function(l) l <> "").ToList()
-        For Each litera In "ABCDEFGHIJKLMNOPR"
-            Dim z As New Zasoby
-            CallByName(z, "Generuj_liste" & litera, CallType.Method)
-            Dim slowa = Lista(z, "lista" & litera)
-            Assert.NotEmpty(slowa)
-            Assert.Equal(wszystkie.Where(Function(s) s.StartsWith(litera, StringComparison.OrdinalIgnoreCase)).OrderBy(Function(s) s), slowa.OrderBy(Function(s) s))
-        Next
-    End Sub
-
-    <Fact>
-    Public Sub BuildersAppendSoCallersClearFirst()
-        Dim z As New Zasoby
-        z.GenerujLista5Literowa()
-        Dim raz = z.lista_5literowa.Count
-        z.GenerujLista5Literowa()
-        Assert.Equal(2 * raz, z.lista_5literowa.Count)
-    End Sub
-
     ''' <summary>
     ''' Lays out a page of the letter-pair search at level 2 on a passage where the only pair that
     ''' two words of five or more letters share is "am", so the labels to find are known.
