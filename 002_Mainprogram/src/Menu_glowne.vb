@@ -162,7 +162,10 @@ Public Class Menu_glowne
         For Each nazwa As String In {"Pamięć", "Koncentracja", "Pole widzenia", "Praca z tekstem"}
             wykres.Series.Add(New Series(nazwa))
         Next
-        wykres.Legends.Add(New Legend("Legend1"))
+        wykres.Legends.Add(New Legend("Legend1") With {.ForeColor = Color.White})
+        ' The colours of the designer's charts (zadanie1_TP), for the white Y labels wygenerujWykres sets.
+        wykres.BackColor = Color.FromArgb(50, 50, 50)
+        wykres.ChartAreas(0).AxisX.LabelStyle.ForeColor = Color.White
         Dim dane As New wykresDoosiagniec
         dane.zliczDatyPunkty()
         dane.wygenerujWykres(wykres)

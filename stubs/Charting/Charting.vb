@@ -138,6 +138,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
         Public Property Name As String = "" Implements INamed.Name
         Public Property Enabled As Boolean = True
+        Public Property ForeColor As Color = Color.Black
     End Class
 
     Public Class Title
@@ -272,7 +273,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim legenda = If(Legends.Any(Function(l) l.Enabled), Series.Select(Function(s) g.MeasureString(s.Name, Font).Width + 24).DefaultIfEmpty(0).Max(), 0)
             For i = 0 To If(legenda > 0, Series.Count - 1, -1)
                 g.FillRectangle(New SolidBrush(Series(i).Color), Width - legenda + 4, 14 + i * 18, 10, 10)
-                g.DrawString(Series(i).Name, Font, New SolidBrush(ForeColor), Width - legenda + 18, 12 + i * 18)
+                g.DrawString(Series(i).Name, Font, New SolidBrush(Legends.First(Function(l) l.Enabled).ForeColor), Width - legenda + 18, 12 + i * 18)
             Next
             For Each obszar In ChartAreas
                 Dim serie = Series.Where(Function(s) s.ChartArea = "" OrElse s.ChartArea = obszar.Name OrElse ChartAreas.Count = 1).ToList()
