@@ -93,6 +93,36 @@ Public Class CourseTests
     End Sub
 
     ''' <summary>
+    ''' A second day in one session starts its eye exercise afresh: the first day's one, run to its
+    ''' end (it hands over to the day's first task and closes), is not shown again finished.
+    ''' </summary>
+    <Fact>
+    Public Sub DrugiDzien_ZaczynaCwiczenieOczuOdNowa()
+        Uzytkownik(7304)
+        Dim okno As New Form With {.Size = New Size(1280, 800)}
+        okno.Show()
+        Dim prywatne As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+        For Each nazwa In {"dzien1", "dzien2"}
+            Dim dzien As dzien_baza = CType(Domyslna(nazwa), dzien_baza)
+            dzien.TopLevel = False
+            okno.Controls.Add(dzien)
+            dzien.Show()
+            GetType(dzien_baza).GetMethod("PictureBox6_Click", prywatne).Invoke(dzien, {Nothing, EventArgs.Empty})
+            Dim oczy As cwiczenie_oczu = CType(dzien.Panel3_nieRes.Controls(0), cwiczenie_oczu)
+            Assert.True(oczy.Panel1.Visible AndAlso oczy.Enabled)
+
+            ' Its start button, then its last tick.
+            oczy.Button1.PerformClick()
+            oczy.Timer1.Interval = 255
+            GetType(cwiczenie_oczu).GetField("licznikOstateczny", prywatne).SetValue(oczy, 149)
+            GetType(cwiczenie_oczu).GetMethod("Timer1_Tick", prywatne).Invoke(oczy, {Nothing, EventArgs.Empty})
+            Assert.DoesNotContain(oczy, dzien.Panel3_nieRes.Controls.Cast(Of Control))
+            dzien.Close()
+        Next
+        okno.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' Day 1 ends with the week's reading, which starts from the last measured speed; a new user
     ''' who has not taken the reading test yet gets it at 0 words a minute instead of a failed load.
     ''' </summary>

@@ -67,10 +67,13 @@ Public Class dzien_baza
 
     ''' <summary>
     ''' Start of the day: the eye exercise fills the panel; when it ends it places the first task.
+    ''' An earlier day's eye exercise ends disabled, and under Mono its Close then leaves it
+    ''' undisposed, so it is disposed here and each day gets a new one.
     ''' </summary>
     Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
         PictureBox6.Enabled = False
         Panel3_nieRes.Controls.Clear()
+        My.Forms.cwiczenie_oczu = Nothing
         cwiczenie_oczu.TopLevel = False
         cwiczenie_oczu.FormBorderStyle = FormBorderStyle.None
         cwiczenie_oczu.Dock = DockStyle.Fill
