@@ -99,7 +99,8 @@ Public Class DzienneCwiczenia_class
     End Sub
 
     ''' <summary>
-    ''' The day's summary: one line per task (points / best stored result) and the total.
+    ''' The day's summary: one line per task (points / the record it had before this run: the
+    ''' exercises read their best stored result before they save the new one) and the total.
     ''' </summary>
     Public Sub Podsumowanie(ByRef pods As Panel, ByVal numerDnia As Integer, ByVal ListaPunktow As List(Of Integer), ByVal najlepszeWyniki As List(Of Integer), ByVal punkty_suma As Integer)
         pods.Controls.Clear()
@@ -110,7 +111,7 @@ Public Class DzienneCwiczenia_class
         tekst.AppendLine()
         For i = 0 To ListaPunktow.Count - 1
             Dim najlepszy As String = If(i < najlepszeWyniki.Count, najlepszeWyniki(i).ToString, "-")
-            tekst.AppendLine("Ćwiczenie " & (i + 1).ToString & ": " & ListaPunktow(i).ToString & " pkt (najlepszy wynik: " & najlepszy & ")")
+            tekst.AppendLine("Ćwiczenie " & (i + 1).ToString & ": " & ListaPunktow(i).ToString & " pkt (poprzedni rekord: " & najlepszy & ")")
         Next
         tekst.AppendLine()
         tekst.AppendLine("Razem: " & punkty_suma.ToString & " pkt")

@@ -138,7 +138,7 @@ Public Class dzien_baza
     End Sub
 
     ''' <summary>
-    ''' Fills pods with each task's points against its best stored result and the day's total,
+    ''' Fills pods with each task's points against the record it had before and the day's total,
     ''' then puts it in the panel.
     ''' </summary>
     Protected Sub PokazPodsumowanie()
