@@ -67,10 +67,13 @@ Public Class dzien_baza
 
     ''' <summary>
     ''' Start of the day: the eye exercise fills the panel; when it ends it places the first task.
+    ''' An earlier day's eye exercise ends disabled, and under Mono its Close then leaves it
+    ''' undisposed, so it is disposed here and each day gets a new one.
     ''' </summary>
     Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
         PictureBox6.Enabled = False
         Panel3_nieRes.Controls.Clear()
+        My.Forms.cwiczenie_oczu = Nothing
         cwiczenie_oczu.TopLevel = False
         cwiczenie_oczu.FormBorderStyle = FormBorderStyle.None
         cwiczenie_oczu.Dock = DockStyle.Fill
@@ -135,7 +138,7 @@ Public Class dzien_baza
     End Sub
 
     ''' <summary>
-    ''' Fills pods with each task's points against its best stored result and the day's total,
+    ''' Fills pods with each task's points against the record it had before and the day's total,
     ''' then puts it in the panel.
     ''' </summary>
     Protected Sub PokazPodsumowanie()
