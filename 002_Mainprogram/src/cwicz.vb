@@ -98,6 +98,12 @@ Partial Public Class cwicz
     ''' already filled menu.
     ''' </summary>
     Private Sub cwicz_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Mono leaves the tiles below Panel2's bottom out of its scroll extent, so it is given here;
+        ' it sends the wheel to the focused control, so a tile under the mouse focuses Panel2.
+        Panel2.AutoScrollMinSize = New Size(0, TableLayoutPanel3.Bottom)
+        For Each kafelek As Control In TableLayoutPanel2.Controls
+            AddHandler kafelek.MouseEnter, Sub() Panel2.Focus()
+        Next
         Refresh_form()
         If Forma_podstawowa.NowyUzytkownik Then
             ' The path is built from the application folder, so the resulting Uri is an absolute
