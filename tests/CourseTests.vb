@@ -124,7 +124,8 @@ Public Class CourseTests
 
     ''' <summary>
     ''' Day 1 ends with the week's reading, which starts from the last measured speed; a new user
-    ''' who has not taken the reading test yet gets it at 0 words a minute instead of a failed load.
+    ''' who has not taken the reading test yet gets it at 0 words a minute instead of a failed load,
+    ''' and the reading runs to the end of the text.
     ''' </summary>
     <Fact>
     Public Sub CzytankaDnia1_BezTestuSzybkosci_StartujeOdZera()
@@ -137,6 +138,16 @@ Public Class CourseTests
 
         Assert.False(czytanka.IsDisposed)
         Assert.Equal("0 słów/minute", czytanka.Label4.Text)
+
+        ' The reveal, tick by tick, runs to the end of the week's text: the last page is shown.
+        czytanka.TimeroweBudowanieStrony(0)
+        For krok = 1 To 3000
+            Dim zegar As String = If(czytanka.Timer3.Enabled, "Timer3_Tick", "Timer2_Tick")
+            GetType(Tydzien1_czytanka).GetMethod(zegar, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(czytanka, {Nothing, EventArgs.Empty})
+        Next
+        czytanka.Timer3.Stop()
+        Dim strony As String() = czytanka.Label3.Text.Split("/"c)
+        Assert.Equal(strony(1).Trim, strony(0).Trim)
         okno.Dispose()
     End Sub
 End Class
