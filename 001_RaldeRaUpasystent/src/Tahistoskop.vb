@@ -88,6 +88,7 @@ Public Class Tahistoskop
     Private Sub zmientekst(ByVal teskst As String)
 
 
+        If formGraphics IsNot Nothing Then formGraphics.Dispose()
         formGraphics = Panel7.CreateGraphics()
         formGraphics.Clear(Form1.kolorTla)
 
@@ -116,6 +117,7 @@ Public Class Tahistoskop
 
         DrawString()
 
+        If formGraphics IsNot Nothing Then formGraphics.Dispose()
         formGraphics = Panel7.CreateGraphics()
 
         Dim widthT As Integer
@@ -203,6 +205,7 @@ Public Class Tahistoskop
 
                 If preveX = "" Then
                     formGraphics.Clear(Form1.kolorTla)
+                    formGraphics.Dispose()
                     formGraphics = Panel7.CreateGraphics()
 
                     Dim widthT As Integer
@@ -220,6 +223,7 @@ Public Class Tahistoskop
                     polozeniex = pozycjakropki + (widthTesxt - widthest)
                 Else
                     formGraphics.Clear(Form1.kolorTla)
+                    formGraphics.Dispose()
                     formGraphics = Panel7.CreateGraphics()
 
                     Dim widthT As Integer
@@ -245,6 +249,7 @@ Public Class Tahistoskop
                 ' All parts were short, so the whole entry is centred in Panel7 in kolorTekstu
                 ' with no highlighted letter.
                 formGraphics.Clear(Form1.kolorTla)
+                formGraphics.Dispose()
                 formGraphics = Panel7.CreateGraphics()
                 Dim height As Integer = TextRenderer.MeasureText(test.ToString + "est", Form1.PublicFont).Height
                 Dim widthTesxt As Integer = TextRenderer.MeasureText(newtext, Form1.PublicFont).Width
@@ -324,6 +329,7 @@ Public Class Tahistoskop
         pozycjakropki = Label3.Width / 2 - (widthLit)
         font.Dispose()
         brush.Dispose()
+        formGraphics2.Dispose()
     End Sub
     Private Sub Panel8_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel8.MouseClick
         Timer1.Stop()
@@ -343,6 +349,7 @@ Public Class Tahistoskop
         Dim interval1 As Integer = Math.Floor(60000 / Timer1.Interval)
 
         interval1 = interval1 + 1
+        If interval1 > 60000 Then interval1 = 60000
         Timer1.Interval = Math.Floor(60000 / interval1)
         Label2.Text = interval1.ToString & " " & "SNM"
         Form1.interwal = Timer1.Interval
@@ -391,6 +398,7 @@ Public Class Tahistoskop
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim interval1 As Integer = Math.Floor(60000 / Timer1.Interval)
         interval1 = interval1 + 1
+        If interval1 > 60000 Then interval1 = 60000
         Timer1.Interval = Math.Floor(60000 / interval1)
         Label2.Text = interval1.ToString & " " & "SNM"
         Form1.interwal = Timer1.Interval
@@ -495,6 +503,7 @@ Public Class Tahistoskop
                     Continue For
                 End If
             Next
+            If stentext.Length > 0 Then listaSlowDotah.Add(stentext)
 
         Else
             ' When iloscSlow is 0 or less, each non-empty word becomes its own entry.
@@ -585,6 +594,7 @@ Public Class Tahistoskop
                         Continue For
                     End If
                 Next
+                If stentext.Length > 0 Then listaSlowDotah.Add(stentext)
 
             Else
                 For h = 0 To arr.Length - 1
