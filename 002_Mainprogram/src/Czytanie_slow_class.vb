@@ -19,6 +19,11 @@ Public Class Czytanie_slow_class
         koordynaty1.Clear()
         koordynaty1_1.Clear()
         koordynaty1_2.Clear()
+        For Each staryLabel As Label In listaLabeliwlini
+            Dim staraCzcionka As Font = staryLabel.Font
+            staryLabel.Dispose()
+            staraCzcionka.Dispose()
+        Next
         listaLabeliwlini.Clear()
         _panel.Controls.Clear()
         szerokoscPanelu = _panel.Width
@@ -33,7 +38,7 @@ Public Class Czytanie_slow_class
         For l = 0 To ilosckolumn - 1  ' Column
             ' Once the groups are used up at the start of a column, a new passage is picked and
             ' layout stops. The new words appear on the next call.
-            If kontroler >= listaSlow.Count - 1 Then
+            If kontroler >= listaSlow.Count Then
                 kontroler = 0
                 WybierzIpodzielTekst()
 
@@ -43,7 +48,7 @@ Public Class Czytanie_slow_class
 
             For k = 0 To iloscWierszy - 2  ' Row
                 Dim lab As New Label
-                If kontroler >= listaSlow.Count - 1 Then
+                If kontroler >= listaSlow.Count Then
                     Exit For
                 End If
 
@@ -81,6 +86,7 @@ Public Class Czytanie_slow_class
                 End If
             Next
         Next
+        _panel.Update()
         rysujLinie(_panel)
 
     End Sub
@@ -97,6 +103,7 @@ Public Class Czytanie_slow_class
             g.DrawLine(penz, koordynaty1_2.Item(i), 16, koordynaty1_2.Item(i) + 70, 16)
         Next
 
+        penz.Dispose()
         g.Dispose()
     End Sub
 
@@ -122,7 +129,7 @@ Public Class Czytanie_slow_class
             tekst = Replace(tekst, " — ", " ")
             tekst = Replace(tekst, " —", " ")
             tekst = Replace(tekst, "— ", " ")
-            tekst = Replace(tekst, vbLf, "")
+            tekst = Replace(tekst, vbLf, " ")
             tekst = Replace(tekst, vbBack, "")
             tekst = Replace(tekst, vbCr, "")
             tekst = Replace(tekst, vbCrLf, "")
