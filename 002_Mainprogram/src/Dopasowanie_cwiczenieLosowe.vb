@@ -57,9 +57,9 @@ Public Class Dopasowanie_cwiczenieLosowe
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim mnoznik As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                ' When both sides are too small, the larger ratio wins, e.g. 880x612 gives 0.8 and
-                ' 0.9, so 0.9 is used.
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                ' When both sides are too small, the smaller ratio wins, e.g. 880x612 gives 0.8 and
+                ' 0.9, so 0.8 is used.
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     mnoznik = Me.Width / 1100
                 Else
                     mnoznik = Me.Height / 680
