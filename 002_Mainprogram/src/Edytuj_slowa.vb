@@ -205,9 +205,9 @@ Public Class Edytuj_slowa
         pakujDoListy()
         Dim i As Integer = 0
         For a = 0 To listaSlow.Count - 1
-            ' This expects every word to have at least two characters. A one-letter word makes the
-            ' start index -1, and Substring throws ArgumentOutOfRangeException.
-            If listaSlow(a).Substring(listaSlow(a).Length - 2).ToLower = "mi" Then
+            ' Strings.Right returns a one-letter word whole, so such a word is compared as is and
+            ' does not match.
+            If Strings.Right(listaSlow(a), 2).ToLower = "mi" Then
                 i += 1
             End If
         Next
@@ -222,7 +222,7 @@ Public Class Edytuj_slowa
             Dim list As New List(Of String)
             Dim x As Integer
             For x = 0 To listaSlow.Count - 1
-                If listaSlow(x).Substring(listaSlow(x).Length - 2).ToLower = "mi" Then
+                If Strings.Right(listaSlow(x), 2).ToLower = "mi" Then
                     Continue For
                 Else
                     list.Add(listaSlow(x))
@@ -242,7 +242,7 @@ Public Class Edytuj_slowa
         pakujDoListy()
         Dim i As Integer = 0
         For a = 0 To listaSlow.Count - 1
-            If listaSlow(a).Substring(listaSlow(a).Length - 2).ToLower = "em" Then
+            If Strings.Right(listaSlow(a), 2).ToLower = "em" Then
                 i += 1
             End If
         Next
@@ -256,7 +256,7 @@ Public Class Edytuj_slowa
             Dim list As New List(Of String)
             Dim x As Integer
             For x = 0 To listaSlow.Count - 1
-                If listaSlow(x).Substring(listaSlow(x).Length - 2).ToLower = "em" Then
+                If Strings.Right(listaSlow(x), 2).ToLower = "em" Then
                     Continue For
                 Else
                     list.Add(listaSlow(x))
@@ -276,7 +276,7 @@ Public Class Edytuj_slowa
         pakujDoListy()
         Dim i As Integer = 0
         For a = 0 To listaSlow.Count - 1
-            If listaSlow(a).Substring(listaSlow(a).Length - 2).ToLower = "ów" Then
+            If Strings.Right(listaSlow(a), 2).ToLower = "ów" Then
                 i += 1
             End If
         Next
@@ -290,7 +290,7 @@ Public Class Edytuj_slowa
             Dim list As New List(Of String)
             Dim x As Integer
             For x = 0 To listaSlow.Count - 1
-                If listaSlow(x).Substring(listaSlow(x).Length - 2).ToLower = "ów" Then
+                If Strings.Right(listaSlow(x), 2).ToLower = "ów" Then
                     Continue For
                 Else
                     list.Add(listaSlow(x))
@@ -310,7 +310,7 @@ Public Class Edytuj_slowa
         pakujDoListy()
         Dim i As Integer = 0
         For a = 0 To listaSlow.Count - 1
-            If listaSlow(a).Substring(listaSlow(a).Length - 2).ToLower = "ek" Then
+            If Strings.Right(listaSlow(a), 2).ToLower = "ek" Then
                 i += 1
             End If
         Next
@@ -324,7 +324,7 @@ Public Class Edytuj_slowa
             Dim list As New List(Of String)
             Dim x As Integer
             For x = 0 To listaSlow.Count - 1
-                If listaSlow(x).Substring(listaSlow(x).Length - 2).ToLower = "ek" Then
+                If Strings.Right(listaSlow(x), 2).ToLower = "ek" Then
                     Continue For
                 Else
                     list.Add(listaSlow(x))
@@ -347,9 +347,9 @@ Public Class Edytuj_slowa
         Dim l As Integer = TextBox2.Text.Length
         For a = 0 To listaSlow.Count - 1
             ' With an empty TextBox2, l is 0, so each suffix is the empty string and every word
-            ' counts as a match. A word shorter than l gives Substring a negative start, and it
-            ' throws.
-            If listaSlow(a).Substring(listaSlow(a).Length - l).ToLower = TextBox2.Text.ToString Then
+            ' counts as a match. A word shorter than l is compared whole, so it does not
+            ' match.
+            If Strings.Right(listaSlow(a), l).ToLower = TextBox2.Text.ToLower Then
                 i += 1
             End If
         Next
@@ -363,7 +363,7 @@ Public Class Edytuj_slowa
             Dim list As New List(Of String)
             Dim x As Integer
             For x = 0 To listaSlow.Count - 1
-                If listaSlow(x).Substring(listaSlow(x).Length - l).ToLower = TextBox2.Text.ToString Then
+                If Strings.Right(listaSlow(x), l).ToLower = TextBox2.Text.ToLower Then
                     Continue For
                 Else
                     list.Add(listaSlow(x))
@@ -473,7 +473,7 @@ Public Class Edytuj_slowa
         pakujDoListy()
         Dim i As Integer = 0
         For a = 0 To listaSlow.Count - 1
-            If listaSlow(a).Substring(listaSlow(a).Length - 2).ToLower = "ym" Then
+            If Strings.Right(listaSlow(a), 2).ToLower = "ym" Then
                 i += 1
             End If
         Next
@@ -487,7 +487,7 @@ Public Class Edytuj_slowa
             Dim list As New List(Of String)
             Dim x As Integer
             For x = 0 To listaSlow.Count - 1
-                If listaSlow(x).Substring(listaSlow(x).Length - 2).ToLower = "ym" Then
+                If Strings.Right(listaSlow(x), 2).ToLower = "ym" Then
                     Continue For
                 Else
                     list.Add(listaSlow(x))
@@ -507,7 +507,7 @@ Public Class Edytuj_slowa
         pakujDoListy()
         Dim i As Integer = 0
         For a = 0 To listaSlow.Count - 1
-            If listaSlow(a).Substring(listaSlow(a).Length - 2).ToLower = "im" Then
+            If Strings.Right(listaSlow(a), 2).ToLower = "im" Then
                 i += 1
             End If
         Next
@@ -521,7 +521,7 @@ Public Class Edytuj_slowa
             Dim list As New List(Of String)
             Dim x As Integer
             For x = 0 To listaSlow.Count - 1
-                If listaSlow(x).Substring(listaSlow(x).Length - 2).ToLower = "im" Then
+                If Strings.Right(listaSlow(x), 2).ToLower = "im" Then
                     Continue For
                 Else
                     list.Add(listaSlow(x))
@@ -575,7 +575,7 @@ Public Class Edytuj_slowa
         pakujDoListy()
         Dim i As Integer = 0
         For a = 0 To listaSlow.Count - 1
-            If listaSlow(a).Substring(listaSlow(a).Length - 2).ToLower = "ia" Then
+            If Strings.Right(listaSlow(a), 2).ToLower = "ia" Then
                 i += 1
             End If
         Next
@@ -589,7 +589,7 @@ Public Class Edytuj_slowa
             Dim list As New List(Of String)
             Dim x As Integer
             For x = 0 To listaSlow.Count - 1
-                If listaSlow(x).Substring(listaSlow(x).Length - 2).ToLower = "ia" Then
+                If Strings.Right(listaSlow(x), 2).ToLower = "ia" Then
                     Continue For
                 Else
                     list.Add(listaSlow(x))
