@@ -73,8 +73,8 @@ Public Class Forma_dzialania_matematyczne_rodzajDzialania
 
     Private Sub cwiczenie11_wyborRodzajuMatematycznego_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' The layout is designed for 1100 x 680. When both sides are smaller, the larger ratio is
-        ' used, e.g. 990 x 544 gives 0.9 rather than 0.8. When only one side is smaller, that
+        ' The layout is designed for 1100 x 680. When both sides are smaller, the smaller ratio is
+        ' used, e.g. 990 x 544 gives 0.8 rather than 0.9. When only one side is smaller, that
         ' side's ratio is used. Nothing is ever scaled up.
         If Me.Width < 1100 Or Me.Height < 680 Then
 
@@ -82,7 +82,7 @@ Public Class Forma_dzialania_matematyczne_rodzajDzialania
 
             If Me.Width < 1100 And Me.Height < 680 Then
 
-                If (Me.Width / 1100) >= (Me.Height / 680) Then
+                If (Me.Width / 1100) <= (Me.Height / 680) Then
 
                     skala = Me.Width / 1100
 
@@ -314,6 +314,7 @@ Public Class Forma_dzialania_matematyczne_rodzajDzialania
             Timer3.Stop()
             Timer2.Stop()
             Timer1.Stop()
+            Timer4.Stop()
             Panel1.Enabled = False
             ' The score is kept as a fraction, and only its whole part is shown and reported.
             Dim licznik_punktacji_zaokraglone As Double = Math.Floor(licznik_punktacji)
@@ -511,12 +512,13 @@ Public Class Forma_dzialania_matematyczne_rodzajDzialania
 
     ''' <summary>
     ''' Label2 and Label18 always switch font together so both sides of the equation keep one size.
-    ''' The text is measured in the font currently set.
+    ''' The text is measured in the larger font, or in the label's own font until generator_fontow
+    ''' has set it.
     ''' </summary>
     Private Sub Label18_TextChanged(sender As Object, e As System.EventArgs) Handles Label18.TextChanged
         Dim text As String = Label18.Text
         Dim etykieta_width As Integer = Label18.Width
-        Dim czcionka As Font = Label18.Font
+        Dim czcionka As Font = If(zadanie11_TM.font2, Label18.Font)
         Dim tx_width As Integer = TextRenderer.MeasureText(text, czcionka).Width
 
 
@@ -536,7 +538,7 @@ Public Class Forma_dzialania_matematyczne_rodzajDzialania
         Dim text As String = Label2.Text
         ' The width compared against is Label18's here as well.
         Dim etykieta_width As Integer = Label18.Width
-        Dim czcionka As Font = Label2.Font
+        Dim czcionka As Font = If(zadanie11_TM.font2, Label2.Font)
         Dim tx_width As Integer = TextRenderer.MeasureText(text, czcionka).Width
 
 
