@@ -72,7 +72,10 @@ Public Class Generuje_listy_obrazkow
             ' The comparison is case-sensitive, so files ending in .JPG or .BMP are not loaded.
             If plik.Extension = ".jpg" Or plik.Extension = ".bmp" Then
 
-                Dim Bitmapa = New Bitmap(System.Drawing.Image.FromFile(plik.FullName), CInt(System.Drawing.Image.FromFile(plik.FullName).Width * przestawOster), CInt(System.Drawing.Image.FromFile(plik.FullName).Height * przestawOster))
+                Dim Bitmapa As Bitmap
+                Using obraz = System.Drawing.Image.FromFile(plik.FullName)
+                    Bitmapa = New Bitmap(obraz, CInt(obraz.Width * przestawOster), CInt(obraz.Height * przestawOster))
+                End Using
                 figurycalosc.Add(Bitmapa)
 
                 ' White becomes transparent so the shape shows over the squared background.
@@ -112,9 +115,9 @@ Public Class Generuje_listy_obrazkow
         Next
 
         For i = 0 To poziomTr - 1
-            ' The upper bound of Next is exclusive, so indices run 0 to Count - 2, and poziomTr
-            ' must not exceed Count - 1 or the While below never finds a free shape.
-            figuraIndex = RandomNum.Next(0, figurycalosc.Count - 1)
+            ' The upper bound of Next is exclusive, so indices run 0 to Count - 1, and poziomTr
+            ' must not exceed Count or the While below never finds a free shape.
+            figuraIndex = RandomNum.Next(0, figurycalosc.Count)
             While True
 
                 If indeksy(figuraIndex) = False Then
@@ -123,7 +126,7 @@ Public Class Generuje_listy_obrazkow
                     dragingList.Add(False)
                     Exit While
                 Else
-                    figuraIndex = RandomNum.Next(0, figurycalosc.Count - 1)
+                    figuraIndex = RandomNum.Next(0, figurycalosc.Count)
 
 
                 End If
@@ -133,9 +136,16 @@ Public Class Generuje_listy_obrazkow
 
 
         ' Seeds one target spot before the loop, so every later spot is tested against at least
-        ' one entry. Bounds here and below use the size of the last picked shape, figuraIndex.
-        OffsetXX_n.Add(RandomNum.Next(0, (szer - figurycalosc(figuraIndex).Width)))
-        OffsetYY_n.Add(RandomNum.Next(0, (wys - figurycalosc(figuraIndex).Height)))
+        ' one entry. Bounds here use the largest picked shape; bounds below use the size of the
+        ' last picked shape, figuraIndex.
+        Dim najwSzer As Integer = 0
+        Dim najwWys As Integer = 0
+        For Each f In figury
+            najwSzer = Math.Max(najwSzer, f.Width)
+            najwWys = Math.Max(najwWys, f.Height)
+        Next
+        OffsetXX_n.Add(RandomNum.Next(0, (szer - najwSzer)))
+        OffsetYY_n.Add(RandomNum.Next(0, (wys - najwWys)))
         OffsetXX.Add(10)
         OffsetYY.Add(10)
         Dim promien_x As Integer
@@ -318,8 +328,8 @@ Public Class Generuje_listy_obrazkow
     Public Const ONE_THIRD As Double = 1 / 3
     Public Const TWO_THIRDS As Double = 2 / 3
     Public Const ONE_SIXTH As Double = 1 / 6
-    Public Const COS_PI_3 As Double = 0.8660254037844386
-    Public Const SIN_2PI_3 As Double = 0.03654595
+    Public Const COS_PI_3 As Double = 0.5
+    Public Const SIN_2PI_3 As Double = 0.8660254037844386
     ''' <summary>
     ''' Cubic Bézier control distance for a quarter circle, 4/3·(√2 − 1).
     ''' </summary>
