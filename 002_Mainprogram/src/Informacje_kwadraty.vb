@@ -21,7 +21,7 @@ Public Class Informacje_kwadraty
         My.Computer.Audio.Play(My.Application.Info.DirectoryPath + "\data\sounds\deep_pon-xrikazen-7422_hifi.wav")
         ' Fills the three lists in step, so index i of dates, points and levels belongs to one
         ' row; both charts depend on that alignment.
-        Call Szybkosc_czytania_class.Podlaczenie_info("select Data, Punkty, Poziom    from Techniki_pamieciowe_KwadratyPamieciowe WHERE  ([id_uzytkownika] =" & Forma_podstawowa.id_uzytkownika & ")", zapamietywanie_liczb_Daty, zapamietywanie_liczb_punkty, zapamietywanie_liczb_poziomy)
+        Call Szybkosc_czytania_class.Podlaczenie_info("select Data, Punkty, Poziom    from Techniki_pamieciowe_KwadratyPamieciowe WHERE  ([id_uzytkownika] =" & Forma_podstawowa.id_uzytkownika & ") ORDER BY Data ASC", zapamietywanie_liczb_Daty, zapamietywanie_liczb_punkty, zapamietywanie_liczb_poziomy)
         generujWykres2()
         generujWykres()
     End Sub
