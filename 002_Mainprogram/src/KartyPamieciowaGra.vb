@@ -137,7 +137,7 @@ Public Class KartyPamieciowaGra
                 End If
                 Bezpowtorzen.Add(False)
             Next
-            For d = 0 To lewel - 39
+            For d = 0 To Math.Min(lewel - 39, 12)
                 kartyDoPrzetasowania.Add(zasoby.listaKart_wino(d))
                 If (Application.OpenForms().OfType(Of losowe_treningi).Any) Then
                     nazwyDoPrzetasowania.Add(losowe_treningi.TechnikiPamieciowe_PolozenieKart.Karty_Wino_Nazwy(d))
