@@ -170,9 +170,9 @@ Public Class KolejnoscElementow_cwiczenie
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim stosunek As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                ' When both sides are too small, the larger ratio wins. 880x612 gives 0.8 vs 0.9,
-                ' so 0.9.
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                ' When both sides are too small, the smaller ratio wins. 880x612 gives 0.8 vs 0.9,
+                ' so 0.8.
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     stosunek = Me.Width / 1100
                 Else
                     stosunek = Me.Height / 680
