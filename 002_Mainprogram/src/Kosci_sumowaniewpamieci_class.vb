@@ -50,16 +50,12 @@ Public Class Kosci_sumowaniewpamieci_class
 
                 For n As Integer = 0 To listaX.Count - 1
 
-                    ' A candidate within 70 pixels horizontally of any placed die is rejected.
-                    If Not (listaX(n) - 70 <= _x And listaX(n) + 70 >= _x) Then
-
-                        If Not InRange(_y, listaY(n) - 70, listaY(n) - 70) Then
-                            boolefalse += 1
-                        Else
-                            boolekint += 1
-                            Exit For
-                        End If
-
+                    ' A candidate that would overlap a placed 76-pixel die (closer than 76 pixels both
+                    ' across and up) is rejected.
+                    If Not (listaX(n) - 75 <= _x And listaX(n) + 75 >= _x) Then
+                        boolefalse += 1
+                    ElseIf Not InRange(_y, listaY(n) + 75, listaY(n) - 75) Then
+                        boolefalse += 1
                     Else
                         boolekint += 1
                         Exit For
@@ -191,7 +187,7 @@ Public Class Kosci_sumowaniewpamieci_class
     Public Const TWO_THIRDS As Double = 0.6666666666666666
     Public Const ONE_SIXTH As Double = 0.16666666666666666
     Public Const COS_PI_3 As Double = 0.8660254037844386
-    Public Const SIN_2PI_3 As Double = 0.03654595
+    Public Const SIN_2PI_3 As Double = COS_PI_3
 
     ' Avoid continually computing circle distortion
     Public Const CIRCLE_ALPHA As Double = 0.5522847498307935
