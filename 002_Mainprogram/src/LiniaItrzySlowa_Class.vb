@@ -23,7 +23,22 @@ Public Class LiniaItrzySlowa_Class
         Dim tbl As New TableLayoutPanel
         ' The old table is removed first, so repeated calls do not stack tables on top of each
         ' other.
+        Dim stare(_panel.Controls.Count - 1) As Control
+        _panel.Controls.CopyTo(stare, 0)
         _panel.Controls.Clear()
+        For Each stary As Control In stare
+            If TypeOf stary Is TableLayoutPanel Then
+                Dim dzieci(stary.Controls.Count - 1) As Control
+                stary.Controls.CopyTo(dzieci, 0)
+                For Each dziecko As Control In dzieci
+                    Dim czcionka As Font = Nothing
+                    If TypeOf dziecko Is Label Then czcionka = dziecko.Font
+                    dziecko.Dispose()
+                    If czcionka IsNot Nothing Then czcionka.Dispose()
+                Next
+                stary.Dispose()
+            End If
+        Next
         Wysokoscpan = _panel.Height
         slowoL.Clear()
         slowoR.Clear()
