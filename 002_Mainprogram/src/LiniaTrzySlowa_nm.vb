@@ -332,6 +332,7 @@ Public Class LiniaTrzySlowa_nm
             ' Every expected word is compared against every typed token. Each pair adds at most 1,
             ' because the exact check and each folded check compare different strings.
             For i As Integer = 0 To w2.Length - 1
+                Dim przedSlowem As Integer = sukcessStringi
                 For j As Integer = 0 To c.Length - 1
                     Dim stringTesty As String = ""
                     ' ToUpper makes the comparison ignore case. Lowercase Polish letters become
@@ -388,13 +389,13 @@ Public Class LiniaTrzySlowa_nm
                         If stringTesty = c(j).ToUpper Then sukcessStringi += 1
                     End If
                 Next
+                If sukcessStringi > przedSlowem Then sukcessStringi = przedSlowem + 1
             Next
 
 
         End If
-        ' The count records how many matches there were, not which words matched. Typing one
-        ' expected word twice also reaches 2, and so does typing it once when both words of the
-        ' row are the same.
+        ' The count records how many expected words were matched, at most one per word. Typing
+        ' one word once reaches 2 when both words of the row are the same.
         If sukcessStringi >= 2 Then
             txtb.BackColor = Drawing.Color.GreenYellow
 
