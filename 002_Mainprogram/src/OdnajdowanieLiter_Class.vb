@@ -31,9 +31,18 @@ Public Class OdnajdowanieLiter_Class
 
     End Sub
 
+    Private Sub UsunEtykiety(ByVal _Panel As Panel)
+        Do While _Panel.Controls.Count > 0
+            Dim c As Control = _Panel.Controls(0)
+            Dim f As Font = c.Font
+            c.Dispose()
+            If f IsNot _Panel.Font Then f.Dispose()
+        Loop
+    End Sub
+
 
     Sub GenerujPlansze(ByRef _Panel As Panel, ByRef _labelFormy As Label, _losowania As Integer, ByRef _PozostaloLiter As Label, WielkoscPlanszy As Integer, ByVal los As Boolean)     'wyslij labela ktorego litery wyszukac / ilosc liter do wylosowania / labela informacyjnego
-        _Panel.Controls.Clear()
+        UsunEtykiety(_Panel)
         ' Kept for the click handlers and for later boards.
         _Publiclabel = _labelFormy                                          'zapisuje labela , jest uzywane w label_prawda oraz label_falsz
         _PozostaloLiterLabel = _PozostaloLiter
@@ -141,7 +150,7 @@ Public Class OdnajdowanieLiter_Class
                 Next
             Next
             If _iloscLiterNaPlanszy > 0 Then Exit Do                        'wyjdź z pętli jeślie jest wiecje niz 0 na planszy
-            _Panel.Controls.Clear()                                         'pętla losuje plansze ponownie, aby na planszy byl przynajmniej jeden szukany znak
+            UsunEtykiety(_Panel)                                            'pętla losuje plansze ponownie, aby na planszy byl przynajmniej jeden szukany znak
         Loop
         _PozostaloLiter.Text = _iloscLiterNaPlanszy.ToString()
 
@@ -159,7 +168,7 @@ Public Class OdnajdowanieLiter_Class
         Else
             ' Points per hit = 1 + floor(h*w/101). For example, 10x10 gives 1, 11x11 gives 2 and
             ' 15x15 gives 3.
-            punkty += (1 + Math.Floor((WielkoscPlanszyh * WielkoscPlanszyw) / 101))
+            punkty += (1 + Math.Floor((WielkoscPlanszyh * Math.Max(1, WielkoscPlanszyw)) / 101))
         End If
         ' The first open form found takes the score and the new round. The order of checks decides
         ' which form wins if several are open.
@@ -194,7 +203,7 @@ Public Class OdnajdowanieLiter_Class
             If WielkoscPlanszyh <= 0 Then 'kalkulowanie punktow
                 punkty -= (1 + Math.Floor((1 * WielkoscPlanszyw) / 101))    'kara za każdą litere nie trafioną, skalowana jest wielkoscaia planszy
             Else
-                punkty -= (1 + Math.Floor((WielkoscPlanszyh * WielkoscPlanszyw) / 101))    'kara za każdą litere nie trafioną, skalowana jest wielkoscaia planszy
+                punkty -= (1 + Math.Floor((WielkoscPlanszyh * Math.Max(1, WielkoscPlanszyw)) / 101))    'kara za każdą litere nie trafioną, skalowana jest wielkoscaia planszy
             End If
         End If
 
