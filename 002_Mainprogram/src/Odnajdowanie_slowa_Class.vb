@@ -37,6 +37,11 @@ Public Class Odnajdowanie_slowa_Class
         generujListekolorow()
         wybraneslowo = ""
         listaLabeli.Clear()
+        For i As Integer = _panel.Controls.Count - 1 To 0 Step -1
+            If TypeOf _panel.Controls(i) Is Label Then
+                _panel.Controls(i).Dispose()
+            End If
+        Next
         _panel.Controls.Clear()
         wysokoscPanelu = _panel.Height
         iloscWierszy = 100
