@@ -69,6 +69,7 @@ Public Class PPW_cwiczenie1_nowe
     Public Sub Start(lewel As Integer, _liczbyLitery As Boolean, proc As Double)
         Timer1.Stop()
         Timer2.Stop()
+        Timer2_ttik = 0
         poziom = lewel
         liczbyLitery = _liczbyLitery
         If liczbyLitery Then
@@ -77,6 +78,8 @@ Public Class PPW_cwiczenie1_nowe
             PPW_cwiczenie1_nw.generujIloscWierszy(1, lewel, 10)
         End If
         licznik = 0
+        niepoprawne = 0
+        Panel3_nieRes.Enabled = True
         pytanieczyzwiekszycPoziom = False
         Panel2_nieRes.BackColor = Color.FromArgb(105, 184, 255)
 
@@ -278,6 +281,9 @@ Public Class PPW_cwiczenie1_nowe
             Panel6.Location = New Point(0, 0)
             Timer1.Stop()
             Timer2.Stop()
+            Timer3.Stop()
+            Timer4.Stop()
+            Timer5.Stop()
             Label2.Text = Math.Floor(PPW_cwiczenie1_nw.punkty).ToString
             PrzydzielPunkty(Math.Floor(PPW_cwiczenie1_nw.punkty))
 
