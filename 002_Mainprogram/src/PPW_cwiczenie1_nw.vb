@@ -268,6 +268,7 @@ Public Class PPW_cwiczenie1_nw
                     If listaCharOK(i).ToString = listaCharIn(j).ToString Then
 
                         isOK += 1
+                        listaCharOK(i) = ChrW(0)
                         ' Exit For must follow RemoveAt right away. The For bound was fixed
                         ' when the loop began, so carrying on after the list shrinks would
                         ' index past its end.
@@ -390,7 +391,7 @@ Public Class PPW_cwiczenie1_nw
 
         ' The box turns green only when the number of matched characters equals the length of
         ' the expected text.
-        If isOK = listaCharOK.Count Then
+        If isOK = listaCharOK.Count AndAlso listaCharIn.Count = 0 Then
 
             txtb.BackColor = Color.GreenYellow
             ' poziom / 10 is floating-point division, so poziom 23 adds 2.3 points. The raw
@@ -441,6 +442,7 @@ Public Class PPW_cwiczenie1_nw
                     If listaCharOK(i).ToString = listaCharIn(j).ToString Then
 
                         isOK += 1
+                        listaCharOK(i) = ChrW(0)
                         listaCharIn.RemoveAt(j)
                         ' As in checker, leaving the loop right after RemoveAt keeps j inside
                         ' the shortened list.
@@ -558,7 +560,7 @@ Public Class PPW_cwiczenie1_nw
 
         ' Success needs all characters of both pairs to be matched, and it earns poziom / 10
         ' once, not once per pair.
-        If isOK = listaCharOK.Count Then
+        If isOK = listaCharOK.Count AndAlso listaCharIn.Count = 0 Then
 
             txtb.BackColor = Color.GreenYellow
             punkty += poziom / 10
