@@ -125,6 +125,7 @@ Public Class PPW_cwiczenie1_stare
 
         Panel3_nieRes.Location = New Point((Me.Width - Panel3_nieRes.Width) / 2, Panel3_nieRes.Location.Y)
         Panel3_nieRes.Visible = True
+        Panel3_nieRes.Enabled = True
         Timer1.Start()
         Timer2.Start()
     End Sub
