@@ -162,6 +162,7 @@ Public Class PPW_cwiczenie2_stare
             valey = 0
             Timer1.Stop()
             Timer2.Stop()
+            Timer2_ttik = 0
             Panel3_nieRes.Controls.Clear()
         End If
     End Sub
