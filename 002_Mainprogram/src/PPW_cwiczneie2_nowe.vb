@@ -82,6 +82,7 @@ Public Class PPW_cwiczneie2_nowe
     Public Sub Start(lewel As Integer, _liczbyLitery As Boolean)
         Timer1.Stop()
         Timer2.Stop()
+        Timer2_ttik = 0
         poziom = lewel
         liczbyLitery = _liczbyLitery
         If liczbyLitery Then 'wywołanie procedury z pliku PPW_cwiczenie1_nw
@@ -90,6 +91,7 @@ Public Class PPW_cwiczneie2_nowe
             PPW_cwiczenie1_nw.generujIloscWierszy(1, lewel, 20)
         End If
         licznik = 0 'ustawienie wartości od nowa
+        niepoprawne = 0
         pytanieczyzwiekszycPoziom = False
         Panel2_nieRes.BackColor = Color.FromArgb(105, 184, 255)
         Panel6.Location = New Point(0, 0)
@@ -289,6 +291,10 @@ Public Class PPW_cwiczneie2_nowe
 
             Timer1.Stop()
             Timer2.Stop()
+            Timer2_ttik = 0
+            Timer3.Stop()
+            Timer4.Stop()
+            Timer5.Stop()
 
             Label2.Text = Math.Floor(PPW_cwiczenie1_nw.punkty).ToString
             PrzydzielPunkty(Math.Floor(PPW_cwiczenie1_nw.punkty))
@@ -352,7 +358,7 @@ Public Class PPW_cwiczneie2_nowe
 
         End If
 
-        ' niepoprawne is cleared only when a pass through the list ends, so mistakes add up across
+        ' niepoprawne is cleared by Start and when a pass through the list ends, so mistakes add up across
         ' the whole pass. At the end of a pass, four or more mistakes still award poziom/2 and
         ' then lower the level through Timer5, while fewer enable the level buttons. Before the
         ' end, Timer4 moves on to the next pair.
