@@ -98,12 +98,16 @@ Public Class PPW_tekstZlinia_nm
 
             Dim ile_o = o.Split(",")
             tester = ile_o.Length
+            Dim uzyte(ile_ob.Length - 1) As Boolean
             ' Every expected word is compared with every typed word, ignoring case and
-            ' position. Each equal pair adds one hit, so a repeated word can add several hits.
+            ' position. Each typed word counts for at most one expected word, and each
+            ' expected word for at most one typed word.
             For r = 0 To ile_o.Length - 1
 
                 For u = 0 To ile_ob.Length - 1
 
+                    If uzyte(u) Then Continue For
+                    Dim przed As Integer = ilosc_hint
                     Dim temp_temp As String = ""
                     If ile_o(r).ToUpper = ile_ob(u).ToUpper Then
                         ilosc_hint = ilosc_hint + 1
@@ -168,6 +172,10 @@ Public Class PPW_tekstZlinia_nm
                         If temp_temp = ile_ob(u).ToUpper Then
                             ilosc_hint = ilosc_hint + 1
                         End If
+                    End If
+                    If ilosc_hint > przed Then
+                        uzyte(u) = True
+                        Exit For
                     End If
 
                 Next
