@@ -51,13 +51,13 @@ Public Class PZT_listyslowDoZapamietania_cw
 
     Private Sub PZT_listyslowDoZapamietania_cw_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Content is scaled down when the control is smaller than the 1100 x 680 layout. When both
-        ' sides are smaller the larger ratio wins, so 990 x 544 gives 0.9 against 0.8 and uses
-        ' 0.9. The same factor is applied to both axes.
+        ' sides are smaller the smaller ratio wins, so 990 x 544 gives 0.9 against 0.8 and uses
+        ' 0.8. The same factor is applied to both axes.
         If Me.Width < 1100 Or Me.Height < 680 Then
 
             Dim value As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If (Me.Width / 1100 >= Me.Height / 680) Then
+                If (Me.Width / 1100 <= Me.Height / 680) Then
                     value = Me.Width / 1100
                 Else
                     value = Me.Height / 680
@@ -83,8 +83,8 @@ Public Class PZT_listyslowDoZapamietania_cw
         ' are stacked 18 px apart below it, with Panel14 aligned to the right edge of Panel15.
         Panel3.Location = New Point((Me.Width - Panel3.Width) / 2, (Me.Height - Panel3.Height) / 2 - Panel3.Height / 2)
         Panel15.Location = New Point((Me.Width - Panel15.Width) / 2, Panel3.Location.Y + Panel3.Height + 18)
-        Panel9.Location = New Point(Panel15.Location.X, Panel15.Location.Y + Panel9.Height + 18)
-        Panel14.Location = New Point(Panel15.Location.X + (Panel15.Width - Panel14.Width), Panel15.Location.Y + Panel9.Height + 18)
+        Panel9.Location = New Point(Panel15.Location.X, Panel15.Location.Y + Panel15.Height + 18)
+        Panel14.Location = New Point(Panel15.Location.X + (Panel15.Width - Panel14.Width), Panel15.Location.Y + Panel15.Height + 18)
         Panel15.Visible = True
         Panel9.Visible = True
         Panel14.Visible = True
