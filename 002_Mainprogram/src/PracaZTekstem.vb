@@ -236,8 +236,8 @@ Public Class PracaZTekstem
         ' This must run before picturebox and wybranabitmapa are reassigned below. Otherwise the
         ' previous row's saved bright image is lost and it keeps the dark icon.
         picturebox.Image = wybranabitmapa
-        PictureBox1.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox1.BackColor = Color.FromArgb(50, 50, 50)
 
         picturebox = PictureBox1
         wybranabitmapa = PictureBox1.Image
@@ -267,8 +267,8 @@ Public Class PracaZTekstem
         Label12.BackColor = Color.FromArgb(50, 50, 50)
         Label19.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.Image = wybranabitmapa
-        PictureBox2.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox2.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox2
         wybranabitmapa = PictureBox2.Image
         PictureBox2.Image = My.Resources.button_PracZtek_ciemny
@@ -294,8 +294,8 @@ Public Class PracaZTekstem
         Label13.BackColor = Color.FromArgb(50, 50, 50)
         Label20.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.Image = wybranabitmapa
-        PictureBox3.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox3.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox3
         wybranabitmapa = PictureBox3.Image
         PictureBox3.Image = My.Resources.button_PracZtek_ciemny
@@ -321,8 +321,8 @@ Public Class PracaZTekstem
         Label14.BackColor = Color.FromArgb(50, 50, 50)
         Label21.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.Image = wybranabitmapa
-        PictureBox4.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox4.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox4
         wybranabitmapa = PictureBox4.Image
         PictureBox4.Image = My.Resources.button_PracZtek_ciemny
@@ -349,8 +349,8 @@ Public Class PracaZTekstem
         Label15.BackColor = Color.FromArgb(50, 50, 50)
         Label22.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.Image = wybranabitmapa
-        PictureBox5.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox5.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox5
         wybranabitmapa = PictureBox5.Image
         PictureBox5.Image = My.Resources.button_PracZtek_ciemny
@@ -376,8 +376,8 @@ Public Class PracaZTekstem
         Label16.BackColor = Color.FromArgb(50, 50, 50)
         Label23.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.Image = wybranabitmapa
-        PictureBox6.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox6.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox6
         wybranabitmapa = PictureBox6.Image
         PictureBox6.Image = My.Resources.button_PracZtek_ciemny
@@ -402,8 +402,8 @@ Public Class PracaZTekstem
         Label17.BackColor = Color.FromArgb(50, 50, 50)
         Label24.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.Image = wybranabitmapa
-        PictureBox7.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox7.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox7
         wybranabitmapa = PictureBox7.Image
         PictureBox7.Image = My.Resources.button_PracZtek_ciemny
@@ -433,8 +433,8 @@ Public Class PracaZTekstem
         Label25.BackColor = Color.FromArgb(50, 50, 50)
 
         picturebox.Image = wybranabitmapa
-        PictureBox8.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox8.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox8
         wybranabitmapa = PictureBox8.Image
         PictureBox8.Image = My.Resources.button_PracZtek_ciemny
@@ -460,8 +460,8 @@ Public Class PracaZTekstem
         Label27.BackColor = Color.FromArgb(50, 50, 50)
         Label26.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.Image = wybranabitmapa
-        PictureBox10.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox10.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox10
         wybranabitmapa = PictureBox10.Image
         PictureBox10.Image = My.Resources.button_PracZtek_ciemny
