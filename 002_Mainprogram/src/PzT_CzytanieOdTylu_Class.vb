@@ -131,6 +131,11 @@ Public Class PzT_CzytanieOdTylu_Class
         koordynaty1_1.Clear()
         Me.koordynaty1.Clear()
         Me.koordynaty1_2.Clear()
+        For Each _staryLabel As Label In Me.listaLabeliwlini
+            Dim _staryFont As Font = _staryLabel.Font
+            _staryLabel.Dispose()
+            _staryFont.Dispose()
+        Next
         Me.listaLabeliwlini.Clear()
         _panel.Controls.Clear()
         szerokoscPanelu = _panel.Width
@@ -141,9 +146,9 @@ Public Class PzT_CzytanieOdTylu_Class
         ilosckolumn = CInt(Math.Floor(szerokoscPanelu / 200))
         For kolumn = 0 To ilosckolumn - 1 Step 1
 
-            ' Paging stops one entry before the end of listaSlow. Reaching that point resets
+            ' Paging stops at the end of listaSlow. Reaching that point resets
             ' kontroler, picks a new text and leaves the rest of this page empty.
-            If (kontroler >= listaSlow.Count - 1) Then
+            If (kontroler >= listaSlow.Count) Then
                 kontroler = 0
                 Me.WybierzIpodzielTekst()
                 Exit For
@@ -153,7 +158,7 @@ Public Class PzT_CzytanieOdTylu_Class
             ' empty.
             For wiersz = 0 To iloscWierszy - 2 Step 1
                 Dim _label As New Label
-                If kontroler >= listaSlow.Count - 1 Then
+                If kontroler >= listaSlow.Count Then
                     Exit For
                 End If
 
@@ -214,6 +219,7 @@ Public Class PzT_CzytanieOdTylu_Class
             g.DrawLine(myPen, Me.koordynaty1_2(i), Me.koordynaty1_1(i) + 15, Me.koordynaty1_2(i), 16)
         Next
         g.Dispose()
+        myPen.Dispose()
     End Sub
 
 End Class
