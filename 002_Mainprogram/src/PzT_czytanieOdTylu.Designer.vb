@@ -364,7 +364,7 @@ Partial Class PzT_czytanieOdTylu
         'Label11
         '
         Me.Label11.BackColor = System.Drawing.Color.Transparent
-        Me.Label11.ForeColor = System.Drawing.Color.Transparent
+        Me.Label11.ForeColor = System.Drawing.Color.White
         Me.Label11.Location = New System.Drawing.Point(218, 16)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(132, 25)
