@@ -154,11 +154,11 @@ Public Class PzT_czytanieOdTylu
 
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim proporcja As Double
-            ' Scaling happens only below 1100x680. When both sides are short, the larger ratio is
-            ' used. Example: 1000x600 gives 0.909 over 0.882. The panels are then pinned back to
+            ' Scaling happens only below 1100x680. When both sides are short, the smaller ratio is
+            ' used. Example: 1000x600 gives 0.882 over 0.909. The panels are then pinned back to
             ' the corners.
             If Me.Width < 1100 And Me.Height < 680 Then
-                If (Me.Width / 1100) >= (Me.Height / 680) Then
+                If (Me.Width / 1100) <= (Me.Height / 680) Then
                     proporcja = (Me.Width / 1100)
                 Else
                     proporcja = (Me.Height / 680)
@@ -197,7 +197,7 @@ Public Class PzT_czytanieOdTylu
 
         ' The starting speed is the stored maximum plus 30, but never below 150. Example: 200
         ' gives 230.
-        If poziommax > 150 Then
+        If poziommax + 30 > 150 Then
             Label10.Text = poziommax + 30
         Else
             Label10.Text = 150
@@ -381,6 +381,7 @@ Public Class PzT_czytanieOdTylu
                     ' label wipes it. The previous word is erased by filling with the background
                     ' colour.
                     formGraphics.Clear(kolorTla)
+                    formGraphics.Dispose()
                     formGraphics = Label7_nieRes.CreateGraphics()
                     Dim test1 As Integer = TextRenderer.MeasureText(znak.Substring(0, 1), _font).Width
                     Dim test2 As Integer = TextRenderer.MeasureText(znak.Substring(1, znak.Length - 1), _font).Width
@@ -393,7 +394,7 @@ Public Class PzT_czytanieOdTylu
                         ' marker.
                         formGraphics.DrawString(znak.Substring(1, znak.Length - 1).ToString, _font, myBrush, New Point(CInt(pozycjakropki + s3) - test2, Label7_nieRes.Height - y))
                     Else
-                        formGraphics.DrawString(znak.Substring(0, znak.Length - 1).ToString, _font, myBrush, New Point(pozycjakropki + s3, Label7_nieRes.Height - y))
+                        formGraphics.DrawString(znak.ToString, _font, myBrush, New Point(pozycjakropki, Label7_nieRes.Height - y))
                     End If
 
                     licznik += 1
@@ -408,6 +409,7 @@ Public Class PzT_czytanieOdTylu
                     End If
                 Else
                     formGraphics.Clear(kolorTla)
+                    formGraphics.Dispose()
                     formGraphics = Label7_nieRes.CreateGraphics()
                     Dim test1 As Integer = TextRenderer.MeasureText(znak.Substring(0, 1), _font).Width
                     Dim test2 As Integer = TextRenderer.MeasureText(znak.Substring(1, znak.Length - 1), _font).Width
@@ -424,7 +426,7 @@ Public Class PzT_czytanieOdTylu
                         ' the marker.
                         formGraphics.DrawString(leftovers.ToString, _font, myBrush, New Point(CInt(pozycjakropki) - CInt(s3 - s4), Label7_nieRes.Height - y))
                     Else
-                        formGraphics.DrawString(znak.Substring(0, znak.Length - 1).ToString, _font, myBrush, New Point(CInt(pozycjakropki + s4), Label7_nieRes.Height - y))
+                        formGraphics.DrawString(znak.ToString, _font, myBrush, New Point(pozycjakropki, Label7_nieRes.Height - y))
                         formGraphics.DrawString(leftovers.ToString, _font, myBrush, New Point(CInt(pozycjakropki) - CInt(s3 - s4), Label7_nieRes.Height - y))
                     End If
 
@@ -438,6 +440,7 @@ Public Class PzT_czytanieOdTylu
                 End If
             Else
                 formGraphics.Clear(kolorTla)
+                formGraphics.Dispose()
                 formGraphics = Label7_nieRes.CreateGraphics()
 
                 Dim y As Integer = TextRenderer.MeasureText(licznik.ToString & "est", _font).Height
@@ -505,6 +508,7 @@ Public Class PzT_czytanieOdTylu
         pozycjakropki = (Label1_nieRes.Width / 2) - (tt / 2)
         myFont.Dispose()
         myBrush2.Dispose()
+        formGraphics2.Dispose()
 
 
 
