@@ -179,6 +179,9 @@ Public Class PzT_wyszukiwanieprzedrostkow_Class
         generujListekolorow()
 
         listaLabeli.Clear()
+        For Each staraKontrolka As Control In _panel.Controls.Cast(Of Control)().ToArray()
+            staraKontrolka.Dispose()
+        Next
         _panel.Controls.Clear()
         wysokoscPanelu = _panel.Height
 
@@ -204,12 +207,22 @@ Public Class PzT_wyszukiwanieprzedrostkow_Class
             End If
         Next
 
+        If listaslowDoLosowania.Count = 0 Then
+            WybraneSlowoText.Text = ""
+            labelilosci.Text = "0"
+            przed = ""
+            Exit Sub
+        End If
+
+        Dim wspolny As Boolean = listaslowDoLosowania.Any(Function(w) Enumerable.Range(0, w.Length - 2).Any(Function(p) listaslowDoLosowania.Where(Function(v) v.ToLower().Contains(w.Substring(p, 2).ToLower())).Count() >= 2))
+
         Dim procent As String = ""
-        ' The loop ends only once the chosen fragment occurs in at least two candidate words.
+        ' The loop ends once the chosen fragment occurs in at least two candidate words, or in one
+        ' when no two candidate words share a fragment.
         Do
 
             Dim iloscsxx As Integer = 0
-            Dim slowo As String = listaslowDoLosowania(randomNum.Next(0, listaslowDoLosowania.Count - 1)).ToString()
+            Dim slowo As String = listaslowDoLosowania(randomNum.Next(0, listaslowDoLosowania.Count)).ToString()
             ' The start index runs from 0 to Length-3, so both characters lie inside the word.
             ' Example: a 5-letter word gives a start of 0, 1 or 2.
             procent = slowo.Substring(randomNum.Next(0, slowo.Length - 2), 2).ToLower()
@@ -223,7 +236,7 @@ Public Class PzT_wyszukiwanieprzedrostkow_Class
 
                 End If
             Next
-            If iloscsxx >= 2 Then
+            If iloscsxx >= 2 OrElse Not wspolny Then
                 WybraneSlowoText.Text = procent.ToLower().ToString()
                 Exit Do
             End If
