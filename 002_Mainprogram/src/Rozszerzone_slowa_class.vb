@@ -27,6 +27,19 @@ Public Class Rozszerzone_slowa_class
     ''' words.
     ''' </summary>
     Public Sub generujIloscWierszy(ByRef _panel As Panel, ByVal wysKomurki As Integer, ByVal SlowaLiterowe As Integer, ByVal szerokosc As Integer)
+        For n As Integer = _panel.Controls.Count - 1 To 0 Step -1
+            Dim stary As Control = _panel.Controls(n)
+            Dim czcionki As New List(Of Font)
+            If TypeOf stary Is TableLayoutPanel Then
+                For Each etykieta As Control In stary.Controls
+                    If TypeOf etykieta Is Label Then czcionki.Add(etykieta.Font)
+                Next
+                stary.Dispose()
+            End If
+            For Each f As Font In czcionki
+                f.Dispose()
+            Next
+        Next
         _panel.Controls.Clear()
         Dim wysPanela As Integer = _panel.Height
         Dim iloscWierszy As Integer             'obliczanie ilosci wierszy
@@ -289,6 +302,7 @@ Public Class Rozszerzone_slowa_class
         Dim czcionka As New Font("Arial", 12, FontStyle.Bold)
         ' The width of one bold 12 pt letter serves as the per-character estimate for word width.
         Dim rozmiar As Size = TextRenderer.MeasureText(test, czcionka)
+        czcionka.Dispose()
 
         ' This is the widest row's width: the last row shown has index iloscWierszy - 2, so each
         ' side's margin there is (iloscWierszy - 2) * szerokosc. Example: 11 rows, szerokosc 10, 5
