@@ -41,11 +41,11 @@ Public Class SlowoObrazek_cwiczenie
         ' Scaling only shrinks. At 1100x680 or larger, controls keep their designer sizes.
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim RatioKoncowe As Double
-            ' When both sides are too small, the larger ratio is used. For example, 880x612 gives
-            ' 0.8 and 0.9, so 0.9 is used. When only one side is too small, only its ratio counts.
+            ' When both sides are too small, the smaller ratio is used. For example, 880x612 gives
+            ' 0.8 and 0.9, so 0.8 is used. When only one side is too small, only its ratio counts.
             ' One ratio for both axes keeps proportions.
             If Me.Width < 1100 And Me.Height < 680 Then
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     RatioKoncowe = Me.Width / 1100
                 Else
                     RatioKoncowe = Me.Height / 680
@@ -202,6 +202,7 @@ Public Class SlowoObrazek_cwiczenie
         Dim myPen As New Pen(Drawing.Color.Black, 1)
         g.DrawRectangle(myPen, Panel4_nieRes.Location.X, Panel4_nieRes.Location.Y, Panel4_nieRes.Width, Panel4_nieRes.Height)
         g.Dispose()
+        myPen.Dispose()
         Me.slowo_obrazek_Class.punkty = 0
         Me.slowo_obrazek_Class.skucha = 0
         Timer3.Interval = 200 - 10 * poziom
@@ -367,6 +368,7 @@ Public Class SlowoObrazek_cwiczenie
         Dim myPen As New Pen(Drawing.Color.Black, 1)
         g.DrawRectangle(myPen, Panel4_nieRes.Location.X, Panel4_nieRes.Location.Y, Panel4_nieRes.Width, Panel4_nieRes.Height)
         g.Dispose()
+        myPen.Dispose()
         Label1.Text = poziom.ToString
         ' The level rises on every 31st refresh: seria goes up by one per call from 0 to 30, and
         ' the call that finds 30 promotes the level and resets seria. The level never goes above
