@@ -15,6 +15,7 @@ Public Class slowo_obrazek_Class
     ''' </summary>
     Public punkty As Integer = 0
     Dim wylosowany As New List(Of Integer) ' lista numerow wylosowanych obrazkow 
+    Dim odgadniete As New List(Of Integer) ' numery obrazkow juz wskazanych poprawnie w tej rundzie
     Dim publiclabel As Label
     ''' <summary>
     ''' Counts clicks in the current round, both right and wrong.
@@ -99,6 +100,7 @@ Public Class slowo_obrazek_Class
         ' Holds only the current round's picked indices. Its Count is the number of clicks the
         ' round takes.
         wylosowany.Clear()
+        odgadniete.Clear()
 
         ' seria sets how many names are shown: up to 10 gives one, 11 to 20 gives two, 21 to 30
         ' gives three, and above 30 gives four.
@@ -356,7 +358,9 @@ Public Class slowo_obrazek_Class
 
         ' Index 0 stands for _pc1 because pictures were put into the boxes in list order. Each
         ' handler checks only its own box's index in wylosowany.
+        If odgadniete.Contains(0) Then Exit Sub
         If wylosowany.Contains(0) Then
+            odgadniete.Add(0)
             CType(sender, PictureBox).Image = Nothing
             CType(sender, PictureBox).BackColor = Color.Green
             ' A correct pick is worth 1 plus the level bonus.
@@ -471,7 +475,9 @@ Public Class slowo_obrazek_Class
 
     Public Sub _pc2_click(sender As System.Object, e As System.EventArgs)
 
+        If odgadniete.Contains(1) Then Exit Sub
         If wylosowany.Contains(1) Then
+            odgadniete.Add(1)
             CType(sender, PictureBox).Image = Nothing
             CType(sender, PictureBox).BackColor = Color.Green
             punkty += 1 + punktacja()
@@ -499,7 +505,9 @@ Public Class slowo_obrazek_Class
     Public Sub _pc3_click(sender As System.Object, e As System.EventArgs)
 
 
+        If odgadniete.Contains(2) Then Exit Sub
         If wylosowany.Contains(2) Then
+            odgadniete.Add(2)
             CType(sender, PictureBox).Image = Nothing
             CType(sender, PictureBox).BackColor = Color.Green
             punkty += 1 + punktacja()
@@ -527,7 +535,9 @@ Public Class slowo_obrazek_Class
     Public Sub _pc4_click(sender As System.Object, e As System.EventArgs)
 
 
+        If odgadniete.Contains(3) Then Exit Sub
         If wylosowany.Contains(3) Then
+            odgadniete.Add(3)
             CType(sender, PictureBox).Image = Nothing
             CType(sender, PictureBox).BackColor = Color.Green
             punkty += 1 + punktacja()
@@ -555,7 +565,9 @@ Public Class slowo_obrazek_Class
     Public Sub _pc5_click(sender As System.Object, e As System.EventArgs)
 
 
+        If odgadniete.Contains(4) Then Exit Sub
         If wylosowany.Contains(4) Then
+            odgadniete.Add(4)
             CType(sender, PictureBox).Image = Nothing
             CType(sender, PictureBox).BackColor = Color.Green
             punkty += 1 + punktacja()
@@ -585,7 +597,9 @@ Public Class slowo_obrazek_Class
 
 
 
+        If odgadniete.Contains(5) Then Exit Sub
         If wylosowany.Contains(5) Then
+            odgadniete.Add(5)
             CType(sender, PictureBox).Image = Nothing
             CType(sender, PictureBox).BackColor = Color.Green
             punkty += 1 + punktacja()
@@ -616,7 +630,9 @@ Public Class slowo_obrazek_Class
     Public Sub _pc7_click(sender As System.Object, e As System.EventArgs)
 
 
+        If odgadniete.Contains(6) Then Exit Sub
         If wylosowany.Contains(6) Then
+            odgadniete.Add(6)
             CType(sender, PictureBox).Image = Nothing
             CType(sender, PictureBox).BackColor = Color.Green
             punkty += 1 + punktacja()
@@ -645,7 +661,9 @@ Public Class slowo_obrazek_Class
     Public Sub _pc8_click(sender As System.Object, e As System.EventArgs)
 
 
+        If odgadniete.Contains(7) Then Exit Sub
         If wylosowany.Contains(7) Then
+            odgadniete.Add(7)
             CType(sender, PictureBox).Image = Nothing
             CType(sender, PictureBox).BackColor = Color.Green
             punkty += 1 + punktacja()
@@ -673,7 +691,9 @@ Public Class slowo_obrazek_Class
     Public Sub _pc9_click(sender As System.Object, e As System.EventArgs)
 
 
+        If odgadniete.Contains(8) Then Exit Sub
         If wylosowany.Contains(8) Then
+            odgadniete.Add(8)
             CType(sender, PictureBox).Image = Nothing
             CType(sender, PictureBox).BackColor = Color.Green
             punkty += 1 + punktacja()
