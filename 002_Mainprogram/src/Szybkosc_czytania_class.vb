@@ -120,6 +120,7 @@ Public Class Szybkosc_czytania_class
     End Sub
     Sub budujstrone(ByVal start As Integer, ByRef _listaslow As List(Of String))
         Dim licznik As Integer = start
+        NowyWiersz = ""
 
         For j As Integer = 0 To listaLabeli.Count - 1
 
@@ -730,6 +731,7 @@ Public Class Szybkosc_czytania_class
                 If myReader(3).ToString.Length > 9 Then proveritem = proveritem + 1
                 If myReader(4).ToString.Length > 9 Then proveritem = proveritem + 1
             End While
+            myReader.Close()
             If proveritem = 5 Then
                 Dim insert As New SqlClient.SqlDataAdapter
                 Dim cmd As New SqlClient.SqlCommand("UPDATE " & targettabeli & " SET " & sc & " = 1 WHERE  ([Id_Uzytkownika] =" & Forma_podstawowa.id_uzytkownika & " )", connectionSQL)
@@ -969,6 +971,7 @@ Public Class Szybkosc_czytania_class
 
 
                 End While
+                myReader.Close()
                 If cyfry_slowa.Count = 0 Then
                     Dim insert As New SqlClient.SqlDataAdapter
                     Dim cmd As New SqlClient.SqlCommand("INSERT INTO superpamiec ( Id_Uzytkownika,cyfra_0,cyfra_1,cyfra_2,cyfra_3,cyfra_4,cyfra_5,cyfra_6,cyfra_7,cyfra_8,cyfra_9,cyfra_00,cyfra_11,cyfra_22,cyfra_33,cyfra_44,cyfra_55,cyfra_66,cyfra_77,cyfra_88,cyfra_99)  VALUES ( '" & Forma_podstawowa.id_uzytkownika & "','','','','','','','','','','','','','','','','','','','','')", connectionSQL)
@@ -982,6 +985,8 @@ Public Class Szybkosc_czytania_class
             End If
 
         Catch ex As Exception
+            connectionSQL.Close()
+            connection.Close()
             MsgBox(ex.ToString)
         End Try
     End Sub
@@ -1972,6 +1977,8 @@ Public Class Szybkosc_czytania_class
             End If
 
         Catch ex As Exception
+            connectionSQL.Close()
+            connection.Close()
             MsgBox(ex.ToString)
         End Try
     End Sub
