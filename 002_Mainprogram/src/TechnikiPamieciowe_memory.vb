@@ -63,9 +63,9 @@ Public Class TechnikiPamieciowe_memory
         'JEŚLI EKRAN JEST MNIEJSZY NIZ minimalna
         If Me.Width < 1100 Or Me.Height < 680 Then
             If Me.Width < 1100 And Me.Height < 680 Then
-                ' When both sides are too small, the larger ratio is used. For example, 880 wide
-                ' (0.8) and 612 high (0.9) gives proc 0.9.
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                ' When both sides are too small, the smaller ratio is used. For example, 880 wide
+                ' (0.8) and 612 high (0.9) gives proc 0.8.
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     proc = Me.Width / 1100
                 Else
                     proc = Me.Height / 680
