@@ -90,11 +90,13 @@ Public Class Tekst_z_linia_nowy
     ''' </summary>
     Public Sub Start(ByVal lewel As Integer)
         Me.Timer1.Stop()
+        Me.Panel6.Location = New Point(0, 0)
         Me.poziom = lewel
         Me.LiniaTrzySlowa_nm.generujIloscWierszy(Me.poziom)
         Me.licznik = 0
         Me.pytanieczyzwiekszycPoziom = False
         Me.trzyWielkosci = 0
+        Me.niepoprawne = 0
         Me.LiniaTrzySlowa_nm.punkty = 0
 
         Me.Button2_nieRes.Enabled = False
@@ -236,6 +238,10 @@ Public Class Tekst_z_linia_nowy
             Me.Panel6.Location = New Point(0, 0)
             Me.Timer1.Stop()
             Me.Timer2.Stop()
+            Me.Timer2_ttik = 0
+            Me.Timer3.Stop()
+            Me.Timer4.Stop()
+            Me.Timer5.Stop()
             Me.Label2.Text = Math.Floor(Me.LiniaTrzySlowa_nm.punkty)
             PrzydzielPunkty(Math.Floor(Me.LiniaTrzySlowa_nm.punkty))
         End If
