@@ -37,6 +37,7 @@ Public Class Tekst_z_linia_stary
         Timer1.Stop()
         Timer2.Stop()
         Me.poziom = lwl
+        Panel3_nieRes.Enabled = True
         poszerzanie_pola_widzenia_tekst_z_linia_class.generujIloscWierszy(Panel3_nieRes, 30, poziom)
         Label3.Text = poziom
         ' The column widens by 52 px per level above 1, e.g. level 1 is 221 px wide and level 3 is
@@ -104,10 +105,9 @@ Public Class Tekst_z_linia_stary
             Panel3_nieRes.Enabled = False
             Panel8.Location = New System.Drawing.Point(0, 0)
             PrzydzielPunkty(punkty)
-            poszerzanie_pola_widzenia_tekst_z_linia.najwiecejPunktow = 1
             Timer1.Stop()
             Timer2.Stop()
-            Panel3_nieRes.Controls.Clear()
+            UsunWiersze()
         End If
     End Sub
     Sub PrzydzielPunkty(ByVal punkty As Integer)
@@ -141,18 +141,24 @@ Public Class Tekst_z_linia_stary
         End If
     End Sub
 
+    Private Sub UsunWiersze()
+        For i As Integer = Panel3_nieRes.Controls.Count - 1 To 0 Step -1
+            If TypeOf Panel3_nieRes.Controls(i) Is TableLayoutPanel Then Panel3_nieRes.Controls(i).Dispose()
+        Next
+        Panel3_nieRes.Controls.Clear()
+    End Sub
     Dim kontroler As Integer = 0
     Public Sub Refresh_me()
         Me.Panel3_nieRes.Visible = False
-        Me.Panel3_nieRes.Controls.Clear()
+        UsunWiersze()
         ' kontroler counts finished rounds. After two refreshes the third one shows the question
         ' instead of new rows, and Refresh_mePytanie sets it back to 0.
         If kontroler = 2 Then
             Me.Enabled = False
             Timer1.Stop()
             PytanieDoCwiczenia6.TopLevel = False
-            Me.Controls.Add(PytanieDoCwiczenia6)
-            PytanieDoCwiczenia6.Location = New Point((Me.Width - PytanieDoCwiczenia6.Width) / 2, (Me.Height - PytanieDoCwiczenia6.Height) / 2)
+            Me.Parent.Controls.Add(PytanieDoCwiczenia6)
+            PytanieDoCwiczenia6.Location = New Point(Me.Left + (Me.Width - PytanieDoCwiczenia6.Width) / 2, Me.Top + (Me.Height - PytanieDoCwiczenia6.Height) / 2)
             PytanieDoCwiczenia6.Show()
             PytanieDoCwiczenia6.BringToFront()
         Else
