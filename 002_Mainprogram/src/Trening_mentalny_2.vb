@@ -226,8 +226,8 @@ Public Class Trening_mentalny_2
         ' The previous row gets its own icon back before picturebox is repointed. Doing it after
         ' would write the old icon into this row.
         picturebox.Image = wybranabitmapa
-        PictureBox1.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox1.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox1
         ' The icon is captured before it is replaced. Reversing these two lines would store the
         ' dark icon and lose the original for good. Every row uses the same dark icon.
@@ -280,8 +280,8 @@ Public Class Trening_mentalny_2
 
 
         picturebox.Image = wybranabitmapa
-        PictureBox2.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox2.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox2
         wybranabitmapa = PictureBox2.Image
         PictureBox2.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -316,8 +316,8 @@ Public Class Trening_mentalny_2
         Label20.BackColor = Color.FromArgb(50, 50, 50)
 
         picturebox.Image = wybranabitmapa
-        PictureBox3.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox3.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox3
         wybranabitmapa = PictureBox3.Image
         PictureBox3.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -359,8 +359,8 @@ Public Class Trening_mentalny_2
 
 
         picturebox.Image = wybranabitmapa
-        PictureBox4.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox4.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox4
         wybranabitmapa = PictureBox4.Image
         PictureBox4.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -401,8 +401,8 @@ Public Class Trening_mentalny_2
         Label22.BackColor = Color.FromArgb(50, 50, 50)
 
         picturebox.Image = wybranabitmapa
-        PictureBox5.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox5.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox5
         wybranabitmapa = PictureBox5.Image
         PictureBox5.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -446,8 +446,8 @@ Public Class Trening_mentalny_2
         Label23.BackColor = Color.FromArgb(50, 50, 50)
 
         picturebox.Image = wybranabitmapa
-        PictureBox6.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox6.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox6
         wybranabitmapa = PictureBox6.Image
         PictureBox6.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -491,8 +491,8 @@ Public Class Trening_mentalny_2
         Label24.BackColor = Color.FromArgb(50, 50, 50)
 
         picturebox.Image = wybranabitmapa
-        PictureBox7.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox7.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox7
         wybranabitmapa = PictureBox7.Image
         PictureBox7.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -536,8 +536,8 @@ Public Class Trening_mentalny_2
         Label25.BackColor = Color.FromArgb(50, 50, 50)
 
         picturebox.Image = wybranabitmapa
-        PictureBox8.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox8.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox8
         wybranabitmapa = PictureBox8.Image
         PictureBox8.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -582,8 +582,8 @@ Public Class Trening_mentalny_2
         Label26.BackColor = Color.FromArgb(50, 50, 50)
 
         picturebox.Image = wybranabitmapa
-        PictureBox10.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox10.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox10
         wybranabitmapa = PictureBox10.Image
         PictureBox10.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -628,8 +628,8 @@ Public Class Trening_mentalny_2
 
 
         picturebox.Image = wybranabitmapa
-        PictureBox11.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox11.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox11
         wybranabitmapa = PictureBox11.Image
         PictureBox11.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -673,8 +673,8 @@ Public Class Trening_mentalny_2
         Label32.BackColor = Color.FromArgb(50, 50, 50)
 
         picturebox.Image = wybranabitmapa
-        PictureBox12.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox12.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox12
         wybranabitmapa = PictureBox12.Image
         PictureBox12.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -716,8 +716,8 @@ Public Class Trening_mentalny_2
 
 
         picturebox.Image = wybranabitmapa
-        PictureBox13.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox13.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox13
         wybranabitmapa = PictureBox13.Image
         PictureBox13.Image = My.Resources.Resources.button_koncentracja_ciemny
@@ -757,8 +757,8 @@ Public Class Trening_mentalny_2
         Label40.BackColor = Color.FromArgb(50, 50, 50)
 
         picturebox.Image = wybranabitmapa
-        PictureBox14.BackColor = Color.FromArgb(50, 50, 50)
         picturebox.BackColor = Color.FromArgb(105, 189, 255)
+        PictureBox14.BackColor = Color.FromArgb(50, 50, 50)
         picturebox = PictureBox14
         wybranabitmapa = PictureBox14.Image
         PictureBox14.Image = My.Resources.Resources.button_koncentracja_ciemny
