@@ -35,7 +35,7 @@ Public Class Trening_mentalny_cwiczeni1_class
                 Dim fontName As Font = New Font(privateFonts.Families(0), 72)
                 panel_dzialania.Font = fontName
             Else
-                Dim fontName As Font = New Font("Arila", 72)
+                Dim fontName As Font = New Font("Arial", 72)
                 panel_dzialania.Font = fontName
             End If
         End Sub
@@ -50,6 +50,9 @@ Public Class Trening_mentalny_cwiczeni1_class
             End If
 
             ' Old tiles are removed so each panel holds exactly one answer label after this call.
+            zwolnij_odpowiedzi(_panel_A)
+            zwolnij_odpowiedzi(_panel_B)
+            zwolnij_odpowiedzi(_panel_C)
             _panel_A.Controls.Clear()
             _panel_B.Controls.Clear()
             _panel_C.Controls.Clear()
@@ -228,7 +231,7 @@ Public Class Trening_mentalny_cwiczeni1_class
                 Odpowiedz_nieprawidlowa2.Font = fontName
 
             Else
-                Dim fontName As Font = New Font("Arila", 22)
+                Dim fontName As Font = New Font("Arial", 22)
                 Odpowiedz_prawidlowa.Font = fontName
                 Odpowiedz_nieprawidlowa.Font = fontName
                 Odpowiedz_nieprawidlowa2.Font = fontName
@@ -309,7 +312,7 @@ Public Class Trening_mentalny_cwiczeni1_class
             Dim i As Integer
             Dim Czy_runda_true As Integer = rand.Next(0, 2)
             Dim x, y As Integer
-            If pierwszy = 1 Then
+            If pierwszy Then
                 If rodzaj = 0 Then
                     Dim Znak As Integer = rand.Next(0, 2)
                     If Znak = 1 Then
@@ -378,13 +381,17 @@ Public Class Trening_mentalny_cwiczeni1_class
                             ' to a whole number on assignment.
                             i = Math.Round(cyfra / (cyfra2 + randomNum.Next(1, 10)), 2)
                         Else
-                            i = Math.Round(cyfra / (cyfra2 - randomNum.Next(1, 10)), 2)
+                            Dim dzielnik As Integer = cyfra2 - randomNum.Next(1, 10)
+                            If dzielnik = 0 Then Return generujWynik(rodzaj, poziomTrudnosci, cyfra, cyfra2, PrawidlowyWynik, pierwszy)
+                            i = Math.Round(cyfra / dzielnik, 2)
                         End If
                     Else
                         If Znak = 1 Then
                             i = Math.Round(cyfra2 / (cyfra + randomNum.Next(1, 10)), 2)
                         Else
-                            i = Math.Round(cyfra2 / (cyfra - randomNum.Next(1, 10)), 2)
+                            Dim dzielnik As Integer = cyfra - randomNum.Next(1, 10)
+                            If dzielnik = 0 Then Return generujWynik(rodzaj, poziomTrudnosci, cyfra, cyfra2, PrawidlowyWynik, pierwszy)
+                            i = Math.Round(cyfra2 / dzielnik, 2)
                         End If
                     End If
                     Dim czy_true As Boolean
@@ -393,6 +400,7 @@ Public Class Trening_mentalny_cwiczeni1_class
                         czy_true = True
 
                     End If
+                    If czy_true Then Return generujWynik(rodzaj, poziomTrudnosci, cyfra, cyfra2, PrawidlowyWynik, pierwszy)
                     wynikowicz = i
                     Return i
                 End If
@@ -410,6 +418,7 @@ Public Class Trening_mentalny_cwiczeni1_class
                         czy_true = True
                     End If
 
+                    If czy_true Then Return generujWynik(rodzaj, poziomTrudnosci, cyfra, cyfra2, PrawidlowyWynik, pierwszy)
                     Return x
                 ElseIf rodzaj = 1 Then
                     Dim Znak As Integer = rand.Next(0, 2)
@@ -424,6 +433,7 @@ Public Class Trening_mentalny_cwiczeni1_class
                         czy_true = True
 
                     End If
+                    If czy_true Then Return generujWynik(rodzaj, poziomTrudnosci, cyfra, cyfra2, PrawidlowyWynik, pierwszy)
                     Return y
                 ElseIf rodzaj = 2 Then
                     Dim Znak As Integer = rand.Next(0, 2)
@@ -446,10 +456,13 @@ Public Class Trening_mentalny_cwiczeni1_class
                         czy_true = True
 
                     End If
+                    If czy_true Then Return generujWynik(rodzaj, poziomTrudnosci, cyfra, cyfra2, PrawidlowyWynik, pierwszy)
                     Return i
                 Else
 
                     Dim Znak As Integer = rand.Next(0, 2)
+                    Dim cyfra_pocz As Integer = cyfra
+                    Dim cyfra2_pocz As Integer = cyfra2
                     If Czy_runda_true = 0 Then
                         If Znak = 1 Then
                             cyfra = cyfra + randomNum.Next(1, 10)
@@ -462,7 +475,7 @@ Public Class Trening_mentalny_cwiczeni1_class
                             cyfra = cyfra - randomNum.Next(1, 10)
                             cyfra2 = cyfra2 - randomNum.Next(1, 10)
 
-                            i = Math.Round(cyfra * cyfra2 / cyfra, 2)
+                            i = If(cyfra = 0, cyfra2, Math.Round(cyfra * cyfra2 / cyfra, 2))
                         End If
                     Else
                         If Znak = 1 Then
@@ -483,6 +496,7 @@ Public Class Trening_mentalny_cwiczeni1_class
                         czy_true = True
 
                     End If
+                    If czy_true Then Return generujWynik(rodzaj, poziomTrudnosci, cyfra_pocz, cyfra2_pocz, PrawidlowyWynik, pierwszy)
                     Return i
                 End If
 
@@ -494,5 +508,13 @@ Public Class Trening_mentalny_cwiczeni1_class
         Private Function wynik_return()
 
         End Function
+        Private Sub zwolnij_odpowiedzi(ByVal _panel As Panel)
+            For k As Integer = _panel.Controls.Count - 1 To 0 Step -1
+                Dim kontrolka As Control = _panel.Controls(k)
+                Dim czcionka As Font = kontrolka.Font
+                kontrolka.Dispose()
+                If czcionka IsNot _panel.Font Then czcionka.Dispose()
+            Next
+        End Sub
 
 End Class
