@@ -9,6 +9,7 @@ Public Class Tydzien1_czytanka
     Private _CURSOR As Bitmap
     Private ico As Icon
     Private customCursor As Cursor
+    Private Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
     Dim licznik As Integer = 0
     Dim setka As Integer = 0
     Dim kontroler As Integer = 0
@@ -71,8 +72,8 @@ Public Class Tydzien1_czytanka
 
 
         End If
-        ' NumericUpDown1.Maximum is 1000, so a measured speed above 950 cannot be assigned here.
-        NumericUpDown1.Value = szybkosc + 50
+        ' NumericUpDown1.Maximum is 1000, so the suggested speed is capped at that maximum.
+        NumericUpDown1.Value = Math.Min(szybkosc + 50, NumericUpDown1.Maximum)
         If tekst.Length = 0 Then
             MsgBox("Wystąpił bląd z twoją książką.")
 
@@ -99,8 +100,8 @@ Public Class Tydzien1_czytanka
             ' Line feeds become a separate "///n" token. That token ends the current label early
             ' and is never displayed.
             tekst = Replace(tekst, Chr(10), " ///n ")
-            tekst = Replace(tekst, "  ", " ")
             tekst = Replace(tekst, "   ", " ")
+            tekst = Replace(tekst, "  ", " ")
 
             Dim slowa() As String = tekst.Split(Chr(32)) 'dzielimy tekst na poszczegolne słowa
             Dim nowyTekst As String = ""
@@ -124,10 +125,13 @@ Public Class Tydzien1_czytanka
 
         ' White pixels of the cursor bitmap become transparent before it is turned into an icon
         ' handle.
-        _CURSOR = My.Resources.kursor_kropka
-        _CURSOR.MakeTransparent(Color.White)
-        ico = Icon.FromHandle(_CURSOR.GetHicon)
-        Panel1.Cursor = New Cursor(ico.Handle)
+        If customCursor Is Nothing Then
+            _CURSOR = My.Resources.kursor_kropka
+            _CURSOR.MakeTransparent(Color.White)
+            ico = Icon.FromHandle(_CURSOR.GetHicon)
+            customCursor = New Cursor(ico.Handle)
+        End If
+        Panel1.Cursor = customCursor
 
         Panel2.Visible = False
         Timer1.Start()
@@ -153,6 +157,7 @@ Public Class Tydzien1_czytanka
             Dim pauza As String = ""
             For licznikLabeli = 0 To czytelnia.listaLabeliTestowa.Count - 1
                 czytelnia.listaLabeliTestowa(licznikLabeli).Text = ""
+                Dim pierwszy As Boolean = True
 
 
                 If testowylicznik < ListaSlow.Count - 1 Then
@@ -179,7 +184,12 @@ Public Class Tydzien1_czytanka
                                     testowylicznik += 1
                                     pauza = ""
                                 Else
-                                    czytelnia.listaLabeliTestowa(licznikLabeli).Text &= ListaSlow(testowylicznik) & " "
+                                    If pierwszy Then
+                                        czytelnia.listaLabeliTestowa(licznikLabeli).Text &= ListaSlow(testowylicznik)
+                                        pierwszy = False
+                                    Else
+                                        czytelnia.listaLabeliTestowa(licznikLabeli).Text &= " " & ListaSlow(testowylicznik)
+                                    End If
                                     testowylicznik += 1
                                 End If
                             End If
@@ -255,10 +265,12 @@ Public Class Tydzien1_czytanka
 
 
         ii = 0
+        pauzaCzytania = ""
 
         Timer3.Start()
     End Sub
     Dim pierwszyZlisty As Boolean = True
+    Dim pauzaCzytania As String = ""
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ii += 1
         ' Each new label starts without a leading space.
@@ -269,7 +281,7 @@ Public Class Tydzien1_czytanka
             przerzucstrone()
             Exit Sub
         Else
-            If ListaSlow(liczba + 1).ToString = "///n" Then
+            If liczba + 1 < ListaSlow.Count AndAlso ListaSlow(liczba + 1).ToString = "///n" Then
                 Timer3.Interval = 10
                 Timer2.Interval = 10
 
@@ -287,18 +299,28 @@ Public Class Tydzien1_czytanka
 
         ' Reveals one word per tick into label ii. Timer3 hands over to Timer2 at a line break or
         ' when the label is full.
-        If Not liczba = ListaSlow.Count - 1 Then
+        If liczba < ListaSlow.Count Then
             If ListaSlow(liczba).ToString = "///n" Then
                 liczba += 1
                 Timer3.Stop()
                 Timer3.Interval = interval_slow_na_minute
+                Timer2.Start()
+            ElseIf pierwszyZlisty AndAlso czytelnia.listaLabeli(ii).Text.Length = 0 AndAlso liczba < ListaSlow.Count - 1 AndAlso ListaSlow(liczba).ToString = "-" Then
+                ' As in budujstrone, a lone "-" leaves this label empty and prefixes the first
+                ' word of the next label.
+                pauzaCzytania = ListaSlow(liczba).ToString
+                liczba += 1
+                Timer3.Stop()
                 Timer2.Start()
             Else
                 ' When the label is full, the current word is not consumed. Timer2 moves on to the
                 ' next label, and the word lands there.
                 If czytelnia.listaLabeli(ii).Text.Length <= 65 Then
 
-                    If pierwszyZlisty Then
+                    If pauzaCzytania.Length > 0 Then
+                        czytelnia.listaLabeli(ii).Text &= pauzaCzytania.ToUpper & " " & ListaSlow(liczba) & " "
+                        pauzaCzytania = ""
+                    ElseIf pierwszyZlisty Then
                         czytelnia.listaLabeli(ii).Text &= ListaSlow(liczba)
                         pierwszyZlisty = False
                     Else
@@ -310,6 +332,9 @@ Public Class Tydzien1_czytanka
                     Timer2.Start()
                 End If
             End If
+        Else
+            Timer3.Stop()
+            przerzucstrone()
         End If
     End Sub
 
@@ -430,6 +455,18 @@ Public Class Tydzien1_czytanka
                     End If
                 End If
             Next
+        End If
+    End Sub
+
+    Private Sub Tydzien1_czytanka_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If customCursor IsNot Nothing Then
+            Panel1.Cursor = Cursors.Default
+            customCursor.Dispose()
+            ' user32 has no DestroyIcon under Mono.
+            If Type.GetType("Mono.Runtime") Is Nothing Then DestroyIcon(ico.Handle)
+            ico.Dispose()
+            _CURSOR.Dispose()
+            customCursor = Nothing
         End If
     End Sub
 
