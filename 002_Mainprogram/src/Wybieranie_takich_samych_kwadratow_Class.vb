@@ -317,6 +317,7 @@ Public Class Wybieranie_takich_samych_kwadratow_Class
                     Threading.Thread.Sleep(500)
                     Application.DoEvents()
 
+                    selected = ""
                     rresult = True
                 Else
                     ' Falsz
