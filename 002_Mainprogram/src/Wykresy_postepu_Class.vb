@@ -5,7 +5,11 @@ Imports System.Data.SqlClient
 Public Class Wykresy_postepu_Class
 
     Sub UpdateChart(ByRef _Panel_target As Panel, ByRef _daty As List(Of Date), ByRef _punkty As List(Of Integer), ByRef pictbox As PictureBox, ByRef _panel_wyswietlany As Panel)
+        Dim _stare = _Panel_target.Controls.Cast(Of Control)().ToList()
         _Panel_target.Controls.Clear()
+        For Each _stara As Control In _stare
+            _stara.Dispose()
+        Next
         Dim _Chart = New DataVisualization.Charting.Chart()
 
         ' With an empty list, a chart with no area or series is still added to the panel, so the
