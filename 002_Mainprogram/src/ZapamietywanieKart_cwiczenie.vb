@@ -53,13 +53,13 @@ Public Class ZapamietywanieKart_cwiczenie
     Dim lewel As Integer
     Dim Resizer As New Resizer
     Private Sub ZapamietywanieKart_cwiczenie_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The layout was designed for 1100x680. If both sides are smaller, proc is the larger of
-        ' the two ratios. For example, 880x646 gives 0.8 and 0.95, so 0.95 is used. If only one
+        ' The layout was designed for 1100x680. If both sides are smaller, proc is the smaller of
+        ' the two ratios. For example, 880x646 gives 0.8 and 0.95, so 0.8 is used. If only one
         ' side is smaller, that side's ratio is used. The control is never scaled up, so proc
         ' stays 1 when both sides fit.
         If Me.Width < 1100 Or Me.Height < 680 Then
             If Me.Width < 1100 And Me.Height < 680 Then
-                If (Me.Width / 1100) >= (Me.Height / 680) Then proc = Me.Width / 1100 Else proc = Me.Height / 680
+                If (Me.Width / 1100) <= (Me.Height / 680) Then proc = Me.Width / 1100 Else proc = Me.Height / 680
             Else
                 If Me.Width < 1100 Then proc = Me.Width / 1100 Else proc = Me.Height / 680
             End If
@@ -333,7 +333,7 @@ Public Class ZapamietywanieKart_cwiczenie
         Panel16.Enabled = False
         poruszanie += 10
 
-        ' With fewer than 10 shuffled cards, the animation stops when karta reaches Count - 1.
+        ' With fewer than 10 shuffled cards, the animation stops when karta reaches Count.
         ' With 10 or more cards, it stops after ten cards have been placed, so only the first ten
         ' are moved.
         If Not (zapamietywanie_kart_Class.kartyPoPrzetasowaniu.Count > 9) Then
@@ -343,7 +343,7 @@ Public Class ZapamietywanieKart_cwiczenie
                 karta += 1
                 poruszanie = 0
                 mnoznik += 1
-                If karta = zapamietywanie_kart_Class.kartyPoPrzetasowaniu.Count - 1 Then
+                If karta = zapamietywanie_kart_Class.kartyPoPrzetasowaniu.Count Then
                     Timer1.Stop()
                     Panel16.Enabled = True
                 End If
@@ -505,7 +505,7 @@ Public Class ZapamietywanieKart_cwiczenie
             End Select
         Else
             Me.OnKeyDown(New System.Windows.Forms.KeyEventArgs(keyData))
-            Return True
+            Return MyBase.ProcessCmdKey(msg, keyData)
         End If
         Return False
     End Function
