@@ -34,6 +34,7 @@ Public Class Zapamietywanie_Obiektow_Class
         zasoby.generujListeZnaczkow()
 
         listaznaczkow.Clear()
+        listaPaneliWylosowanych.Clear()
 
         _panel.Controls.Clear()
         lista_Boolean.Clear()
@@ -146,7 +147,7 @@ Public Class Zapamietywanie_Obiektow_Class
             End If
         Next
 
-        If b < 10 Then
+        If b >= 10 Then
 
             ' This draws two distinct unused symbols and marks them as used.
             While (i <= 1)
@@ -313,6 +314,7 @@ Public Class Zapamietywanie_Obiektow_Class
     ''' </summary>
     Public Sub Generuj_Plansze2(ByRef _panel As Panel, ByVal wysokosc As Integer, ByVal szerokosc As Integer)
 
+        Dim stare_panele As List(Of Panel) = New List(Of Panel)(lista_paneli)
         _panel.Controls.Clear()
         lista_Boolean.Clear()
         lista_paneli.Clear()
@@ -360,6 +362,11 @@ Public Class Zapamietywanie_Obiektow_Class
             End If
 
         End While
+
+        ' The old cells are disposed only after the kept pictures have moved into new cells.
+        For Each stary As Panel In stare_panele
+            stary.Dispose()
+        Next
 
         Dim a As Integer
 
