@@ -62,7 +62,7 @@ Public Class Zaslonka_pamieciowa
     ''' </summary>
     Public Sub TworzMigotka(ByRef _panel As Panel, ByVal wysKomurki As Integer, ByVal _lista As List(Of String), ByVal dlugosc As Integer, ByRef lab As Label, ByRef listagl As List(Of String))
         migotek.Controls.Clear()
-        listaGlosek.Clear()
+        listaGlosek = New List(Of String)
         lista.Clear()
         M.Controls.Clear()
         dlugoscPierwszejKolumny = dlugosc
