@@ -207,14 +207,16 @@ Public Class Zasoby
                     ' The file name must be a whole number, the value of the die; for "2.jpg" the
                     ' value is 2. It is parsed before the image is loaded, so a non-numeric name
                     ' throws before either list grows and only shows the message.
-                    listaWartosciKosci.Add(Convert.ToInt32(IO.Path.GetFileNameWithoutExtension(fri.Name)))
+                    Dim wartosc As Integer = Convert.ToInt32(IO.Path.GetFileNameWithoutExtension(fri.Name))
 
                     ' listakostek and listaWartosciKosci are filled together, so the same index
                     ' gives a die's picture and its value. Bitmap.FromFile keeps the file open for
                     ' as long as the image exists.
-                    listakostek.Add(Bitmap.FromFile(fri.FullName))
+                    Dim kostka As Bitmap = CType(Bitmap.FromFile(fri.FullName), Bitmap)
                     ' White pixels become transparent so the die shows over any background.
-                    listakostek(listakostek.Count - 1).MakeTransparent(Color.White)
+                    kostka.MakeTransparent(Color.White)
+                    listakostek.Add(kostka)
+                    listaWartosciKosci.Add(wartosc)
                 Catch ex As Exception
                     MsgBox("Niestety nie udało nam się przenieść kostki o nazwie: " & vbCrLf & vbCrLf & fri.FullName.ToString & vbCrLf & vbCrLf &
                            "  musisz użyć nazwy składającej się tylko i wyłącznie z cyfr np:" & vbCrLf & vbCrLf &
