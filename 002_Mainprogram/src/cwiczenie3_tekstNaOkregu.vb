@@ -50,11 +50,11 @@ Public Class cwiczenie3_tekstNaOkregu
 
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim k As Double
-            ' When both sides are short, the larger ratio is used, so the form shrinks only as far
-            ' as the less cramped side needs. For example, 1000x600 gives 0.909 against 0.882, so
-            ' k is 0.909.
+            ' When both sides are short, the smaller ratio is used, so the form shrinks as far as
+            ' the more cramped side needs. For example, 1000x600 gives 0.909 against 0.882, so
+            ' k is 0.882.
             If Me.Width < 1100 And Me.Height < 680 Then
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     k = Me.Width / 1100
 
                 Else
@@ -190,6 +190,12 @@ Public Class cwiczenie3_tekstNaOkregu
         ' is 300 s. When time runs out, one more poziom is added before the result is shown.
         If Not punkt.X > -120 Then
             Timer1.Stop()
+            Timer2.Stop()
+            Timer2_ttik = 0
+            Timer3.Stop()
+            Timer4.Stop()
+            Timer5.Stop()
+            TextBox1_nieRes.Enabled = False
             cwiczenie3_tekstNaOkregu_Class.punkty += poziom
 
             Button2_nieRes.Enabled = False
@@ -312,8 +318,8 @@ Public Class cwiczenie3_tekstNaOkregu
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Timer2_ttik += 1
         ' The characters stay visible for three Timer2 intervals. At poziom 27 the interval is 495
-        ' ms, so they show for 1485 ms. The counter is reset only here, so stopping Timer2
-        ' elsewhere would carry leftover ticks into the next round.
+        ' ms, so they show for 1485 ms. The counter is reset here and when the round time runs
+        ' out, so stopping Timer2 anywhere else would carry leftover ticks into the next round.
         If Timer2_ttik = 3 Then
             Timer2.Stop()
             zaslon()
@@ -456,6 +462,7 @@ Public Class cwiczenie3_tekstNaOkregu
 
 
         End If
+        Timer2.Interval = 600 - (poziom - ((Math.Floor(poziom / 10) + 1) - 1) * 10) * 15
 
         Label3.Text = poziom.ToString
         Label7_nieRes.ForeColor = Color.Black
@@ -482,6 +489,7 @@ Public Class cwiczenie3_tekstNaOkregu
         TextBox1_nieRes.Text = ""
 
         timer_migaka_kropki = 0
+        migawka = True
         Dim aktualny_poziom_X_do_dziesieciu = poziom - ((Math.Floor(poziom / 10) + 1) - 1) * 10
 
         Timer2.Interval = 600 - (aktualny_poziom_X_do_dziesieciu) * 15
@@ -521,6 +529,7 @@ Public Class cwiczenie3_tekstNaOkregu
         Else
             Button2_nieRes.Text = "Osiągnięto maksymalny poziom!"
         End If
+        Timer2.Interval = 600 - (poziom - ((Math.Floor(poziom / 10) + 1) - 1) * 10) * 15
 
         Label3.Text = poziom.ToString
         Label7_nieRes.ForeColor = Color.Black
