@@ -212,6 +212,7 @@ Public Class cwiczenie3_tekstNaOkregu_Class
         Dim g As String = (listaWygenerowanychLiczb(0) + listaWygenerowanychLiczb(1) + listaWygenerowanychLiczb(2) + listaWygenerowanychLiczb(3)).ToString()
         Dim ele As List(Of Char) = New List(Of Char)
         Dim gueue As List(Of Char) = New List(Of Char)
+        Dim dopasowane As List(Of Integer) = New List(Of Integer)
         For i As Integer = 0 To (e.Length - 1) Step 1
             ele.Add(e(i))
         Next
@@ -225,6 +226,7 @@ Public Class cwiczenie3_tekstNaOkregu_Class
                 For j As Integer = 0 To (ele.Count - 1) Step 1
                     If (gueue(i).ToString() = ele(j).ToString()) Then
                         czyGT += 1
+                        dopasowane.Add(i)
                         ele.RemoveAt(j)
                         Exit For
                     End If
@@ -241,7 +243,7 @@ Public Class cwiczenie3_tekstNaOkregu_Class
                     For j As Integer = 0 To (ele.Count - 1) Step 1
                         ' The replacements are applied to temp one after another, and each one is
                         ' tested right after it is made.
-                        Dim temp As String = gueue(i)
+                        Dim temp As String = If(dopasowane.Contains(i), "", gueue(i).ToString())
                         If (temp.Contains("Ó")) Then
                             temp = Replace(temp, "Ó", "O")
                             If (temp = ele(j).ToString()) Then
@@ -328,7 +330,7 @@ Public Class cwiczenie3_tekstNaOkregu_Class
         If czyGT > Math.Floor(gueue.Count * 0.8) Then
             txtb.BackColor = Color.GreenYellow
             ' udana is set only when the counter reaches 10 on a passing answer. The counter is
-            ' reset only here.
+            ' reset at 10 whether the answer passes or fails.
             If doDziesieciu = 10 Then
                 udana = True
                 doDziesieciu = 0
@@ -336,6 +338,9 @@ Public Class cwiczenie3_tekstNaOkregu_Class
             punkty += 1
         Else
             txtb.BackColor = Color.Tomato
+            If doDziesieciu = 10 Then
+                doDziesieciu = 0
+            End If
         End If
     End Sub
 End Class
