@@ -66,7 +66,7 @@ Public Class cwiczenie6_literyWdwuchWierszach_nw
 
     Private Sub dzien1_zadanie2_nw_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Below 1100 × 680, the whole control is scaled by one factor. If both sides are short,
-        ' the larger ratio is used: 880 × 612 gives 0.8 and 0.9, so skala is 0.9. If one side is
+        ' the smaller ratio is used: 880 × 612 gives 0.8 and 0.9, so skala is 0.8. If one side is
         ' short, its own ratio is used.
         If (Me.Width < 1100 Or Me.Height < 680) Then
 
@@ -74,7 +74,7 @@ Public Class cwiczenie6_literyWdwuchWierszach_nw
 
             If (Me.Width < 1100 And Me.Height < 680) Then
 
-                If ((Me.Width / 1100) >= (Me.Height / 680)) Then
+                If ((Me.Width / 1100) <= (Me.Height / 680)) Then
                     skala = (Me.Width / 1100)
                 Else
                     skala = (Me.Height / 680)
@@ -370,6 +370,10 @@ Public Class cwiczenie6_literyWdwuchWierszach_nw
             Panel6.Location = New Point(0, 0)
             Timer1.Stop()
             Timer2.Stop()
+            Timer2_ttik = 0
+            Timer3.Stop()
+            Timer4.Stop()
+            Timer5.Stop()
             Label2.Text = Math.Floor(PPW_cwiczenie1_nw.punkty).ToString
 
             ' Only the first open session form found, in this order, gets the score. Forms are
