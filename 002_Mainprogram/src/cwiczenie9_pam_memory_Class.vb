@@ -28,6 +28,8 @@ Public Class cwiczenie9_pam_memory_Class
     ''' the hover back.
     ''' </summary>
     Public Sub generujTylkart()
+        If rewers IsNot Nothing Then rewers.Dispose()
+        If rewers2 IsNot Nothing Then rewers2.Dispose()
         If File.Exists(Application.StartupPath & "\Data\Bitmap\memory_back.bmp") Then
             rewers = New Bitmap(Application.StartupPath & "\data\bitmap\memory_back.bmp")
         Else
@@ -253,6 +255,12 @@ Public Class cwiczenie9_pam_memory_Class
 
     End Sub
 
+    Private Sub zwolnijKontrolki(ByVal p As Panel)
+        For Each c As Control In p.Controls.Cast(Of Control)().ToArray()
+            c.Dispose()
+        Next
+    End Sub
+
     ''' <summary>
     ''' Covers the two tiles of a miss: shap is the second tile, and wybrany picks the first one by
     ''' its pair index.
@@ -261,13 +269,15 @@ Public Class cwiczenie9_pam_memory_Class
 
         ' If the mouse is still over the second tile, it gets the hover back so it matches its
         ' Black BackColor.
-        If shap.Name = myszJestNad Then
+        If shap.BackColor = Color.Black Then
             shap.BackgroundImage = Nothing
+            zwolnijKontrolki(shap)
             shap.Controls.Clear()
             shap.BackgroundImage = rewers2       'odwroc rewersem
             shap.BackgroundImageLayout = ImageLayout.Stretch
         Else
             shap.BackgroundImage = Nothing
+            zwolnijKontrolki(shap)
             shap.Controls.Clear()
             shap.BackgroundImage = rewers       'odwroc rewersem
             shap.BackgroundImageLayout = ImageLayout.Stretch
@@ -276,6 +286,7 @@ Public Class cwiczenie9_pam_memory_Class
 
         For i As Integer = 0 To lista_paneli.Count - 1
             If lista_paneli.Item(i).Name = wybrany Then
+                zwolnijKontrolki(lista_paneli.Item(i))
                 lista_paneli.Item(i).Controls.Clear()
                 lista_paneli.Item(i).BackgroundImage = Nothing
                 lista_paneli.Item(i).BackColor = Color.FromArgb(85, 164, 235)
