@@ -158,6 +158,9 @@ Public Class cwiczenie9_pracaztekstem_Class
     Public Sub WygenerujPlansze(ByRef _Panel As Panel, ByVal _iloscKolumn As Integer, ByVal _iloscWierszy As Integer, ByRef _labeldopunktow As Label, ByVal rea As Integer, ByRef _labelNaPunkty As Label)
         listaKolorow.Clear()
         generujListekolorow()
+        For Each staryPanel As Control In _Panel.Controls.OfType(Of Control).ToList()
+            staryPanel.Dispose()
+        Next
         _Panel.Controls.Clear()
         publiclabel = _labeldopunktow
         publicPanel = _Panel
@@ -392,6 +395,7 @@ Public Class cwiczenie9_pracaztekstem_Class
     ''' Disabling the tile after any click means each tile is scored at most once.
     ''' </summary>
     Public Sub Label_click(ByVal sender As Object, ByVal e As EventArgs)
+        If losowania = 0 Then Exit Sub
         If CType(sender, Label).Parent.Name.ToString = "prawda" Then
             For Each a As Label In CType(sender, Label).Parent.Controls
                 a.BackColor = Color.White
