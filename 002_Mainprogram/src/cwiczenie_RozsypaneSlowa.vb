@@ -50,12 +50,12 @@ Public Class cwiczenie_RozsypaneSlowa
         poziom = pzt + 3
     End Sub
     Private Sub cwiczenie_RozsypaneSlowa_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' Only ever scales down, never up, and picks the larger of the two ratios when both sides
-        ' are short. For example, 880x476 gives 0.8 and 0.7, so 0.8 is used.
+        ' Only ever scales down, never up, and picks the smaller of the two ratios when both sides
+        ' are short. For example, 880x476 gives 0.8 and 0.7, so 0.7 is used.
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim WSP_Wiel As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     WSP_Wiel = Me.Width / 1100
                 Else
                     WSP_Wiel = Me.Height / 680
@@ -203,7 +203,9 @@ Public Class cwiczenie_RozsypaneSlowa
 
                     ' zgadl starts Timer3, so after an exhausted word the exercise moves on to a
                     ' new word rather than repeating this one.
+                    Dim bledy As Integer = dwabledy
                     zgadl()
+                    dwabledy = bledy
                     szanse = 3
                     PictureBox11.BackColor = Color.LightGreen
                     PictureBox12.BackColor = Color.LightGreen
@@ -218,6 +220,7 @@ Public Class cwiczenie_RozsypaneSlowa
             ' Level-up happens only once powturzenia has counted down to 0. Starting from 5, that
             ' is five correct words at a level, then the sixth raises the level and resets the
             ' count to 5.
+            TextBox1.Enabled = False
             If powturzenia = 0 Then
                 punkty += (poziom - 3)
                 Label7.Text = punkty.ToString
@@ -360,7 +363,9 @@ Public Class cwiczenie_RozsypaneSlowa
                                 maxbledy -= 1
                                 Label1.Text = maxbledy.ToString
 
+                                Dim bledy As Integer = dwabledy
                                 zgadl()
+                                dwabledy = bledy
                                 szanse = 3
                                 PictureBox11.BackColor = Color.LightGreen
                                 PictureBox12.BackColor = Color.LightGreen
@@ -373,6 +378,7 @@ Public Class cwiczenie_RozsypaneSlowa
                             End If
                         End If
                     Else
+                        TextBox1.Enabled = False
                         If powturzenia = 0 Then
                             punkty += (poziom - 3)
                             Label7.Text = punkty.ToString
