@@ -104,10 +104,10 @@ Public Class cwiczenie_literyNaOkregu
             'zmiana rozmiaru sterujacego
             'get smaller ratio
             Dim ratio As Double
-            ' When both sides are short the larger ratio is used, e.g. 880 x 510 gives 0.8 against
-            ' 0.75, so 0.8. When only one side is short, that side's ratio is used.
+            ' When both sides are short the smaller ratio is used, e.g. 880 x 510 gives 0.8 against
+            ' 0.75, so 0.75. When only one side is short, that side's ratio is used.
             If (Me.Width < 1100 And Me.Height < 680) Then
-                If ((Me.Width / 1100) >= (Me.Height / 680)) Then
+                If ((Me.Width / 1100) <= (Me.Height / 680)) Then
                     ratio = (Me.Width / 1100)
                 Else
                     ratio = (Me.Height / 680)
@@ -247,6 +247,12 @@ Public Class cwiczenie_literyNaOkregu
         ' Panel8 is 120 px wide, so at -120 it has left Panel5 completely and the session is over.
         If po.X <= -120 Then
             Timer1.Stop()
+            Timer2.Stop()
+            Timer2_ttik = 0
+            Timer3.Stop()
+            Timer4.Stop()
+            Timer5.Stop()
+            TextBox1_nieRes.Enabled = False
             ' The level is added once more as an end bonus before the score is passed on.
             cwiczenie3_tekstNaOkregu_Class.punkty += poziom
             Button2_nieRes.Enabled = False
@@ -698,6 +704,7 @@ Public Class cwiczenie_literyNaOkregu
                 Button2_nieRes.Text = "Zwiększ poziom trudności >>"
             End If
         End If
+        Timer2.Interval = 600 - ((poziom - ((Math.Floor(poziom / 10) + 1) - 1) * 10) * 15)
 
         'wstaw startowe liczby
         Label3.Text = poziom.ToString
@@ -728,6 +735,7 @@ Public Class cwiczenie_literyNaOkregu
         TextBox1_nieRes.BackColor = Color.White
         TextBox1_nieRes.Text = ""
         timer_migaka_kropki = 0
+        migawka = True
         Timer2.Interval = 600 - ((poziom - ((Math.Floor(poziom / 10) + 1) - 1) * 10) * 15)
         Timer3.Start()
 
@@ -761,6 +769,7 @@ Public Class cwiczenie_literyNaOkregu
             Button2_nieRes.Text = "Osiągnięto maksymalny poziom!"
 
         End If
+        Timer2.Interval = 600 - ((poziom - ((Math.Floor(poziom / 10) + 1) - 1) * 10) * 15)
         'wstaw startowe liczby
         Label3.Text = poziom.ToString
         Label7_nieRes.ForeColor = Color.Black
