@@ -97,9 +97,9 @@ Partial Public Class cwiczenie_zapamietywanieLiczb
         Panel23.BackColor = Color.FromArgb(0, Color.Blue)
     End Sub
     ''' <summary>
-    ''' Every key reaching here is reported handled by the final Return True. Keys that match none
-    ''' of the branches are swallowed too, including those with modifiers, since keyData carries the
-    ''' modifier bits (Shift+Right is not Keys.Right).
+    ''' Arrow and digit keys are reported handled by the final Return True. Keys that match none
+    ''' of the branches, including those with modifiers, since keyData carries the modifier bits
+    ''' (Shift+Right is not Keys.Right), go to the normal key processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.Right Or keyData = Keys.Left Or keyData = Keys.Up Or keyData = Keys.Down Then
@@ -214,6 +214,8 @@ Partial Public Class cwiczenie_zapamietywanieLiczb
                         End If
                 End Select
             End If
+        Else
+            Return MyBase.ProcessCmdKey(msg, keyData)
         End If
         Return True
     End Function
@@ -444,6 +446,7 @@ Partial Public Class cwiczenie_zapamietywanieLiczb
     ''' </summary>
     Private Sub boom()
         Panel36.Enabled = True
+        Panel37.Enabled = False
         gora = False
         If (Not listajuzjestzwiekszajaca) Then
             Label1.Text = Label1.Text - 20
