@@ -332,7 +332,7 @@ Partial Public Class cwiczenie_zapamietywanieLiczb
     Private Sub cwiczenie_zapamietywanieLiczb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         If Me.Height < Panel1.Location.Y + Panel1.Height + 5 + Panel16.Height Then
-            Panel16.Height = Me.Height - Panel1.Location.Y + Panel1.Height + 10
+            Panel16.Height = Me.Height - Panel1.Location.Y - Panel1.Height - 10
             Panel16.Location = New Point(Panel16.Location.X, Panel1.Location.Y + Panel1.Height + 10)
             ' Every child of Panel16 must be a Panel, and every child of those a Label. Any other
             ' control type makes these loops throw InvalidCastException.
@@ -355,14 +355,14 @@ Partial Public Class cwiczenie_zapamietywanieLiczb
 
 
         ' Design size is 1100 × 680. The control is only scaled down, never up, and by one factor
-        ' for both axes. When both sides are short, the larger ratio wins: 880 × 510 gives 0.8
-        ' against 0.75, so 0.8.
+        ' for both axes. When both sides are short, the smaller ratio wins: 880 × 510 gives 0.8
+        ' against 0.75, so 0.75.
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim procent As Double
             If Me.Width < 1100 And Me.Height < 680 Then
 
 
-                If (Me.Width / 1100) >= (Me.Height / 680) Then
+                If (Me.Width / 1100) <= (Me.Height / 680) Then
                     procent = (Me.Width / 1100)
 
                 Else
