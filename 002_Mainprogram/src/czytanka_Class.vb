@@ -15,6 +15,13 @@ Public Class czytanka_Class
     '1.Fragment kodu do napowania strony z czytanką. 
     Public Sub kreatorStrony(ByVal start As Integer, ByRef _panel As Panel, ByVal szara As Boolean)
         '0.Wyczyszczenie list
+        For Each staryWiersz As List(Of Label) In listaLabeli
+            For Each staryLabel As Label In staryWiersz
+                Dim staraCzcionka As Font = staryLabel.Font
+                staryLabel.Dispose()
+                staraCzcionka.Dispose()
+            Next
+        Next
         listaLabeli.Clear()
         _panel.Controls.Clear()
         '1.Oblicznie informacji np. ilosc wierszy, wysokosc panelu itp.:
@@ -29,13 +36,13 @@ Public Class czytanka_Class
             Dim wiersz As New List(Of Label)
             Dim licznik As Double = 0
             Dim d_wiersza As Double = 0
-            ' Both loops stop at Count - 1, so the final entry of ListaSlow is never placed.
-            If x >= ListaSlow.Count - 1 Then
+            ' Both loops stop at the end of ListaSlow.
+            If x >= ListaSlow.Count Then
                 Exit For
             End If
             '2b.Dodawanie labeli do wiersza
             While licznik <= 70
-                If x >= ListaSlow.Count - 1 Then
+                If x >= ListaSlow.Count Then
                     Exit While
                 End If
                 If ListaSlow(x).ToString = "///n" Then
@@ -61,7 +68,9 @@ Public Class czytanka_Class
                 wiersz.Add(newLabel)
                 x += 1
                 ' x is already advanced, so this counts the following word plus one space.
-                licznik += ListaSlow(x).ToString.Length + 1
+                If x < ListaSlow.Count Then
+                    licznik += ListaSlow(x).ToString.Length + 1
+                End If
                 d_wiersza += newLabel.Width + 1
             End While
             listaLabeli.Add(wiersz)
@@ -75,14 +84,14 @@ Public Class czytanka_Class
         iloscStron.Add(0)
         iloscWierszy = Math.Floor(_panel.Height / 23)
         ' This uses the same row rules as kreatorStrony, so changes must be made in both.
-        While testowylicznik <= ListaSlow.Count - 2
+        While testowylicznik <= ListaSlow.Count - 1
             For i = 0 To iloscWierszy - 1
                 Dim licznik As Double = 0
-                If testowylicznik >= ListaSlow.Count - 1 Then
+                If testowylicznik >= ListaSlow.Count Then
                     Exit For
                 End If
                 While licznik <= 70
-                    If testowylicznik >= ListaSlow.Count - 1 Then
+                    If testowylicznik >= ListaSlow.Count Then
                         Exit While
                     End If
                     If ListaSlow(testowylicznik).ToString = "///n" Then
@@ -90,7 +99,9 @@ Public Class czytanka_Class
                         Exit While
                     End If
                     testowylicznik += 1
-                    licznik += ListaSlow(testowylicznik).ToString.Length + 1
+                    If testowylicznik < ListaSlow.Count Then
+                        licznik += ListaSlow(testowylicznik).ToString.Length + 1
+                    End If
                 End While
             Next
             iloscStron.Add(testowylicznik)
