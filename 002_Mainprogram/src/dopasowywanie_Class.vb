@@ -55,7 +55,7 @@ Public Class dopasowywanie_Class
         ' Each palette index is taken at most once, so listaKolorow ends with 10 distinct colours,
         ' all with alpha 100.
         While licznikkolorow < 10
-            Dim i = randomNum.Next(0, 11)
+            Dim i = randomNum.Next(0, 12)
             If spr(i) = False Then
                 spr(i) = True
                 licznikkolorow += 1
@@ -90,13 +90,20 @@ Public Class dopasowywanie_Class
         End While
     End Sub
 
+    Private Sub usunKontrolki(pan As Panel)
+        For i = pan.Controls.Count - 1 To 0 Step -1
+            pan.Controls(i).Dispose()
+        Next
+        pan.Controls.Clear()
+    End Sub
+
     Public Sub GenerujGlownyKwadrat(ByRef panelGlowny As Panel, lewel As Integer, ByRef panelodp1 As Panel, ByRef panelodp2 As Panel, ByRef panelodp3 As Panel, ByRef panelodp4 As Panel, ByRef paneldoloka As Panel, stala As Integer)
         panelGlowny.Visible = False
-        panelGlowny.Controls.Clear()
-        panelodp1.Controls.Clear()
-        panelodp2.Controls.Clear()
-        panelodp3.Controls.Clear()
-        panelodp4.Controls.Clear()
+        usunKontrolki(panelGlowny)
+        usunKontrolki(panelodp1)
+        usunKontrolki(panelodp2)
+        usunKontrolki(panelodp3)
+        usunKontrolki(panelodp4)
 
         aktualnyPoziom = lewel
 
@@ -224,7 +231,7 @@ Public Class dopasowywanie_Class
 
             If licznik >= 4 Then Exit While
 
-            panelGlowny.Controls.Clear()
+            usunKontrolki(panelGlowny)
             lista1.Clear()
             listapanaelidoladnegowyswietlenia.Clear()
         End While
