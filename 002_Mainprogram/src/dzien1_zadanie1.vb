@@ -58,6 +58,7 @@ Public Class dzien1_zadanie1
     Public Sub start(level As Integer)
         'start nowej gry :trzeba na nowo wywołać listy z wypełnienai, oraz zresetować wynik (dać szanse=3)
         szanse = 3
+        czerwone = False
         Label3.Text = "3"
         glo.generatorCalosci()
         ' Levels run from 1 to the last index of figurycalosc; generatorCalosci must run first so
@@ -104,9 +105,9 @@ Public Class dzien1_zadanie1
             For indexx = 0 To glo.figgeoLocation_nieruchome.Count - 1
                 gg.DrawRectangle(pp, New Rectangle(glo.figgeoLocation(indexx).X, glo.figgeoLocation(indexx).Y, glo.figury(indexx).Width, glo.figury(indexx).Height))
             Next
-        Else
-            gg.Dispose()
         End If
+        pp.Dispose()
+        gg.Dispose()
 
     End Sub
     Private Sub picCanvas_MouseDown(ByVal sender As Object, _
@@ -233,6 +234,8 @@ Public Class dzien1_zadanie1
                 Dim p As New Pen(Color.LightGreen, 5)
                 Dim g = PictureBox2_nieRes.CreateGraphics
                 g.DrawRectangle(p, New Rectangle(glo.figgeoLocation(indexx).X, glo.figgeoLocation(indexx).Y, glo.figury(indexx).Width, glo.figury(indexx).Height))
+                p.Dispose()
+                g.Dispose()
 
                 dobre += 1
 
@@ -241,6 +244,8 @@ Public Class dzien1_zadanie1
                 Dim p As New Pen(Color.Tomato, 5)
                 Dim g = PictureBox2_nieRes.CreateGraphics
                 g.DrawRectangle(p, New Rectangle(glo.figgeoLocation(indexx).X, glo.figgeoLocation(indexx).Y, glo.figury(indexx).Width, glo.figury(indexx).Height))
+                p.Dispose()
+                g.Dispose()
                 czerwone = True
                 zle += 1
 
@@ -333,7 +338,7 @@ Public Class dzien1_zadanie1
                     dzien7.PictureBox2.Enabled = True
                     dzien7.PictureBox2.Image = My.Resources.nastepnecwi_nm
                     dzien7.PictureBox2.SizeMode = PictureBoxSizeMode.StretchImage
-                    dzien1.PictureBox2.SizeMode = PictureBoxSizeMode.StretchImage
+                    dzien7.PictureBox2.SizeMode = PictureBoxSizeMode.StretchImage
                 ElseIf Application.OpenForms().OfType(Of dzien11).Any Then
                     If punkty > 0 Then
                         dzien11.punkty_suma += punkty
@@ -353,7 +358,7 @@ Public Class dzien1_zadanie1
                     dzien11.PictureBox2.Enabled = True
                     dzien11.PictureBox2.Image = My.Resources.nastepnecwi_nm
                     dzien11.PictureBox2.SizeMode = PictureBoxSizeMode.StretchImage
-                    dzien1.PictureBox2.SizeMode = PictureBoxSizeMode.StretchImage
+                    dzien11.PictureBox2.SizeMode = PictureBoxSizeMode.StretchImage
                 ElseIf Application.OpenForms().OfType(Of dzien21).Any Then
                     If punkty > 0 Then
                         dzien21.punkty_suma += punkty
@@ -451,6 +456,7 @@ Public Class dzien1_zadanie1
         PictureBox2_nieRes.Invalidate()
 
         gs.DrawInPicture(PictureBox2_nieRes)
+        czerwone = False
 
         ' A new round keeps punkty and szanse; only the layout is regenerated, at the possibly
         ' changed level.
@@ -461,10 +467,10 @@ Public Class dzien1_zadanie1
     Private Sub dzien1_zadanie1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim factor As Double
-            ' The reference size is 1100 x 680. When both sides are smaller, the larger ratio is
-            ' used, e.g. 880 x 612 gives 0.8 and 0.9, so 0.9.
+            ' The reference size is 1100 x 680. When both sides are smaller, the smaller ratio is
+            ' used, e.g. 880 x 612 gives 0.8 and 0.9, so 0.8.
             If ((Me.Width < 1100) And (Me.Height < 680)) Then
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     factor = Me.Width / 1100
                 Else
                     factor = Me.Height / 680
