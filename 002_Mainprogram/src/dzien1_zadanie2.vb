@@ -70,6 +70,8 @@ Public Class dzien1_zadanie2
 		Timer2_ttik = 0
 		Panel3.Controls.Clear()
 		Panel6.Location = New Point(0, 0)
+		Panel3.Enabled = True
+		Me.Controls.Remove(panel_odpowiedzi2)
 		poziom = lewel
 		Label3.Text = poziom
 		liczbyLitery = _liczbyLitery
@@ -535,6 +537,9 @@ Public Class dzien1_zadanie2
 		If Not panel_odpowiedzi.Visible Then Exit Sub
 		panel_odpowiedzi.Visible = False
 		Panel3.Visible = False
+		For Each tabela As TableLayoutPanel In Panel3.Controls.OfType(Of TableLayoutPanel)().ToList()
+			tabela.Dispose()
+		Next
 		Panel3.Controls.Clear()
 		' Level is capped at 99. The score gains the new level, e.g. going 5 to 6 adds 6 points.
 		If poziom < 99 Then poziom += 1
@@ -570,6 +575,9 @@ Public Class dzien1_zadanie2
 		valey += 1
 
 		Panel3.Visible = False
+		For Each tabela As TableLayoutPanel In Panel3.Controls.OfType(Of TableLayoutPanel)().ToList()
+			tabela.Dispose()
+		Next
 		Panel3.Controls.Clear()
 		Label3.Text = poziom
 		' Adds tens digit + 1 + units digit of poziom, e.g. 23 gives 2+1+3 = 6, 7 gives 8, 20
