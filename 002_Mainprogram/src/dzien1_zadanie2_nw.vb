@@ -66,14 +66,14 @@ Public Class dzien1_zadanie2_nw
     End Sub
 
     ''' <summary>
-    ''' Below 1100 × 680 every control is scaled by one factor. With both sides short the larger
-    ''' ratio is used: 990 × 544 gives 0.9 and 0.8, so 0.9.
+    ''' Below 1100 × 680 every control is scaled by one factor. With both sides short the smaller
+    ''' ratio is used: 990 × 544 gives 0.9 and 0.8, so 0.8.
     ''' </summary>
     Private Sub dzien1_zadanie2_nw_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim skaleok As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If (Me.Width / 1100) >= (Me.Height / 680) Then
+                If (Me.Width / 1100) <= (Me.Height / 680) Then
                     skaleok = Me.Width / 1100
                 Else
                     skaleok = Me.Height / 680
@@ -255,9 +255,9 @@ Public Class dzien1_zadanie2_nw
             ' Only the first open host form in this order receives the score: dzien1 to dzien13,
             ' then losowe_treningi. With none of them open, only the end panel appears.
             If Application.OpenForms.OfType(Of dzien1)().Any Then
-                If PPW_cwiczenie1_nw.punkty > 0 Then
+                If Math.Floor(PPW_cwiczenie1_nw.punkty) > 0 Then
                     dzien1.punkty_suma += Math.Floor(PPW_cwiczenie1_nw.punkty)
-                    dzien1.ListaPunktow.Add(PPW_cwiczenie1_nw.punkty)
+                    dzien1.ListaPunktow.Add(Math.Floor(PPW_cwiczenie1_nw.punkty))
                     dzien1.Label3.Text = dzien1.punkty_suma
                     ' MaksymalnaIloscPkt is read before na_loadzie and na_exicie run for this
                     ' round; keep this order.
