@@ -434,7 +434,7 @@ Public Class dzien1_zadanie3
         panel_odpowiedzi.Visible = False
         Panel3.Visible = False
         ' The old words are removed before the next set is generated on the same panel.
-        Panel3.Controls.Clear()
+        usunSlowaZPanelu3()
         poziom += 1
         Label3.Text = poziom
         ' The points for the new level are added to the running total. Crossing a tens boundary
@@ -461,7 +461,7 @@ Public Class dzien1_zadanie3
 
         panel_odpowiedzi.Visible = False
         Panel3.Visible = False
-        Panel3.Controls.Clear()
+        usunSlowaZPanelu3()
         Label3.Text = poziom
         ' The level stays the same, so the same points are added again each round; for level 9
         ' that is 10 more every time.
@@ -477,6 +477,15 @@ Public Class dzien1_zadanie3
         Panel3.Visible = True
         Timer1.Start()
         Timer2.Start()
+    End Sub
+
+    Private Sub usunSlowaZPanelu3()                                  'usuwa i zwalnia stare kontrolki z panelu
+        Dim stare(Panel3.Controls.Count - 1) As Control
+        Panel3.Controls.CopyTo(stare, 0)
+        Panel3.Controls.Clear()
+        For Each c As Control In stare
+            If TypeOf c Is TableLayoutPanel Then c.Dispose()    'zasłonka zostaje, używa jej zaslonka_2
+        Next
     End Sub
 
     ''' <summary>
