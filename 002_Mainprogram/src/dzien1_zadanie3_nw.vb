@@ -80,15 +80,15 @@ Public Class dzien1_zadanie3_nw
 
 
     ''' <summary>
-    ''' Scales down from the 1100 x 680 design size. When both dimensions are short, the larger
-    ''' ratio wins: 880 x 646 gives 0.8 and 0.95, so 0.95.
+    ''' Scales down from the 1100 x 680 design size. When both dimensions are short, the smaller
+    ''' ratio wins: 880 x 646 gives 0.8 and 0.95, so 0.8.
     ''' </summary>
     Private Sub dzien1_zadanie2_nw_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim scale As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     scale = Me.Width / 1100
                 Else
                     scale = Me.Height / 680
@@ -297,6 +297,8 @@ Public Class dzien1_zadanie3_nw
             Panel6.Location = New Point(0, 0)
             Timer1.Stop()
             Timer2.Stop()
+            Timer3.Stop()
+            Timer5.Stop()
             ' Points are floored here and in every report below. Only the first matching open form
             ' gets the result, checked in the order dzien1 to dzien10, then losowe_treningi. If
             ' none is open, the points are only shown and the summary still appears.
