@@ -428,6 +428,9 @@ Public Class dzien1_zadanie4
     End Sub
     Public Sub Refresh_me()
         Panel3.Visible = False
+        For Each tabela As TableLayoutPanel In Panel3.Controls.OfType(Of TableLayoutPanel)().ToList()
+            tabela.Dispose()
+        Next
         Panel3.Controls.Clear()
 
         ' kontroler counts the rounds after the first. start shows round one, the next two calls
@@ -488,6 +491,8 @@ Public Class dzien1_zadanie4
     Private Sub ButtonNie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Under Mono the hidden answer buttons can still take a key press once the panel is gone.
         If Not panel_odpowiedzi.Visible Then Exit Sub
+        panel_odpowiedzi.Visible = False
+
         Label3.Text = poziom
         punkty += Math.Floor(poziom / 10) + 1 + poziom - (Math.Floor(poziom / 10) * 10)
         Label2.Text = punkty.ToString
