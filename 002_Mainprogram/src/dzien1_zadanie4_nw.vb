@@ -120,10 +120,10 @@ Public Class dzien1_zadanie4_nw
         If Me.Width < 1100 Or Me.Height < 680 Then
 
             Dim sizem As Double
-            ' When both sides are short, the larger ratio wins, so one side may still be too big.
-            ' Example: 990 × 544 gives 0.9 and 0.8, so 0.9 is used and the height becomes 612.
+            ' When both sides are short, the smaller ratio wins, so both sides fit.
+            ' Example: 990 × 544 gives 0.9 and 0.8, so 0.8 is used and the width becomes 880.
             If Me.Width < 1100 And Me.Height < 680 Then
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     sizem = Me.Width / 1100
                 Else
                     sizem = Me.Height / 680
