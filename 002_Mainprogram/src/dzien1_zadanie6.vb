@@ -63,6 +63,7 @@ Public Class dzien1_zadanie6
         ' poziomInfo restarts at 1, not at poz. It rises only when a correct answer leaves poziom
         ' above it.
         poziomInfo = 1
+        doczterech = 0
         ' Re-enables the dice area that the end of the previous round disabled.
         Panel3_nieRes.Enabled = True
         ' The first roll is always 3 dice, while later rolls use 2 + poziom. The two agree only
@@ -78,8 +79,8 @@ Public Class dzien1_zadanie6
         Timer2.Start()
     End Sub
     ''' <summary>
-    ''' Counts correct answers toward the next level. start does not reset it, so a count left from
-    ''' an earlier round carries over into the next one.
+    ''' Counts correct answers toward the next level. start resets it, so each round begins
+    ''' counting from zero.
     ''' </summary>
     Dim doczterech As Integer = 0
     ''' <summary>
@@ -93,7 +94,7 @@ Public Class dzien1_zadanie6
         For i = 0 To Kosci_sumowaniewpamieci_class.listaPC.Count - 1
             Kosci_sumowaniewpamieci_class.listaPC(i).Image = Nothing
         Next
-        dzien1.Panel3_nieRes.Focus()
+        Panel3_nieRes.Focus()
         createPanel()
     End Sub
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
@@ -767,6 +768,8 @@ Public Class dzien1_zadanie6
     ''' Stays True until createPanel has built the shared answer controls once.
     ''' </summary>
     Dim koncentrator As Boolean = True
+    Private _poprzedniPanel As Panel
+    Private sprawdzanieOdp As Boolean = False
     Private _label As New Label
     Private _textbox As New TextBox
     Private _button As New Button
@@ -835,6 +838,10 @@ Public Class dzien1_zadanie6
             _panel.Controls.Add(_labelOdp)
             _panel.Controls.Add(_labelOdp2)
         End If
+        If Not _poprzedniPanel Is Nothing Then
+            _poprzedniPanel.Dispose()
+        End If
+        _poprzedniPanel = _panel
         _panel.BringToFront()
         _textbox.Focus()
         _textbox.Select()
@@ -857,6 +864,10 @@ Public Class dzien1_zadanie6
     Private Sub Przycisnietoenter(sender As Object, e As KeyEventArgs)
         Select Case e.KeyCode
             Case Keys.Enter
+                If sprawdzanieOdp Then
+                    Exit Sub
+                End If
+                sprawdzanieOdp = True
                 If Not IsNumeric(_textbox.Text) Then
                     _textbox.BackColor = System.Drawing.Color.Tomato
                 Else
@@ -889,6 +900,7 @@ Public Class dzien1_zadanie6
                         refresh_me()
                     End If
                 End If
+                sprawdzanieOdp = False
         End Select
         ' This line sits outside the Select Case, so it runs on every key pressed in the box, not
         ' only Enter.
@@ -902,10 +914,10 @@ Public Class dzien1_zadanie6
     Private Sub dzien1_zadanie6_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim _pom As Double
-            ' When both sides are smaller, the larger ratio is used, which shrinks the layout
-            ' less. At 946 x 659 the ratios are 0.86 and 0.97, so 0.97 is used.
+            ' When both sides are smaller, the smaller ratio is used, so the layout fits both
+            ' sides. At 946 x 659 the ratios are 0.86 and 0.97, so 0.86 is used.
             If Me.Width < 1100 And Me.Height < 680 Then
-                If (Me.Width / 1100) >= (Me.Height / 680) Then
+                If (Me.Width / 1100) <= (Me.Height / 680) Then
                     _pom = Me.Width / 1100
                 Else
                     _pom = Me.Height / 680
