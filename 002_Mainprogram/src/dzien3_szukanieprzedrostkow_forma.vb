@@ -48,6 +48,12 @@ Public Class dzien3_szukanieprzedrostkow_forma
         ' The timer stops first so a previous run cannot keep counting. Both panels are re-enabled
         ' because the end of a game disables them. Points are reset in Button2_Click, not here.
         Timer1.Stop()
+        If pnlKoniec IsNot Nothing Then
+            pnlKoniec.Controls.Remove(panel_odpowiedzi2)
+            Me.Controls.Remove(pnlKoniec)
+            pnlKoniec.Dispose()
+            pnlKoniec = Nothing
+        End If
         licznik = 0
         licznikMin = 0
         Panel3_nieRes.Enabled = True
@@ -163,6 +169,7 @@ Public Class dzien3_szukanieprzedrostkow_forma
 
     Dim DzienneCwiczenia_class As New DzienneCwiczenia_class
     Dim panel_odpowiedzi2 As New Panel
+    Dim pnlKoniec As Panel
     Dim _label11 As New Label
     Dim _label22 As New Label
     Dim _label33 As New Label
@@ -170,6 +177,7 @@ Public Class dzien3_szukanieprzedrostkow_forma
     Private Sub createEndPanel(ByVal punkty As Integer)
         Panel7_nieRes.Enabled = False
         Dim pnl As New Panel
+        pnlKoniec = pnl
         With pnl
             .Dock = DockStyle.Fill
             .BackColor = Color.FromArgb(100, Color.Black)
@@ -457,12 +465,12 @@ Public Class dzien3_szukanieprzedrostkow_forma
     Private Sub dzien3_szukanieprzedrostkow_forma_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Scaling only shrinks, so a control of at least 1100 x 680 keeps its designed layout.
-        ' When both sides are smaller, the larger ratio wins: 990 x 544 gives 0.9 over 0.8. One
+        ' When both sides are smaller, the smaller ratio wins: 990 x 544 gives 0.8 over 0.9. One
         ' factor for both axes keeps proportions.
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim Dzielna As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     Dzielna = Me.Width / 1100
                 Else
                     Dzielna = Me.Height / 680
