@@ -73,7 +73,7 @@ Public Class dzien4_dopasowywanieSlow
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim koeficentSkalowania As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If (Me.Width / 1100) >= (Me.Height / 680) Then        'oblicznie skali
+                If (Me.Width / 1100) <= (Me.Height / 680) Then        'oblicznie skali
                     koeficentSkalowania = (Me.Width / 1100)
                 Else
                     koeficentSkalowania = (Me.Height / 680)
