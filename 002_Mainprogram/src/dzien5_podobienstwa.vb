@@ -88,7 +88,7 @@ Public Class dzien5_podobienstwa
             iloscwierszy = maksymalnaIloscWierwszy
         End If
 
-        Label1.Text = ili_w.ToString + " wierszy i " + ili_k.ToString + " kolumny."
+        Label1.Text = iloscwierszy.ToString + " wierszy i " + ilosckolumn.ToString + " kolumny."
         Dim parzysta As Boolean = True
         ' A checked box passes parzysta = False to WygenerujPlansze.
         If CheckBox1.Checked = True Then
@@ -112,9 +112,9 @@ Public Class dzien5_podobienstwa
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim wspolczynnik_zmiany_rozmiaru As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                ' When both sides are too small, the larger ratio is used. For example, 880 x 612
-                ' gives 0.8 and 0.9, so the factor is 0.9.
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                ' When both sides are too small, the smaller ratio is used. For example, 880 x 612
+                ' gives 0.8 and 0.9, so the factor is 0.8.
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     wspolczynnik_zmiany_rozmiaru = Me.Width / 1100
                 Else
                     wspolczynnik_zmiany_rozmiaru = Me.Height / 680
@@ -168,7 +168,7 @@ Public Class dzien5_podobienstwa
         Else
             iloscwierszy = maksymalnaIloscWierwszy
         End If
-        Me.Label1.Text = ili_w.ToString + " wierszy i " + ili_k.ToString + " kolumny."
+        Me.Label1.Text = iloscwierszy.ToString + " wierszy i " + ilosckolumn.ToString + " kolumny."
         Dim parzysta As Boolean = True
         If CheckBox1.Checked = True Then
             parzysta = False
