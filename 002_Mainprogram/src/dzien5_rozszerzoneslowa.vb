@@ -52,6 +52,9 @@ Public Class dzien5_rozszerzoneslowa
 
     Public Sub Start(ByVal lewel As Integer)
 
+        For Each tabela As TableLayoutPanel In Me.Panel3_nieRes.Controls.OfType(Of TableLayoutPanel)().ToList()
+            tabela.Dispose()
+        Next
         Me.Panel3_nieRes.Controls.Clear()
         Me.Panel3_nieRes.Enabled = True
         Me.Label5.Text = "0"
@@ -104,6 +107,9 @@ Public Class dzien5_rozszerzoneslowa
     Public Sub refresf_pan(ByVal szeroko As Boolean)
 
         Me.Panel3_nieRes.Visible = False
+        For Each tabela As TableLayoutPanel In Me.Panel3_nieRes.Controls.OfType(Of TableLayoutPanel)().ToList()
+            tabela.Dispose()
+        Next
         Me.Panel3_nieRes.Controls.Clear()
         If szeroko = True Then
             poziom += 1
@@ -241,12 +247,12 @@ Public Class dzien5_rozszerzoneslowa
 
     Private Sub dzien5_rozszerzoneslowa_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The layout is designed for 1100x680 and is only ever scaled down. For 880x600, both
-        ' sides are smaller, and the larger ratio wins: 600/680 ≈ 0.88 over 0.8.
+        ' sides are smaller, and the smaller ratio wins: 880/1100 = 0.8 over 0.88.
         If Me.Width < 1100 Or Me.Height < 680 Then
 
             Dim proporcja As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If (Me.Width / 1100) >= (Me.Height / 680) Then
+                If (Me.Width / 1100) <= (Me.Height / 680) Then
                     proporcja = Me.Width / 1100
                 Else
                     proporcja = Me.Height / 680
