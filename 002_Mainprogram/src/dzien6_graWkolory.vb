@@ -98,12 +98,12 @@ Public Class dzien6_graWkolory
 
     Private Sub dzien6_graWkolory_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        ' Design size is 1100x680. When both sides are smaller, the larger of the two ratios is
-        ' used. For example, 990x544 gives 0.9 and 0.8, so the scale is 0.9.
+        ' Design size is 1100x680. When both sides are smaller, the smaller of the two ratios is
+        ' used. For example, 990x544 gives 0.9 and 0.8, so the scale is 0.8.
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim scale As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     scale = Me.Width / 1100
                 Else
                     scale = Me.Height / 680
@@ -317,6 +317,11 @@ Public Class dzien6_graWkolory
         End If
     End Sub
     Sub podswietlenieKoloru(ByVal numerKoloru As Integer)
+        ' A square still waiting for Timer2 is dimmed now, and Timer2 is stopped so the next Start restarts it.
+        If Timer2.Enabled Then
+            zgaszenieKoloru(wybranykwadrat)
+            Timer2.Stop()
+        End If
         Select Case numerKoloru
             Case 1
                 My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\data\sounds\g2\1.wav")
