@@ -58,7 +58,14 @@ Public Class generuj_siatke
             g.DrawLine(blackPen2, Convert.ToInt32(pc.Width / 4), 0, Convert.ToInt32(pc.Width / 4), pc.Height)
 
 
+            g.Dispose()
+            blackPen.Dispose()
+            blackPen2.Dispose()
+            blackPen3.Dispose()
+
+            Dim staryObraz As Image = pc.Image
             pc.Image = bitMap
+            If staryObraz IsNot Nothing Then staryObraz.Dispose()
 
         Catch
             MsgBox("clsBorder.DrawInPicture Error")
