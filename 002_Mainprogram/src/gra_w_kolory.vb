@@ -39,12 +39,12 @@ Public Class gra_w_kolory
 
 
         ' When the form is smaller than the 1100x680 reference, one factor scales both axes so
-        ' proportions are kept. If both sides are smaller, the larger ratio is used. For example,
-        ' 1000x600 gives 0.909 and 0.882, and 0.909 is chosen.
+        ' proportions are kept. If both sides are smaller, the smaller ratio is used. For example,
+        ' 1000x600 gives 0.909 and 0.882, and 0.882 is chosen.
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim zIDx As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If Me.Width / 1100 >= Me.Height / 680 Then zIDx = Me.Width / 1100 Else zIDx = Me.Height / 680
+                If Me.Width / 1100 <= Me.Height / 680 Then zIDx = Me.Width / 1100 Else zIDx = Me.Height / 680
             Else
                 If Me.Width < 1100 Then
                     zIDx = Me.Width / 1100
@@ -353,8 +353,8 @@ Public Class gra_w_kolory
 
     ''' <summary>
     ''' The numpad keys mirror the grid: NumPad7 is square 1 (top left) and NumPad3 is square 9
-    ''' (bottom right). Every key, numpad or not, returns True here, so no child control gets normal
-    ''' key processing. Keys reach the form only through the OnKeyDown call.
+    ''' (bottom right). Numpad keys return True here, so no child control gets them. Other keys are
+    ''' passed to OnKeyDown and then to the normal key processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.NumPad1 Or keyData = Keys.NumPad2 Or keyData = Keys.NumPad3 Or keyData = Keys.NumPad4 Or keyData = Keys.NumPad5 Or keyData = Keys.NumPad6 Or keyData = Keys.NumPad7 Or keyData = Keys.NumPad8 Or keyData = Keys.NumPad9 Then
@@ -452,7 +452,7 @@ Public Class gra_w_kolory
             End Select
         Else
             Me.OnKeyDown(New KeyEventArgs(keyData))
-            Return True
+            Return MyBase.ProcessCmdKey(msg, keyData)
         End If
     End Function
 
