@@ -52,12 +52,10 @@ Public Class kolejnosc_zapamietywanie_class
                     ' A candidate is rejected as soon as it collides with any placed square.
                     ' stopka counts the squares it clears, so it is accepted only when it clears
                     ' all of them.
-                    If Not (listaX(x) - 70 <= tempX And listaX(x) + 70 >= tempX) Then
-                        If Not InRange(tempY, listaY(x) - 70, listaY(x) - 70) Then
-                            stopka += 1
-                        Else
-                            kolizjaX += 1 : Exit For
-                        End If
+                    If Not (listaX(x) - 75 <= tempX And listaX(x) + 75 >= tempX) Then
+                        stopka += 1
+                    ElseIf Not InRange(tempY, listaY(x) + 75, listaY(x) - 75) Then
+                        stopka += 1
                     Else
                         kolizjaX += 1 : Exit For
                     End If
@@ -276,7 +274,7 @@ Public Class kolejnosc_zapamietywanie_class
     Public Const TWO_THIRDS As Double = 2 / 3                        ' Equals 2/3.
     Public Const ONE_SIXTH As Double = 1 / 6                         ' Equals 1/6.
     Public Const COS_PI_3 As Double = 0.86602540378443864676372317   ' Equals Sin(PI/3) or 1/2*Sqrt(3), the height of a unitary equilateral triangle.
-    Public Const SIN_2PI_3 As Double = 0.03654595
+    Public Const SIN_2PI_3 As Double = COS_PI_3
     Public Const CIRCLE_ALPHA As Double = 0.5522847498307935         ' Equals 4*(Sqrt(2) - 1)/3, useful to approximate a circle using 4 bezier curves.
 
     Public Const ONN As Boolean = True                               ' Used to simplify rendering options activation.
