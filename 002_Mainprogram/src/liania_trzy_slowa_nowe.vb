@@ -87,10 +87,13 @@ Public Class liania_trzy_slowa_nowe
   ''' </summary>
   Public Sub Start(ByVal lewel As Integer, ByVal _liczbyLitery As Integer)
     Timer1.Stop()
+    Panel6.Location = New Point(0, 0)
+    Panel3_nieRes.Enabled = True
     poziom = lewel
     slowaLiterowe = _liczbyLitery
     LiniaTrzySlowa_nm.generujIloscWierszy(poziom)
     licznik = 0
+    niepoprawne = 0
     pytanieczyzwiekszycPoziom = False
     trzyWielkosci = 0
 
@@ -305,6 +308,10 @@ Public Class liania_trzy_slowa_nowe
 
       Timer1.Stop()
       Timer2.Stop()
+      Timer2_ttik = 0
+      Timer3.Stop()
+      Timer4.Stop()
+      Timer5.Stop()
 
       Label2.Text = Math.Floor(LiniaTrzySlowa_nm.punkty).ToString
       PrzydzielPunkty(Math.Floor(LiniaTrzySlowa_nm.punkty))
@@ -469,6 +476,7 @@ Public Class liania_trzy_slowa_nowe
 
     Label3.Text = poziom.ToString
     LiniaTrzySlowa_nm.generujIloscWierszy(poziom)
+    Panel3_nieRes.Enabled = True
 
     Panel2_nieRes.BackColor = Color.FromArgb(CType(CType(105, Byte), Integer), CType(CType(184, Byte), Integer), CType(CType(255, Byte), Integer))
     licznik = 0
@@ -509,6 +517,7 @@ Public Class liania_trzy_slowa_nowe
     TextBox1_nieRes.Text = ""
     TextBox1_nieRes.BackColor = Color.White
     LiniaTrzySlowa_nm.generujIloscWierszy(poziom)
+    Panel3_nieRes.Enabled = True
 
     Panel2_nieRes.BackColor = Color.FromArgb(CType(CType(105, Byte), Integer), CType(CType(184, Byte), Integer), CType(CType(255, Byte), Integer))
     licznik = 0
