@@ -56,6 +56,8 @@ Public Class literyWdwuchWierszach
     Public Sub start(ByVal lewel As Integer, ByVal rodzaj As Boolean)
         Timer1.Stop()
         Timer2.Stop()
+        Timer2_ttik = 0
+        Controls.Remove(panel_odpowiedzi2)
         Panel3.Enabled = True
         poziom = lewel
         Panel3.Controls.Clear()
@@ -227,6 +229,7 @@ Public Class literyWdwuchWierszach
     End Sub
 
     Private Sub ButtonTak_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        panel_odpowiedzi.Visible = False
         Timer1.Start()
         Panel3.Visible = False
         Panel3.Controls.Clear()
@@ -256,6 +259,7 @@ Public Class literyWdwuchWierszach
             valey = 0
         End If
         valey += 1
+        panel_odpowiedzi.Visible = False
         Timer1.Start()
         Panel3.Visible = False
         Panel3.Controls.Clear()
