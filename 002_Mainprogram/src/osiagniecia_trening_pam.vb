@@ -33,6 +33,7 @@ Public Class osiagniecia_trening_pam
         DataGridView2.Rows.Clear()
         DataGridView8.Rows.Clear()
         DataGridView9.Rows.Clear()
+        DataGridView1.Rows.Clear()
         ' Reset the total so that loading the control again does not add onto the previous sum.
         _mojaliczbapktmaximum = 0
 
