@@ -43,6 +43,7 @@ Public Class osiagniecia_trening_pracztek
         DataGridView4.Rows.Clear()
         DataGridView5.Rows.Clear()
         DataGridView12.Rows.Clear()
+        DataGridView1.Rows.Clear()
         ' The total must start from zero here, or a second Load would add every best score again.
         _mojaliczbapktmaximum = 0
         ' PzT_cwiczenie2
