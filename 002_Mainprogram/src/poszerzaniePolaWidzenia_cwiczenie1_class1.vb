@@ -11,6 +11,8 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class1
     Dim slowoR As New List(Of String)
 
     Dim randomNum As New Random
+    Dim czcionkaTekst As New Font("Arial", 14.25, FontStyle.Bold)
+    Dim czcionkaKropka As New Font("Arial", 12, FontStyle.Bold)
 
 
     ''' <summary>
@@ -23,6 +25,9 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class1
 
 
         Dim table As New TableLayoutPanel
+        For Each stara As TableLayoutPanel In _panel.Controls.OfType(Of TableLayoutPanel)().ToList()
+            stara.Dispose()
+        Next
         _panel.Controls.Clear()
         Dim panelWys As Integer = _panel.Height
         Dim ile As Integer
@@ -67,7 +72,7 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class1
         If poszer > 5 Then
             ' The width never exceeds the parent width less 100 px. E.g. level 61 gives 7
             ' characters and remainder 1, so the width is 200 + 6*10*2 + 61 = 381.
-            If 200 + (25 + (poziom)) * (poziom + 1) > widSzer Then
+            If 200 + (poszer - 1) * 10 * (poziom + 1) + poziomOryginal > widSzer Then
                 _panel.Width = widSzer - 100
             Else
                 _panel.Width = 200 + (poszer - 1) * 10 * (poziom + 1) + poziomOryginal
@@ -129,8 +134,8 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class1
                 Dim l1 As Integer
 
                 For i2 As Integer = 0 To poszer - 1
-                    ' The upper bound is exclusive, so the digits are 0 to 8.
-                    l1 = randomNum.Next(0, 9)
+                    ' The upper bound is exclusive, so Next(0, 10) gives the digits 0 to 9.
+                    l1 = randomNum.Next(0, 10)
                     wyraL &= Convert.ToString(l1)
                 Next
 
@@ -142,7 +147,7 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class1
                 Dim l2 As Integer
                 ' losowanie cyfr dla słowa o ilości naraksów 
                 For i2 As Integer = 0 To poszer - 1
-                    l2 = randomNum.Next(0, 9)
+                    l2 = randomNum.Next(0, 10)
                     wyraR &= Convert.ToString(l2)
                 Next
                 listaR.Add(wyraR)
@@ -166,7 +171,7 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class1
                 ' Left text sits at the left edge and right text at the right edge, so the panel
                 ' width sets how far both are from the dot.
                 .TextAlign = ContentAlignment.MiddleLeft
-                .Font = New Font("Arial", 14.25, FontStyle.Bold)
+                .Font = czcionkaTekst
             End With
             table.Controls.Add(l1, 0, i)
 
@@ -174,7 +179,7 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class1
                 .Visible = True
                 .Text = "•"
                 .TextAlign = ContentAlignment.MiddleCenter
-                .Font = New Font("Arial", 12, FontStyle.Bold)
+                .Font = czcionkaKropka
                 .Margin = (New System.Windows.Forms.Padding(0, 0, 0, 0))
                 .Dock = DockStyle.Fill
             End With
@@ -193,7 +198,7 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class1
 
                 .Visible = True
                 .TextAlign = ContentAlignment.MiddleRight
-                .Font = New Font("Arial", 14.25, FontStyle.Bold)
+                .Font = czcionkaTekst
             End With
             table.Controls.Add(l2, 2, i)
 
