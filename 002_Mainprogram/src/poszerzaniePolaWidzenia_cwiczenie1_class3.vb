@@ -25,7 +25,7 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class3
 
         table.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 50))
         table.Margin = New Padding(0, 0, 0, 0)
-        For J = 0 To WielkoscP
+        For J = 0 To WielkoscP - 1
             table.RowStyles.Add(New RowStyle(SizeType.Absolute, wysKomurki))
         Next
         ' This filler row takes the leftover height, so character rows keep their fixed height of
@@ -65,8 +65,8 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class3
                 Else
                     Dim cyfra As String = ""
                     For J = 0 To i
-                        ' Next(0, 9) yields digits 0 to 8.
-                        cyfra &= Convert.ToString(randomNum.Next(0, 9))
+                        ' Next(0, 10) yields digits 0 to 9.
+                        cyfra &= Convert.ToString(randomNum.Next(0, 10))
                     Next
 
                     .Text &= cyfra
@@ -121,7 +121,7 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class3
                 Else
                     Dim cyfra As String = ""
                     For J = 0 To i
-                        cyfra &= Convert.ToString(randomNum.Next(0, 9))
+                        cyfra &= Convert.ToString(randomNum.Next(0, 10))
                     Next
 
                     .Text = cyfra
