@@ -6,7 +6,17 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class4
 
 	Public Sub generujIloscWierszy(ByRef _panel As Panel, wysKomurki As Integer, rodzaj As Integer, poziom As Integer, szerokosc As Integer, ByRef tb As Panel)
 
+        Dim stare(_panel.Controls.Count - 1) As Control
+        _panel.Controls.CopyTo(stare, 0)
         _panel.Controls.Clear()
+        For Each stary As Control In stare
+            If TypeOf stary Is TableLayoutPanel Then
+                For Each lbl As Control In stary.Controls
+                    If TypeOf lbl Is Label Then lbl.Font.Dispose()
+                Next
+            End If
+            stary.Dispose()
+        Next
 		Dim wysokosc As Integer = _panel.Height
 		Dim tableLayoutPanel As New TableLayoutPanel
 		Dim fullPoziom As Integer
@@ -84,12 +94,12 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class4
 			For i As Integer = 0 To fullPoziom - 1
 				Dim zal As String = ""
 	            For j As Integer = 0 To pog - 1
-	                zal &= Convert.ToString(randomNum.Next(0, 9))
+	                zal &= Convert.ToString(randomNum.Next(0, 10))
 	            Next
 	            listaL.Add(zal)
 	            zal = ""
 	            For j As Integer = 0 To pog - 1
-	                zal &= Convert.ToString(randomNum.Next(0, 9))
+	                zal &= Convert.ToString(randomNum.Next(0, 10))
 	            Next
 	            listaR.Add(zal)
 			Next
