@@ -11,6 +11,8 @@ Public Class poszerzanie_pola_widzenia_tekst_z_linia_Class
 
     Dim randomNum As New Random
 
+    Dim czcionka As New Font("Arial", 14.25, FontStyle.Bold)
+
     ''' <summary>
     ''' Rebuilds the panel contents. szerokosc picks the difficulty level for the word lists (1 to
     ''' 15; any other value uses the level-15 lists). wysKomurki is the fixed row height in pixels
@@ -19,6 +21,7 @@ Public Class poszerzanie_pola_widzenia_tekst_z_linia_Class
     Public Sub generujIloscWierszy(ByRef _panel As Panel, wysKomurki As Integer, szerokosc As Integer)
 
         ' Clearing first stops repeated calls from stacking one table on top of another.
+        zwolnijTabele(_panel)
         _panel.Controls.Clear()
 
         ' At level n the three rows draw from three consecutive lists, e.g. level 1 uses listaA,
@@ -92,7 +95,7 @@ Public Class poszerzanie_pola_widzenia_tekst_z_linia_Class
 
                     .Visible = True
                     .TextAlign = ContentAlignment.MiddleCenter
-                    .Font = New Font("Arial", 14.25, FontStyle.Bold)
+                    .Font = czcionka
 
                     .Margin = New Padding(0, 0, 0, 0)
                 End With
@@ -109,6 +112,8 @@ Public Class poszerzanie_pola_widzenia_tekst_z_linia_Class
                 pen = New Pen(Color.Red, 2)
 
                 graphic.DrawLine(pen, 15, 0, 15, 30)
+                pen.Dispose()
+                graphic.Dispose()
 
                 label.Image = imageNumbers
                 label.ImageAlign = ContentAlignment.MiddleCenter
@@ -122,6 +127,15 @@ Public Class poszerzanie_pola_widzenia_tekst_z_linia_Class
 
         _panel.Controls.Add(TableLayoutPanel1)
 
+    End Sub
+
+    Private Sub zwolnijTabele(_panel As Panel)
+        For Each tabela As TableLayoutPanel In _panel.Controls.OfType(Of TableLayoutPanel)().ToList()
+            For Each etykieta As Label In tabela.Controls.OfType(Of Label)().ToList()
+                If etykieta.Image IsNot Nothing Then etykieta.Image.Dispose()
+            Next
+            tabela.Dispose()
+        Next
     End Sub
 
     ''' <summary>
