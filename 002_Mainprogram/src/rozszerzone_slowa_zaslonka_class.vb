@@ -78,7 +78,7 @@ Public Class rozszerzone_slowa_zaslonka_class
         migotek.BringToFront()
 
 
-        Dim P As New Label
+        Dim P As New Label With {.Text = "Punkty:", .Dock = DockStyle.Fill, .TextAlign = ContentAlignment.TopRight}
 
         ' Handlers are attached only here, on the first call, so later rounds do not run
         ' Button_Click twice per click.
@@ -187,6 +187,7 @@ Public Class rozszerzone_slowa_zaslonka_class
 
                         tester = True
                         M.Enabled = False
+                        T.Enabled = False
                         L.Text = ""
                         polozenieWiersza = -1
 
