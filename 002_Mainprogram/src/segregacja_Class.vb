@@ -42,6 +42,11 @@ Public Class segregacja_Class
     ''' </summary>
     Sub GenerujPlansze(ByRef _Panel As Panel, ByRef _labelFormy As Label, ByVal WielkoscPlanszy As Integer, ByVal los As Boolean)
 
+        For Each staryZnak As Label In _Panel.Controls.OfType(Of Label)().ToList()
+            Dim staraCzcionka As Font = staryZnak.Font
+            staryZnak.Dispose()
+            If staraCzcionka IsNot _Panel.Font Then staraCzcionka.Dispose()
+        Next
         _Panel.Controls.Clear() 'czyscimy panel z poprzednich znakow powstalych po wykonaniu procedury
         _listaWylosowanychLiter.Clear() 'czyscimy liste z cyframi
         _lewel = WielkoscPlanszy ' ustalamy poziom trudnosci
