@@ -25,6 +25,13 @@ Public Class skladanyTekst_cwiczeni2_class
     Sub kreatorStrony(ByRef _panel As Panel)
         wybraneslowo = ""
 
+        For Each wiersz As List(Of Label) In listaLabelilewe.Concat(listaLabeliprawe).Concat(listaLabeliwlini)
+            For Each stary As Label In wiersz
+                Dim staraCzcionka As Font = stary.Font
+                stary.Dispose()
+                staraCzcionka.Dispose()
+            Next
+        Next
         listaLabelilewe.Clear()
         listaLabeliprawe.Clear()
         listaLabeliwlini.Clear()
@@ -46,7 +53,7 @@ Public Class skladanyTekst_cwiczeni2_class
             Dim iloscszerokosci As Double = 0
             Dim iloscszerokosci2 As Double = 0
 
-            If index < listaSlow.Count() - 1 Then
+            If index < listaSlow.Count() Then
 
             Else
                 Exit Sub
@@ -66,7 +73,7 @@ Public Class skladanyTekst_cwiczeni2_class
                 ' A word is added while the width so far is within the limit, so the last word of
                 ' a block may reach past it.
                 While iloscszerokosci <= szrokoscstrony
-                    If (index < listaSlow.Count - 1) Then
+                    If (index < listaSlow.Count) Then
                     Else
                         Exit While
                     End If
@@ -93,7 +100,7 @@ Public Class skladanyTekst_cwiczeni2_class
                 Me.listaLabelilewe.Add(listaLabelilewe)
 
                 While iloscszerokosci2 <= szrokoscstrony
-                    If (index < listaSlow.Count - 1) Then
+                    If (index < listaSlow.Count) Then
                     Else
                         Exit While
                     End If
@@ -125,7 +132,7 @@ Public Class skladanyTekst_cwiczeni2_class
             Else
 
                 While iloscszerokosci <= _panel.Width
-                    If (index < listaSlow.Count() - 1) Then
+                    If (index < listaSlow.Count()) Then
                     Else
                         Exit While
                     End If
