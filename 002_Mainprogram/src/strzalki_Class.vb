@@ -65,6 +65,9 @@ Public Class strzalki_Class
         panus4.Visible = False
 
         labelpubliczny = lab
+        For Each stary As Panel In listapaneliDopojawienia
+            stary.Dispose()
+        Next
         listapaneliDopojawienia.Clear()
         aktualnylewl = lewel
         panel1 = pan1
@@ -322,6 +325,7 @@ Public Class strzalki_Class
 
                 End If
                 ' The next board appears after 400 ms.
+                blokada = False
                 Timer1.Start()
             End If
         End If
@@ -369,6 +373,7 @@ Public Class strzalki_Class
                     wybranypanel.BackColor = Color.Red
                     pan.Controls.Add(panus2)
                 End If
+                blokada = False
                 Timer1.Start()
             End If
         End If
@@ -420,6 +425,7 @@ Public Class strzalki_Class
 
                     wybranypanel.BackColor = Color.Red
                 End If
+                blokada = False
                 Timer1.Start()
             End If
         End If
@@ -471,6 +477,7 @@ Public Class strzalki_Class
                     wybranypanel.BackColor = Color.Red
 
                 End If
+                blokada = False
                 Timer1.Start()
             End If
         End If
