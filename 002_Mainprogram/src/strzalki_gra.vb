@@ -54,11 +54,11 @@ Public Class Strzalki_gra
 
     Private Sub strzalki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The layout is designed for 1100x680 and is only ever scaled down. When both sides are
-        ' short, the larger ratio wins: 880x612 gives 0.8 against 0.9, so skala is 0.9.
+        ' short, the smaller ratio wins: 880x612 gives 0.8 against 0.9, so skala is 0.8.
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim skala As Double
             If (Me.Width < 1100 And Me.Height < 680) Then
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     skala = Me.Width / 1100
                 Else
                     skala = Me.Height / 680
@@ -136,8 +136,8 @@ Public Class Strzalki_gra
     End Sub
 
     ''' <summary>
-    ''' Arrow keys are caught here because they would otherwise move focus. Every key returns True,
-    ''' so no key reaches default processing.
+    ''' Arrow keys are caught here because they would otherwise move focus. Other keys are passed to
+    ''' OnKeyDown and then to the normal key processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         If keyData = Keys.Right Or keyData = Keys.Left Or
@@ -162,7 +162,7 @@ Public Class Strzalki_gra
             End Select
         Else
             Me.OnKeyDown(New KeyEventArgs(keyData))
-            Return True
+            Return MyBase.ProcessCmdKey(msg, keyData)
         End If
     End Function
 
@@ -192,7 +192,6 @@ Public Class Strzalki_gra
             Timer1.Stop()
             Panel7.Enabled = False
             koniecGry(CInt(Math.Floor(strzalki_Class.punkty)))
-            createEndPanel()
             Panel3.Enabled = False
             Panel4.Enabled = False
             Panel5.Enabled = False
