@@ -119,8 +119,8 @@ Public Class szukanieSlowvb
             Dim ilosc_prostokątówY_available As Integer
             ' Integer "/" yields a Double in VB, which is floored and then stored as an Integer.
             ' For example, a 650x460 panel gives 10 columns and 20 rows.
-            ilosc_prostokątówX_available = Math.Floor(losowe_treningi.PracaZtekstem_szukanieSlow.Panel4.Width / 65)
-            ilosc_prostokątówY_available = Math.Floor(losowe_treningi.PracaZtekstem_szukanieSlow.Panel4.Height / 23)
+            ilosc_prostokątówX_available = Math.Floor(losowe_treningi.PracaZtekstem_szukanieSlow.Panel7_nieRes.Width / 65)
+            ilosc_prostokątówY_available = Math.Floor(losowe_treningi.PracaZtekstem_szukanieSlow.Panel7_nieRes.Height / 23)
             ' With 10x20 cells this is 200 - 50 = 150. If fewer than 50 cells fit, the result is
             ' negative.
             liczbaprostLacznie = (ilosc_prostokątówX_available * ilosc_prostokątówY_available) - 50
@@ -132,10 +132,10 @@ Public Class szukanieSlowvb
             ' The exercise control is hosted in Panel3_nieRes before Start is called on it.
             losowe_treningi.Panel3_nieRes.Controls.Add(losowe_treningi.PracaZtekstem_szukanieSlow)
 
-            ' Starts one level below poziommax and never below 1. For example, 5 gives Start(4),
-            ' while 0 or 1 gives Start(1).
+            ' Starts one level below poziommax, at most maksymalnyPoziom, and never below 1. For
+            ' example, 5 gives Start(4) when the panel fits it, while 0 or 1 gives Start(1).
             If poziommax > 1 Then
-                losowe_treningi.PracaZtekstem_szukanieSlow.Start(poziommax - 1)
+                losowe_treningi.PracaZtekstem_szukanieSlow.Start(Math.Max(1, Math.Min(poziommax - 1, maksymalnyPoziom)))
             Else
                 losowe_treningi.PracaZtekstem_szukanieSlow.Start(1)
             End If
