@@ -67,10 +67,11 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien1
 
 
     ''' <summary>
-    ''' Two-answer groups get no preselected radio from Losowanko. If neither is checked, no branch
-    ''' runs and the question is locked without being counted.
+    ''' Two-answer groups get no preselected radio from Losowanko. If neither is checked, the check
+    ''' does nothing and the question stays open.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not RadioButton6.Checked AndAlso Not RadioButton5.Checked Then Return
         GroupBox2.Enabled = False
         If RadioButton6.Checked = True Then
             RadioButton6.BackColor = Color.LightGreen
@@ -326,6 +327,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien1
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        If Not RadioButton38.Checked AndAlso Not RadioButton39.Checked Then Return
         GroupBox13.Enabled = False
         If RadioButton38.Checked = True Then
             RadioButton38.BackColor = Color.LightGreen
@@ -342,6 +344,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien1
     End Sub
 
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+        If Not RadioButton47.Checked AndAlso Not RadioButton48.Checked Then Return
         GroupBox16.Enabled = False
         If RadioButton47.Checked = True Then
             RadioButton47.BackColor = Color.LightGreen
@@ -358,6 +361,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien1
     End Sub
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
+        If Not RadioButton44.Checked AndAlso Not RadioButton45.Checked Then Return
         GroupBox15.Enabled = False
         If RadioButton44.Checked = True Then
             RadioButton44.BackColor = Color.LightGreen
@@ -496,7 +500,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien1
 
     ''' <summary>
     ''' This asks on every exit, whatever the number of answered questions. Yes closes the text form
-    ''' and this one.
+    ''' and this one, and unlocks the main window.
     ''' </summary>
     Private Sub PictureBox3_Click_1(sender As Object, e As EventArgs) Handles PictureBox3.Click
 
@@ -507,6 +511,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien1
 
             Szybkosc_czytania_tydzien1.Close()
             Me.Close()
+            Forma_podstawowa.odblokuj()
 
         End If
     End Sub
