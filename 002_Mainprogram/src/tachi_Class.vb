@@ -139,6 +139,11 @@ Public Class tachi_Class
                     End If
 
                 Next
+
+                If slowo.Length > 0 Then
+                    listaSlow.Add(slowo)
+                    slowo = ""
+                End If
             End If
         End If
     End Sub
