@@ -29,7 +29,11 @@ Public Class techniki_pamieciowe_kwadraty_class
 
         'czyszczenie poprzedniego stworzonego widoku
         _panel.Controls.Clear()
+        Dim stareKontrolki As List(Of Control) = _TableLayoutPanel.Controls.OfType(Of Control)().ToList()
         _TableLayoutPanel.Controls.Clear()
+        For Each staraKontrolka As Control In stareKontrolki
+            ZwolnijKontrolke(staraKontrolka)
+        Next
         _TableLayoutPanel.ColumnStyles.Clear()
         _TableLayoutPanel.RowStyles.Clear()
 
@@ -425,6 +429,14 @@ Public Class techniki_pamieciowe_kwadraty_class
             koloratunkowe = 0
         End If
 
+    End Sub
+    Private Sub ZwolnijKontrolke(ByVal c As Control)
+        Dim f As Font = If(TypeOf c Is Label OrElse TypeOf c Is TextBox, c.Font, Nothing)
+        For Each dziecko As Control In c.Controls.OfType(Of Control)().ToList()
+            ZwolnijKontrolke(dziecko)
+        Next
+        c.Dispose()
+        If f IsNot Nothing Then f.Dispose()
     End Sub
     Private Sub checker(ByVal punkty As Integer)
         ' The final points go to the first open form in this order; if none is open, nothing
