@@ -40,6 +40,9 @@ Public Class ukladanka_Class
     Dim publicloc2 As Integer
 
     Sub Stworzplansze(ByRef pan1 As Panel, ByRef pan3 As Panel, ByRef pan_1 As Panel, ByRef pan_2 As Panel, ByRef pan_3 As Panel, ByRef pan_4 As Panel, ByRef pan_11 As Panel, ByRef pan_21 As Panel, ByRef pan_31 As Panel, ByRef pan_41 As Panel, ByVal poziom As Integer, ByRef duch_1 As Panel, ByRef duch_2 As Panel, ByRef duch_3 As Panel, ByRef duch_4 As Panel, proc As Double, ByRef lab1 As Label, ByRef lab2 As Label)
+        For i = pan1.Controls.Count - 1 To 0 Step -1
+            pan1.Controls(i).Dispose()
+        Next
         pan1.Controls.Clear()
         punkty = 0
         ruch = 0
@@ -144,6 +147,12 @@ Public Class ukladanka_Class
                 Exit For
             End If
         Next
+
+        If Timer1.Enabled Then
+            pan_leave(sender, e)
+            licznik = 255
+            Timer1_Tick(Timer1, EventArgs.Empty)
+        End If
 
         ok = sprawdxCzyMozna(x, y)
 
@@ -282,6 +291,7 @@ Public Class ukladanka_Class
         If (poz > 5) Then
             ListaKolorow.Add(Color.FromArgb(239, 150, 144))
         End If
+        ListaKolorow = ListaKolorow.OrderBy(Function(c) random.Next()).ToList()
 
 
         Dim bools As New List(Of Boolean)
