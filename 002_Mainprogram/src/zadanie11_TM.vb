@@ -34,8 +34,8 @@ Public Class zadanie11_TM
             font2 = _font1
             font3 = __font
         Else
-            Dim _font1 As New Font("Arila", 68)
-            Dim __font As New Font("Arila", 50)
+            Dim _font1 As New Font("Arial", 68)
+            Dim __font As New Font("Arial", 50)
             odp1.Font = _font1
             odp2.Font = _font1
             odp3.Font = _font1
@@ -50,6 +50,10 @@ Public Class zadanie11_TM
     ''' label through its Name and its Click handler.
     ''' </summary>
     Sub generujIloscWierszy(ByRef odp1 As Label, ByRef odp2 As Label, ByRef odp3 As Label, ByVal poziomTrudnosci As Integer, ByRef _label1 As Label, ByRef _label2 As Label, ByRef _label3 As Label, ByRef _label4 As Label)
+        odlaczHandlery(_label1)
+        odlaczHandlery(_label2)
+        odlaczHandlery(_label3)
+        odlaczHandlery(_label4)
         AddHandler _label2.MouseEnter, AddressOf mouseEnterGlow
         AddHandler _label2.MouseLeave, AddressOf mouseleaveGlow
         AddHandler _label1.MouseEnter, AddressOf mouseEnterGlow
@@ -166,9 +170,9 @@ Public Class zadanie11_TM
             odp3.Text = _cyfra2.ToString & " = " & (_cyfra1 * _cyfra2).ToString
             wynik = (_cyfra1 * _cyfra2)
 
-            ' (a * b) / a equals b, so this matches wynik = a * b only when _cyfra1 is 1. For
-            ' example, 1 and 7 give 7 = 7, and then labels 1 and 4 both count as correct.
-            If ((_cyfra1 * _cyfra2) / _cyfra1) = wynik Then
+            ' a / b matches wynik = a * b only when the second operand is 1. For
+            ' example, 7 and 1 give 7 = 7, and then labels 1 and 4 both count as correct.
+            If (_cyfra1 / _cyfra2) = wynik Then
                 _label1.Name = "prawda"
                 _label2.Name = "falsz"
                 _label3.Name = "falsz"
@@ -241,6 +245,12 @@ Public Class zadanie11_TM
     Sub mouseleaveGlow(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' An alpha of 40 out of 255 leaves a faint gray.
         DirectCast(sender, Label).BackColor = Color.FromArgb(40, Color.Gray)
+    End Sub
+    Private Sub odlaczHandlery(ByVal l As Label)
+        RemoveHandler l.MouseEnter, AddressOf mouseEnterGlow
+        RemoveHandler l.MouseLeave, AddressOf mouseleaveGlow
+        RemoveHandler l.Click, AddressOf PB_prawda
+        RemoveHandler l.Click, AddressOf PB_falsz
     End Sub
 
 End Class
