@@ -11,9 +11,9 @@ Public Class zapamietywanieLiczb_class
     ''' _panel1 and _panel2 get the same number of rows whatever their own height.
     ''' </summary>
     Public Sub generujIloscWierszy(ByRef _panel As Panel, ByRef _panel1 As Panel, ByRef _panel2 As Panel, ByVal wysKomurki As Integer, ByVal rodzaj As Integer, ByVal iloscLitericyfr As Integer, ByVal superpamiec As Boolean, ByRef superpamiecGloski As List(Of String))
-        _panel.Controls.Clear()
-        _panel1.Controls.Clear()
-        _panel2.Controls.Clear()
+        wyczyscPanel(_panel)
+        wyczyscPanel(_panel1)
+        wyczyscPanel(_panel2)
         listaGlosek = superpamiecGloski
         Dim panelWysokosc As Integer = _panel.Height
         Dim IloscKomurekWPionie As Integer
@@ -265,6 +265,20 @@ Public Class zapamietywanieLiczb_class
             tableLayoutPanel2.Controls.Add(lab, 1, j)
         Next
         _panel2.Controls.Add(tableLayoutPanel2)
+    End Sub
+
+    Private Sub wyczyscPanel(ByVal _p As Panel)
+        For i As Integer = _p.Controls.Count - 1 To 0 Step -1
+            Dim c As Control = _p.Controls(i)
+            Dim czcionki As New List(Of Font)
+            For Each ch As Control In c.Controls
+                If ch.Font IsNot c.Font Then czcionki.Add(ch.Font)
+            Next
+            c.Dispose()
+            For Each f As Font In czcionki
+                f.Dispose()
+            Next
+        Next
     End Sub
 
 #End Region
