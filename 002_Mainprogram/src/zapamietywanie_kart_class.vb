@@ -58,7 +58,7 @@ Public Class zapamietywanie_kart_Class
         panel3 = _panel3
         labelDlaNazw = _labelDlaNazw
 
-        ' The dealt count is always the shifted level plus one. For example, level 10 becomes 14
+        ' The dealt count is the shifted level plus one, at most 52. For example, level 10 becomes 14
         ' and deals 13 from listaKart_serca plus 2 from listaKart_dzwonki, 15 cards. A shifted
         ' level above 52 matches no branch and deals nothing.
         lewel = lewel + 4
@@ -289,7 +289,7 @@ Public Class zapamietywanie_kart_Class
                 Bezpowtorzen.Add(False)
             Next
             ' After three full suits, shifted level 39 takes a single card from listaKart_wino.
-            For i As Integer = 0 To lewel - 39
+            For i As Integer = 0 To Math.Min(lewel - 39, 12)
                 kartyDoPrzetasowania.Add(zasoby.listaKart_wino(i))
                 If Application.OpenForms.OfType(Of zapamietywanie_kart).Any Then
                     nazwyDoPrzetasowania.Add(zapamietywanie_kart.Karty_Wino_Nazwy(i))
@@ -476,7 +476,7 @@ Public Class zapamietywanie_kart_Class
         If kartyPoPrzetasowaniu.Count <= 9 Then
             MsgBox(kartyPoPrzetasowaniu.Count.ToString)
             ' Random.Next excludes its upper bound, so the target lands only in slots 0 to Count -
-            ' 2, the slots the animation moves in; the rebuild in reorganizuj does the same.
+            ' 2, never the last one; the rebuild in reorganizuj does the same.
             i2 = RandomNum.Next(0, kartyPoPrzetasowaniu.Count - 1)
             For i As Integer = 0 To kartyPoPrzetasowaniu.Count - 1
                 Dim panel As New Panel
@@ -596,12 +596,14 @@ Public Class zapamietywanie_kart_Class
                             panel1.BackgroundImage = zasoby.listaKart_rewers(1)
                         End If
                         reorganizuj()
+                        Exit Sub
                     ElseIf licznikKart = kartyPoPrzetasowaniu.Count - 2 Then
                         licznikKart += 1
                         panel2.BackgroundImage = kartyPoPrzetasowaniu(licznikKart - 1)
                         labelDlaNazw.Text = nazwyPoPrzetasowania(licznikKart - 1)
                         panel3.BackgroundImage = zasoby.listaKart_rewers(0)
                         reorganizuj()
+                        Exit Sub
                     ElseIf licznikKart = kartyPoPrzetasowaniu.Count - 1 Then
                         ' Last card found: the host disables Panel5 and receives the final score.
                         ' zapamietywanie_kart uses PrzydzielPunkty and the other hosts use
@@ -757,6 +759,9 @@ Public Class zapamietywanie_kart_Class
         End If
         ' Clearing listaPaneli and the container drops every old candidate, so stale panels named
         ' "prawda" cannot be clicked again.
+        For Each staryPanel As Panel In listaPaneli
+            staryPanel.Dispose()
+        Next
         listaPaneli.Clear()
         panellosowania.Controls.Clear()
         Dim bezpowtorzen As New List(Of Boolean)
@@ -796,7 +801,7 @@ Public Class zapamietywanie_kart_Class
         Dim i2 As Integer
         Dim i3 As Integer = 0
         If kartyPoPrzetasowaniu.Count <= 9 Then
-            ' As in the first row, the target stays out of the last slot, which is never shown.
+            ' As in the first row, the target stays out of the last slot.
             i2 = RandomNum.Next(0, kartyPoPrzetasowaniu.Count - 1)
             For i As Integer = 0 To kartyPoPrzetasowaniu.Count - 1
                 Dim panel As New Panel
