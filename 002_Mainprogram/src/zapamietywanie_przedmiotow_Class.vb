@@ -43,8 +43,14 @@ Public Class zapamietywanie_przedmiotow_Class
         _panel.Visible = False
         proc_ = proc
         publicznyPanel = _panel
+        For Each lp As Panel In listapaneli
+            lp.Dispose()
+        Next
         listapaneli.Clear()
         labelPunktow = _labelPunktow
+        For k As Integer = _panel.Controls.Count - 1 To 0 Step -1
+            _panel.Controls(k).Dispose()
+        Next
         _panel.Controls.Clear()
         listaNazwObrazkow.Clear()
         listaObrazkow.Clear()
@@ -180,7 +186,7 @@ Public Class zapamietywanie_przedmiotow_Class
         ' False, so it is rejected if drawn again. The list needs at least that many entries
         ' flagged True, or this loop never ends.
         Do While counter1 <= 2 + iloscLosowanychObrazkow
-            wylosowanyObrazek = RandomNum.Next(0, zasoby.listaObrazkowDoZapamietania.Count - 1)
+            wylosowanyObrazek = RandomNum.Next(0, zasoby.listaObrazkowDoZapamietania.Count)
             If zasoby.listaObrazkowDoZapamietania_trueFalse(wylosowanyObrazek) = True Then
                 listaObrazkow.Add(zasoby.listaObrazkowDoZapamietania.Item(wylosowanyObrazek))
                 listaNazwObrazkow.Add(zasoby.listaObrazkowDoZapamietania_nazwyObrazkow(wylosowanyObrazek).ToString)
@@ -253,6 +259,9 @@ Public Class zapamietywanie_przedmiotow_Class
     Public Sub Ukryj(ByRef _panel As Panel, ByRef panelButton As Panel)
         ' Clearing panelButton drops the previous round's button before a new one with its own
         ' Click handler is added.
+        For b As Integer = panelButton.Controls.Count - 1 To 0 Step -1
+            panelButton.Controls(b).Dispose()
+        Next
         panelButton.Controls.Clear()
         Dim p As Integer
 
@@ -262,6 +271,9 @@ Public Class zapamietywanie_przedmiotow_Class
         ' were never added to _panel. Those get a box too but stay off screen, and Zweryfikuj
         ' marks their empty boxes red.
         For i As Integer = 0 To listapaneli.Count - 1
+            For c As Integer = listapaneli(i).Controls.Count - 1 To 0 Step -1
+                listapaneli(i).Controls(c).Dispose()
+            Next
             listapaneli(i).Controls.Clear()
             ' Answer rows use fixed 30-pixel heights and offsets that are not scaled by proc_.
             listapaneli(i).Height = 30
@@ -316,6 +328,7 @@ Public Class zapamietywanie_przedmiotow_Class
     Public Sub Zweryfikuj(sender As Object, e As EventArgs)
         Dim counterLiczbaPoprawnychDopowiedzi As Integer = 0
         Dim counterLiczbaPoprawnychDopowiedzi_doPunktow As Integer = 0
+        Dim uzyteNazwy As New List(Of Integer)
 
         For i As Integer = 0 To listapaneli.Count - 1
             For Each ctrl In listapaneli(i).Controls
@@ -326,8 +339,13 @@ Public Class zapamietywanie_przedmiotow_Class
                         ' compared with the names.
                         Continue For
                     Else
-                        For d As Integer = 0 To listaNazwObrazkow.Count - 1
+                        Dim d As Integer
+                        For d = 0 To listaNazwObrazkow.Count - 1
                             Dim polskiZnak = ""
+                            If uzyteNazwy.Contains(d) Then
+                                ctrl.backcolor = Color.Tomato
+                                Continue For
+                            End If
 
                             ' An answer is accepted if it equals any drawn name, ignoring case and
                             ' surrounding spaces. Its position among the boxes does not matter.
@@ -429,6 +447,7 @@ Public Class zapamietywanie_przedmiotow_Class
 
                             End If
                         Next
+                        If d < listaNazwObrazkow.Count Then uzyteNazwy.Add(d)
                     End If
                 End If
             Next
