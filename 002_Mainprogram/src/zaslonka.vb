@@ -22,6 +22,8 @@ Public Class romby_Class
         formGraphics.DrawString(myRomb, romb_font, romb_brush, czterdziesci_x, czterdziesci_y, logicalFont)
         romb_font.Dispose()
         romb_brush.Dispose()
+        logicalFont.Dispose()
+        formGraphics.Dispose()
     End Sub
 End Class
 ''' <summary>
@@ -284,17 +286,17 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class2
         Dim ile_cyfr As Integer = Math.Floor(poziom / 10) + 1
         Dim ile_do_plusa As Integer = poziom
         poziom -= (ile_cyfr - 1) * 10
-        ' The limit test always uses 200 + 30 * (poziom + 1), whichever formula is chosen below.
+        ' The limit test uses the same formula as the width it would assign.
         ' Examples: level 37 gives 200 + 32 * 8 + 37 = 493; level 57 gives 200 + 50 * 8 + 57 =
         ' 657.
         If ile_cyfr > 5 Then
-            If 200 + (30 * (poziom + 1)) > _parent_Width Then
+            If 200 + (((ile_cyfr - 1) * 10) * (poziom + 1)) + ile_do_plusa > _parent_Width Then
                 _panel.Width = _parent_Width - 100
             Else
                 _panel.Width = 200 + (((ile_cyfr - 1) * 10) * (poziom + 1)) + ile_do_plusa
             End If
         Else
-            If 200 + (30 * (poziom + 1)) > _parent_Width Then
+            If 200 + ((25 + poziom) * (poziom + 1)) + ile_do_plusa > _parent_Width Then
                 _panel.Width = _parent_Width - 100
             Else
                 _panel.Width = 200 + ((25 + poziom) * (poziom + 1)) + ile_do_plusa
@@ -356,23 +358,23 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class2
             For z As Integer = 0 To iloscWierszy - 1 Step 1
                 Dim name As String = ""
                 For i As Integer = 0 To ile_cyfr - 1 Step 1
-                    ' Random.Next(0, 9) returns 0 to 8, so the digit 9 never appears.
-                    name = name + System.Convert.ToString(randomNum.Next(0, 9))
+                    ' Random.Next(0, 10) returns 0 to 9, so every digit can appear.
+                    name = name + System.Convert.ToString(randomNum.Next(0, 10))
                 Next
                 listaL.Add(name)
                 name = ""
                 For i As Integer = 0 To ile_cyfr - 1 Step 1
-                    name = name + System.Convert.ToString(randomNum.Next(0, 9))
+                    name = name + System.Convert.ToString(randomNum.Next(0, 10))
                 Next
                 listaL1.Add(name)
                 name = ""
                 For i As Integer = 0 To ile_cyfr - 1 Step 1
-                    name = name + System.Convert.ToString(randomNum.Next(0, 9))
+                    name = name + System.Convert.ToString(randomNum.Next(0, 10))
                 Next
                 listaR.Add(name)
                 name = ""
                 For i As Integer = 0 To ile_cyfr - 1 Step 1
-                    name = name + System.Convert.ToString(randomNum.Next(0, 9))
+                    name = name + System.Convert.ToString(randomNum.Next(0, 10))
                 Next
                 listaR1.Add(name)
             Next
@@ -467,8 +469,8 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class2
                 .TextAlign = ContentAlignment.BottomRight
                 .Font = New Font("Arial", 14.25, FontStyle.Bold)
             End With
-            _goodtable_right.Controls.Add(_label_bigrightR2, 2, 0)
-            _goodtable_right.Controls.Add(_label_bigrightR1, 2, 1)
+            _goodtable_right.Controls.Add(_label_bigrightR2, 0, 0)
+            _goodtable_right.Controls.Add(_label_bigrightR1, 0, 1)
 
             _TableLayoutPanel.Controls.Add(_goodtable_right, 2, i)
         Next
