@@ -28,6 +28,10 @@ Public Class zaslonka_2
 
 
         Dim wysokoscPodwstawy As Integer = _panel.Height
+        If M.Parent IsNot Nothing Then M.Parent.Controls.Remove(M)
+        For Each staryUklad As Control In migotek.Controls.Cast(Of Control).ToList()
+            staryUklad.Dispose()
+        Next
         migotek.Controls.Clear()
         M.Controls.Clear()
 
