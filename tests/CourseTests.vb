@@ -150,4 +150,113 @@ Public Class CourseTests
         Assert.Equal(strony(1).Trim, strony(0).Trim)
         okno.Dispose()
     End Sub
+
+    Private Shared Function Pole(obj As Object, nazwa As String) As Object
+        Return obj.GetType().GetField(nazwa, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(obj)
+    End Function
+
+    Private Shared Sub Wywolaj(obj As Object, metoda As String, ParamArray argumenty() As Object)
+        obj.GetType().GetMethod(metoda, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(obj, argumenty)
+    End Sub
+
+    ''' <summary>
+    ''' Day 1, task 1: after a round with misplaced pictures the next round's memorise view draws
+    ''' no red frames.
+    ''' </summary>
+    <Fact>
+    Public Sub Dzien1Zadanie1_PoPomylce_NastepnaRundaBezCzerwonychRamek()
+        Dim okno As New Form With {.Size = New Size(1280, 800)}
+        okno.Show()
+        Dim zad As New dzien1_zadanie1
+        okno.Controls.Add(zad)
+        zad.start(1)
+        zad.Timer1.Stop()
+        ' Every picture is put 100 px off its place, so each one is a miss.
+        For i = 0 To zad.glo.figgeoLocation.Count - 1
+            Dim r = zad.glo.figgeoLocation_nieruchome(i)
+            zad.glo.figgeoLocation(i) = New Rectangle(r.X + 100, r.Y + 100, r.Width, r.Height)
+        Next
+        Wywolaj(zad, "Button2_Click", Nothing, EventArgs.Empty)
+        Assert.True(CBool(Pole(zad, "czerwone")))
+        Wywolaj(zad, "Timer2_Tick", Nothing, EventArgs.Empty)
+        Assert.False(CBool(Pole(zad, "czerwone")))
+        zad.Timer1.Stop()
+        okno.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Day 1, task 3: a "yes" frees the old words, and the next round's curtain still works.
+    ''' </summary>
+    <Fact>
+    Public Sub Dzien1Zadanie3_KolejnaRunda_ZwalniaSlowaIZaslaniaDalej()
+        Dim okno As New Form With {.Size = New Size(1280, 800)}
+        okno.Show()
+        Dim zad As New dzien1_zadanie3
+        okno.Controls.Add(zad)
+        zad.start(1)
+        For i = 1 To 5
+            Wywolaj(zad, "Timer2_Tick", Nothing, EventArgs.Empty)
+        Next
+        zad.Refresh_me()
+        Dim stare As TableLayoutPanel = zad.Panel3.Controls.OfType(Of TableLayoutPanel)().Single()
+        Wywolaj(zad, "ButtonTak_Click", Nothing, EventArgs.Empty)
+        Assert.True(stare.IsDisposed)
+        For i = 1 To 5
+            Wywolaj(zad, "Timer2_Tick", Nothing, EventArgs.Empty)
+        Next
+        Dim migotek As Panel = Pole(Pole(zad, "zaslonka_2"), "migotek")
+        Assert.False(migotek.IsDisposed)
+        Assert.Same(zad.Panel3, migotek.Parent)
+        zad.Timer1.Stop()
+        okno.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Day 1, task 4: "no" after the third round hides the question and gives a new round at the
+    ''' same level, with that level's points.
+    ''' </summary>
+    <Fact>
+    Public Sub Dzien1Zadanie4_OdpowiedzNie_ChowaPytanieIDajeNowaRunde()
+        Dim okno As New Form With {.Size = New Size(1280, 800)}
+        okno.Show()
+        Dim zad As New dzien1_zadanie4
+        okno.Controls.Add(zad)
+        zad.start(1)
+        For i = 1 To 3
+            zad.Refresh_me()
+        Next
+        Dim pytanie As Panel = Pole(zad, "panel_odpowiedzi")
+        Assert.True(pytanie.Visible)
+        Dim punkty As Integer = CInt(zad.Label2.Text)
+        Wywolaj(zad, "ButtonNie_Click", Nothing, EventArgs.Empty)
+        Assert.False(pytanie.Visible)
+        Assert.Equal(punkty + 2, CInt(zad.Label2.Text))
+        Assert.True(zad.Panel3.Visible)
+        zad.Timer1.Stop()
+        zad.Timer2.Stop()
+        okno.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Day 5, extended words: the second round's curtain shows its "Punkty:" caption again.
+    ''' </summary>
+    <Fact>
+    Public Sub Dzien5RozszerzoneSlowa_DrugaRunda_MaPodpisPunktow()
+        Dim okno As New Form With {.Size = New Size(1280, 800)}
+        okno.Show()
+        Dim zad As New dzien5_rozszerzoneslowa
+        okno.Controls.Add(zad)
+        zad.Start(1)
+        Wywolaj(zad, "Timer2_Tick", Nothing, EventArgs.Empty)
+        Wywolaj(zad, "Timer2_Tick", Nothing, EventArgs.Empty)
+        zad.refresf_pan(False)
+        Wywolaj(zad, "Timer2_Tick", Nothing, EventArgs.Empty)
+        Dim zaslonka As Object = Pole(zad, "rozszerzone_slowa_zaslonka_class")
+        Dim pasek As TableLayoutPanel = Pole(zaslonka, "_TableLayoutPanel2")
+        Assert.Equal("Punkty:", pasek.GetControlFromPosition(1, 0).Text)
+        Assert.False(CType(Pole(zaslonka, "migotek"), Panel).IsDisposed)
+        zad.Timer1.Stop()
+        zad.Timer2.Stop()
+        okno.Dispose()
+    End Sub
 End Class
