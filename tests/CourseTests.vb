@@ -259,4 +259,29 @@ Public Class CourseTests
         zad.Timer2.Stop()
         okno.Dispose()
     End Sub
+
+    ''' <summary>
+    ''' The pair check of the days' letter pairs (PPW_cwiczenie1_nw): a letter typed in place of
+    ''' another is wrong, also when it is the plain form of an accented letter already typed right,
+    ''' and so is an answer with an extra character; the pair typed in any order is right.
+    ''' </summary>
+    <Fact>
+    Public Sub SprawdzeniePary_ZlaLubNadmiarowaLitera_JestBledna()
+        Dim cwiczenie As New PPW_cwiczenie1_nw
+        cwiczenie.listaL.Add("Ą")
+        cwiczenie.listaR.Add("B")
+        Dim odpowiedz As New TextBox
+
+        For Each zla In {"ĄA", "ĄBC"}
+            odpowiedz.Text = zla
+            cwiczenie.checker(odpowiedz, 10, 0)
+            Assert.Equal(Color.Tomato, odpowiedz.BackColor)
+        Next
+        Assert.Equal(0.0, cwiczenie.punkty)
+
+        odpowiedz.Text = "BĄ"
+        cwiczenie.checker(odpowiedz, 10, 0)
+        Assert.Equal(Color.GreenYellow, odpowiedz.BackColor)
+        Assert.Equal(1.0, cwiczenie.punkty)
+    End Sub
 End Class

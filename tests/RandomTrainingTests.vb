@@ -111,4 +111,35 @@ Public Class RandomTrainingTests
         Assert.Equal(123, New Wykresy_postepu_Class().MaksymalnaIloscPkt("Trening_losowy"))
         Assert.Contains("123", trening.Panel3_nieRes.Controls(0).Text)
     End Sub
+    ''' <summary>
+    ''' Text with a line (Tekst_z_linia_stary), round after round: the cover is laid over the new
+    ''' column each time, and after the third round the readability question can be answered,
+    ''' though the exercise under it is disabled.
+    ''' </summary>
+    <Fact>
+    Public Sub TekstZLinia_ZaslonaWKazdejRundzie_PytanieDoKlikniecia()
+        Dim okno As New Form With {.Size = New Size(1280, 800)}
+        okno.Show()
+        Dim gra As New Tekst_z_linia_stary
+        okno.Controls.Add(gra)
+        gra.Show()
+        gra.start(1)
+        Dim tik As MethodInfo = GetType(Tekst_z_linia_stary).GetMethod("Timer2_Tick", BindingFlags.Instance Or BindingFlags.NonPublic)
+
+        For runda = 1 To 3
+            For i = 1 To 5
+                tik.Invoke(gra, {Nothing, EventArgs.Empty})
+            Next
+            Dim zaslona As Control = gra.Panel3_nieRes.Controls.Cast(Of Control)().Single(Function(c) Not TypeOf c Is TableLayoutPanel)
+            Assert.False(zaslona.IsDisposed)
+            gra.Refresh_me()
+        Next
+
+        Dim pytanie As Form = CType(Domyslna("PytanieDoCwiczenia6"), Form)
+        Assert.True(pytanie.Visible)
+        Assert.True(pytanie.Enabled)
+        gra.Timer1.Stop()
+        gra.Timer2.Stop()
+        okno.Dispose()
+    End Sub
 End Class
