@@ -65,4 +65,50 @@ Public Class WorkWithTextTests
         cw.Label_falsz(pudlo, EventArgs.Empty)
         Assert.Equal(3.0, cw.punkty, 6)
     End Sub
+
+    ''' <summary>
+    ''' Word-picture round (slowo_obrazek_Class) with two names shown (seria 11 to 20): clicking a
+    ''' found picture again neither scores nor counts as one of the round's clicks.
+    ''' </summary>
+    <Fact>
+    Public Sub WordPictureFoundPictureClickedAgainScoresOnce()
+        Dim cw As New slowo_obrazek_Class
+        Dim p = Enumerable.Range(0, 9).Select(Function(i) New PictureBox).ToArray()
+        cw.generuj(New Label, p(0), p(1), p(2), p(3), p(4), p(5), p(6), p(7), p(8))
+        cw.zaczynamyLosowanie(p(0), p(1), p(2), p(3), p(4), p(5), p(6), p(7), p(8))
+        cw.LosujIWyswietlSlowo(New Label, 1, 15)
+        Dim prywatne = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim wylosowany = DirectCast(GetType(slowo_obrazek_Class).GetField("wylosowany", prywatne).GetValue(cw), List(Of Integer))
+        Assert.Equal(2, wylosowany.Distinct().Count())
+        Dim klik = GetType(slowo_obrazek_Class).GetMethod("_pc" & (wylosowany(0) + 1) & "_click")
+        klik.Invoke(cw, {p(wylosowany(0)), EventArgs.Empty})
+        klik.Invoke(cw, {p(wylosowany(0)), EventArgs.Empty})
+        Assert.Equal(1, cw.punkty)
+        Assert.Equal(1, GetType(slowo_obrazek_Class).GetField("pkt", prywatne).GetValue(cw))
+    End Sub
+
+    ''' <summary>
+    ''' Reversed-word board (cwiczenie9_pracaztekstem_Class), 3 x 3: once the last true tile is
+    ''' found the round is over, so a click on another tile before the next board changes nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub ReversedWordsClickAfterTheLastMatchChangesNothing()
+        Dim cw As New cwiczenie9_pracaztekstem_Class
+        Dim plansza As New Panel
+        Dim rodzic As New Panel With {.Width = 800, .Height = 600}
+        rodzic.Controls.Add(plansza)
+        Dim pkt As New Label, zostalo As New Label
+        cw.WygenerujPlansze(plansza, 3, 3, pkt, 5, zostalo)
+        Dim kafelki = plansza.Controls.OfType(Of Panel)().ToList()
+        Dim prawdziwe = kafelki.Where(Function(k) k.Name = "prawda").ToList()
+        Assert.Equal(3, prawdziwe.Count)
+        For Each k In prawdziwe
+            cw.Label_click(k.Controls(0), EventArgs.Empty)
+        Next
+        Assert.Equal(3, cw.punkty)
+        Assert.Equal("0", zostalo.Text)
+        cw.Label_click(kafelki.First(Function(k) k.Name = "falsz").Controls(0), EventArgs.Empty)
+        Assert.Equal(3, cw.punkty)
+        Assert.Equal("0", zostalo.Text)
+    End Sub
 End Class
