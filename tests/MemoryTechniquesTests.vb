@@ -103,4 +103,72 @@ Public Class MemoryTechniquesTests
         Assert.Equal(5, gra.punkty)
         Assert.Equal("5", punkty.Text)
     End Sub
+
+    ''' <summary>
+    ''' Level 50, the highest the card spread offers, deals the whole deck of 52 cards.
+    ''' </summary>
+    <Fact>
+    Public Sub CardSpreadAtTheHighestLevelDealsTheWholeDeck()
+        ZalogujTestowego()
+        Main_program.My.MyProject.Forms.Forma_podstawowa.data = Today
+        ' A saved result keeps the description from opening by itself.
+        Call New Wykresy_postepu_Class().na_exicie(5, Date.MinValue, "Techniki_pamieciowe_cwiczenie10", 1)
+        Dim okno = Main_program.My.MyProject.Forms.KartyPamieciowaGra_forma
+        okno.Show()
+        Try
+            okno.NumericUpDown1.Value = 50
+            GetType(KartyPamieciowaGra_forma).GetMethod("Button2_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(okno, {Nothing, EventArgs.Empty})
+            Assert.Equal(52, okno.Panel3.Controls.OfType(Of Panel)().Count())
+        Finally
+            okno.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Level 8 of the order exercise puts 10 squares on the exercise's board, none over another.
+    ''' </summary>
+    <Fact>
+    Public Sub OrderSquaresAreAllPlacedWithoutOverlapping()
+        Dim plansza As New Panel With {.Size = New Size(1126, 643)}
+        Dim gra As New kolejnosc_zapamietywanie_class
+        For runda As Integer = 1 To 20
+            gra.generatorKwadratow(plansza, 10, New Label)
+            Dim kwadraty = plansza.Controls.OfType(Of Panel)().ToList()
+            Assert.Equal(10, kwadraty.Count)
+            For Each kwadrat In kwadraty
+                Assert.False(kwadraty.Any(Function(inny) inny IsNot kwadrat AndAlso inny.Bounds.IntersectsWith(kwadrat.Bounds)))
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Level 1 of the objects exercise shows 4 pictures. One name typed into every box counts once,
+    ''' so the round is lost; the 4 names in any order win it.
+    ''' </summary>
+    <Fact>
+    Public Sub ObjectNameTypedInEveryBoxCountsOnce()
+        Dim lista As New Panel With {.Size = New Size(1000, 700)}
+        Dim gra As New zapamietywanie_przedmiotow_Class With {.szanse = 3}
+        Dim nazwyPole = GetType(zapamietywanie_przedmiotow_Class).GetField("listaNazwObrazkow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+        gra.zaczynamyLosowanie(lista, 1, New Label, 1)
+        Dim nazwy = CType(nazwyPole.GetValue(gra), List(Of String))
+        gra.Ukryj(lista, New Panel)
+        For i As Integer = 0 To nazwy.Count - 1
+            gra.listapaneli(i).Controls.OfType(Of TextBox)().Single().Text = nazwy(0)
+        Next
+        gra.Zweryfikuj(Nothing, EventArgs.Empty)
+        Assert.Equal(0, gra.punkty)
+        Assert.Equal(2, gra.szanse)
+
+        gra.zaczynamyLosowanie(lista, 1, New Label, 1)
+        nazwy = CType(nazwyPole.GetValue(gra), List(Of String))
+        gra.Ukryj(lista, New Panel)
+        For i As Integer = 0 To nazwy.Count - 1
+            gra.listapaneli(i).Controls.OfType(Of TextBox)().Single().Text = nazwy(nazwy.Count - 1 - i)
+        Next
+        gra.Zweryfikuj(Nothing, EventArgs.Empty)
+        Assert.Equal(2, gra.punkty)
+        Assert.Equal(2, gra.szanse)
+    End Sub
 End Class
