@@ -103,6 +103,8 @@ Public Class MentalTrainingTests
     Public Sub ArrowsRightPicksGrowAndTheTenthRaisesTheLevel()
         Dim s = Plansza(0)
         For i = 1 To 10
+            ' Each answer is on a new board, revealed again.
+            Ustaw(s, "blokada", True)
             s.strzalkaLewo(New Panel)
         Next
         ' (1 + 2 + ... + 10) / 5 x level 2 = 22.
@@ -110,10 +112,55 @@ Public Class MentalTrainingTests
         Assert.Equal(3, s.aktualnylewl)
         Assert.Equal(0, s.do10razysztuka)
         ' A disabled arrow panel takes no answer.
+        Ustaw(s, "blokada", True)
         Dim wylaczony As New Panel With {.Enabled = False}
         s.strzalkadol(wylaczony)
         Assert.Equal(22, s.punkty, 6)
         Zatrzymaj(s)
+    End Sub
+
+    <Fact>
+    Public Sub ArrowsSecondPickBeforeTheNextBoardIsNotScored()
+        Dim s = Plansza(0)
+        s.strzalkaLewo(New Panel)
+        s.strzalkaLewo(New Panel)
+        ' Only the first pick counts: 1 / 5 x level 2.
+        Assert.Equal(0.4, s.punkty, 6)
+        Assert.Equal(1, s.do10razysztuka)
+        Zatrzymaj(s)
+    End Sub
+
+    <Fact>
+    Public Sub ArithmeticTilesShowThreeDifferentValues()
+        Dim cw As New Trening_mentalny_cwiczeni1_class
+        Dim dzialanie As New Panel, a As New Panel, b As New Panel, c As New Panel
+        ' 30 draws + and -, 150 also x and the division.
+        For Each trudnosc In {30, 150}
+            For i = 1 To 300
+                cw.generujIloscWierszy(dzialanie, a, b, c, trudnosc)
+                Dim teksty = {a, b, c}.Select(Function(p) p.Controls(0).Text).ToList()
+                Assert.Equal(3, teksty.Distinct().Count())
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The kind-of-operation exercise shows "a [?] b = c"; label 1 stands for x, 2 for +, 3 for -
+    ''' and 4 for the division. Every label marked right must give c.
+    ''' </summary>
+    <Fact>
+    Public Sub MathKindsMarksOnlySignsThatGiveTheResult()
+        Dim zad As New zadanie11_TM
+        Dim odp1 As New Label, odp2 As New Label, odp3 As New Label
+        Dim znaki = {New Label, New Label, New Label, New Label}
+        For i = 1 To 600
+            zad.generujIloscWierszy(odp1, odp2, odp3, 30, znaki(0), znaki(1), znaki(2), znaki(3))
+            Dim x = CDbl(odp1.Text), y = CDbl(odp3.Text.Split("="c)(0)), wynik = CDbl(odp3.Text.Split("="c)(1))
+            Dim wyniki = {x * y, x + y, x - y, x / y}
+            For k = 0 To 3
+                If znaki(k).Name = "prawda" Then Assert.Equal(wynik, wyniki(k))
+            Next
+        Next
     End Sub
 
     <Fact>
