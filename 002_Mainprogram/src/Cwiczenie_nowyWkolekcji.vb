@@ -41,9 +41,9 @@ Public Class Cwiczenie_nowyWkolekcji
     Private Sub Cwiczenie_nowyWkolekcji_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Me.Width < 1100 Or Me.Height < 680 Then
             If Me.Width < 1100 And Me.Height < 680 Then
-                ' Both ratios are below 1 here, and the larger one is kept, so the control shrinks
-                ' by the smaller amount. For example, 880x612 gives 0.8 and 0.9, so proc = 0.9.
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                ' Both ratios are below 1 here, and the smaller one is kept, so the control fits both
+                ' sides. For example, 880x612 gives 0.8 and 0.9, so proc = 0.8.
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     proc = Me.Width / 1100
                 Else
                     proc = Me.Height / 680
