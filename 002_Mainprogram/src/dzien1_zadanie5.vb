@@ -88,13 +88,13 @@ Public Class dzien1_zadanie5
     ''' size.
     ''' </summary>
     Private Sub techniki_pamieciowe_kwadrat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The scale is the larger of the two ratios when both sides are short, or the ratio of the
+        ' The scale is the smaller of the two ratios when both sides are short, or the ratio of the
         ' one short side. Example: 968 x 620 gives 968/1100 = 0.88 and 620/680 ≈ 0.912, so the
-        ' scale is 0.912.
+        ' scale is 0.88.
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim scale As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     scale = Me.Width / 1100
                 Else
                     scale = Me.Height / 680
