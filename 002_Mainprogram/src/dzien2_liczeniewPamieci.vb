@@ -75,9 +75,9 @@ Public Class dzien2_liczeniewPamieci
         If (Me.Width < 1100 Or Me.Height < 680) Then
             Dim res As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                ' When both sides are too small, the larger ratio is used, so the control shrinks
-                ' less. Width 990 (0.9) and height 544 (0.8) give 0.9.
-                If Me.Width / 1100 >= Me.Height / 680 Then
+                ' When both sides are too small, the smaller ratio is used, so the control fits both
+                ' sides. Width 990 (0.9) and height 544 (0.8) give 0.8.
+                If Me.Width / 1100 <= Me.Height / 680 Then
                     res = Me.Width / 1100
                 Else
                     res = Me.Height / 680
