@@ -459,10 +459,10 @@ Public Class dzien2_szukanieslow
         If Me.Width < 1100 Or Me.Height < 680 Then
             Dim scale As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                ' When both sides are too small, the larger of the two ratios is used. For
-                ' example, 880 × 476 gives 0.8 against 0.7, so scale = 0.8. One scale is used for
+                ' When both sides are too small, the smaller of the two ratios is used. For
+                ' example, 880 × 476 gives 0.8 against 0.7, so scale = 0.7. One scale is used for
                 ' both axes to keep proportions.
-                If (Me.Width / 1100) >= (Me.Height / 680) Then
+                If (Me.Width / 1100) <= (Me.Height / 680) Then
                     scale = (Me.Width / 1100)
                 Else
                     scale = (Me.Height / 680)
