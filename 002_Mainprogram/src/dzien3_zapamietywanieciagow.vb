@@ -39,13 +39,13 @@ Public Class dzien3_zapamietywanieciagow
     Private Sub dzien3_zapamietywanieciagow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The layout is designed for 1100x680. It is only ever scaled down, never up, and by one
-        ' factor on both axes. Example: 880x612 gives 0.8 and 0.9; the larger, 0.9, is used.
+        ' factor on both axes. Example: 880x612 gives 0.8 and 0.9; the smaller, 0.8, is used.
         If Me.Width < 1100 Or Me.Height < 680 Then
 
 
             Dim ileProcent As Double
             If Me.Width < 1100 And Me.Height < 680 Then
-                If (Me.Width / 1100) >= (Me.Height / 680) Then
+                If (Me.Width / 1100) <= (Me.Height / 680) Then
                     ileProcent = Me.Width / 1100
                 Else
                     ileProcent = Me.Height / 680
