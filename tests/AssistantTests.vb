@@ -134,6 +134,29 @@ Public Class AssistantTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The flash reader keeps the short words that end a dropped text, and its "+" works from the
+    ''' shortest interval the settings allow.
+    ''' </summary>
+    <Fact>
+    Public Sub FlashReaderKeepsTheLastShortWordsAndSpeedsUpFromOneMillisecond()
+        Dim f = NowyForm1()
+        f.iloscSlow = 1
+        Dim t As New Tahistoskop
+        Dim flagi = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        t.Reorganizacja("jest kot i on")
+        Dim lista = DirectCast(GetType(Tahistoskop).GetField("listaSlowDotah", flagi).GetValue(t), List(Of String))
+        Assert.Equal({"jest", "kot i ", "on "}, lista.ToArray())
+
+        t.Timer1.Interval = 1
+        GetType(Tahistoskop).GetMethod("Panel3_MouseClick", flagi).Invoke(t, {t.Panel3, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Assert.Equal("60000 SNM", t.Label2.Text)
+        Assert.Equal(1, f.interwal)
+        t.Dispose()
+        f.interwal = 240
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub HidesToTheTrayAndComesBackOnItsIcon()
         Dim f = NowyForm1()

@@ -143,6 +143,46 @@ Public Class ReadingTests
     End Sub
 
     ''' <summary>
+    ''' A two-answer question checked before either answer is picked stays open, so the quiz can
+    ''' still count twenty answers.
+    ''' </summary>
+    <Fact>
+    Public Sub ATwoAnswerQuestionCheckedWithNoAnswerStaysOpen()
+        Dim pytania As New szybkosc_czytania_pytania_do_tekstu_tydzien1
+        Pokaz(pytania)
+        Assert.False(pytania.RadioButton5.Checked OrElse pytania.RadioButton6.Checked)
+        pytania.Button2.PerformClick()
+        Assert.True(pytania.GroupBox2.Enabled)
+        Assert.Equal("20", pytania.Label23.Text)
+
+        pytania.RadioButton6.Checked = True
+        pytania.Button2.PerformClick()
+        Assert.False(pytania.GroupBox2.Enabled)
+        Assert.Equal("19", pytania.Label23.Text)
+        pytania.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The week's reading, revealed tick by tick from its start button, turns its last page and
+    ''' shows the closing panel; the form then closes.
+    ''' </summary>
+    <Fact>
+    Public Sub TheWeekReadingRunsToItsClosingPanel()
+        Glowna.id_uzytkownika = New Random().Next(1000000, Integer.MaxValue)
+        Dim czytanka As New Tydzien1_czytanka
+        Pokaz(czytanka)
+        czytanka.Button1.PerformClick()
+        For krok = 1 To 3000
+            If czytanka.Panel3.Visible Then Exit For
+            Dim zegar As String = If(czytanka.Timer3.Enabled, "Timer3_Tick", "Timer2_Tick")
+            GetType(Tydzien1_czytanka).GetMethod(zegar, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(czytanka, {Nothing, EventArgs.Empty})
+        Next
+        Assert.True(czytanka.Panel3.Visible)
+        czytanka.Close()
+        Assert.True(czytanka.IsDisposed)
+    End Sub
+
+    ''' <summary>
     ''' A PDF of three pages, one line each, shows its text in the reader.
     ''' </summary>
     <Fact>
