@@ -506,7 +506,7 @@ Public Class Form1
                     ' Builds listaslow: words of 1-3 characters are held and attached to the next
                     ' longer word. Example with iloscSlow = 1 (akumulator 2) and "a to jest kot
                     ' domowy": "a to " (flushed on count), "jest", "kot domowy". Short words still
-                    ' held at the end of the text are not added.
+                    ' held at the end of the text form the last entry.
                     For n = 0 To slowaarray.Length - 1
 
                         If slowaarray(n).Length = 0 Then
@@ -541,6 +541,7 @@ Public Class Form1
                         End If
 
                     Next
+                    If niechcemydodaj.Length > 0 Then listaslow.Add(niechcemydodaj)
 
                     ' listaslow2 holds every non-empty word on its own, without grouping.
                     For n1 = 0 To slowaarray.Length - 1
@@ -673,6 +674,7 @@ Public Class Form1
                 End If
 
             Next
+            If niechcemydodaj.Length > 0 Then listaslow.Add(niechcemydodaj)
 
             For n1 = 0 To slowaarray.Length - 1
                 If slowaarray(n1).Length <> 0 Then
