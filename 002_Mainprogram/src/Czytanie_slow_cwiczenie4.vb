@@ -66,7 +66,7 @@ Public Class Czytanie_slow_cwiczenie4
     Private Sub nowaStrona()
         Czytanie_slow_class.kreatorStrony(Panel6)
         pozycja = 0
-        ostatniaStrona = Czytanie_slow_class.kontroler = 0 OrElse Czytanie_slow_class.kontroler >= Czytanie_slow_class.listaSlow.Count - 1
+        ostatniaStrona = Czytanie_slow_class.kontroler = 0 OrElse Czytanie_slow_class.kontroler >= Czytanie_slow_class.listaSlow.Count
     End Sub
 
     Protected Overrides Sub Zatrzymaj()
