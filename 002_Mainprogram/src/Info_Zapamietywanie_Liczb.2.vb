@@ -12,7 +12,7 @@ Partial Public Class Info_Zapamietywanie_Liczb
     Private Sub Info_Zapamietywanie_Liczb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Fills the date, points and level lists from the current user's rows. This must run
         ' before the charts are built below, because they read these lists.
-        Szybkosc_czytania_class.Podlaczenie_info("select Data, Punkty, Poziom    from dzialania_matematyczne_cwiczenie8 WHERE  ([id_uzytkownika] =" & Forma_podstawowa.id_uzytkownika & ")", zapamietywanie_liczb_Daty, zapamietywanie_liczb_punkty, zapamietywanie_liczb_poziomy)
+        Szybkosc_czytania_class.Podlaczenie_info("select Data, Punkty, Poziom    from dzialania_matematyczne_cwiczenie8 WHERE  ([id_uzytkownika] =" & Forma_podstawowa.id_uzytkownika & ") ORDER BY Data", zapamietywanie_liczb_Daty, zapamietywanie_liczb_punkty, zapamietywanie_liczb_poziomy)
 
         generujWykres()
 
