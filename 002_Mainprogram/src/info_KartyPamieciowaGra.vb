@@ -125,7 +125,7 @@ Public Class info_KartyPamieciowaGra
     End Sub
     Private Sub Informacja_ZapamietywanieLiczb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Must run before generujWykres and generujWykres2, which read only these lists.
-        Szybkosc_czytania_class.Podlaczenie_info("select Data, Punkty, Poziom    from Techniki_pamieciowe_cwiczenie10 WHERE  ([id_uzytkownika] =" & Forma_podstawowa.id_uzytkownika & ")", zapamietywanie_liczb_Daty, zapamietywanie_liczb_punkty, zapamietywanie_liczb_poziomy)
+        Szybkosc_czytania_class.Podlaczenie_info("select Data, Punkty, Poziom    from Techniki_pamieciowe_cwiczenie10 WHERE  ([id_uzytkownika] =" & Forma_podstawowa.id_uzytkownika & ") ORDER BY Data", zapamietywanie_liczb_Daty, zapamietywanie_liczb_punkty, zapamietywanie_liczb_poziomy)
 
 
         generujWykres()
