@@ -11,7 +11,7 @@ Public Class info_PzT_wyszukiwanieprzedrostkow
 
         ' Fills the three lists in step, so index i in dates, scores and levels always refers to
         ' the same row. Both charts read them, so this must run before either chart is built.
-        Szybkosc_czytania_class.Podlaczenie_info("select Data, Punkty, Poziom    from PzT_cwiczenie7 WHERE  ([id_uzytkownika] =" & Forma_podstawowa.id_uzytkownika & ")", zapamietywanie_liczb_Daty, zapamietywanie_liczb_punkty, zapamietywanie_liczb_poziomy)
+        Szybkosc_czytania_class.Podlaczenie_info("select Data, Punkty, Poziom    from PzT_cwiczenie7 WHERE  ([id_uzytkownika] =" & Forma_podstawowa.id_uzytkownika & ") ORDER BY Data", zapamietywanie_liczb_Daty, zapamietywanie_liczb_punkty, zapamietywanie_liczb_poziomy)
         generujWykres()
         generujWykres2()
     End Sub
