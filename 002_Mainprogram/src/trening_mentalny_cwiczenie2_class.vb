@@ -29,7 +29,7 @@ Public Class trening_mentalny_cwiczenie2_class
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty
         Else
-            Dim fonty As New Font("Arila", 30)
+            Dim fonty As New Font("Arial", 30)
             panel_dzialania.Font = fonty
             panel_dzialania2.Font = fonty
         End If
@@ -341,7 +341,7 @@ Public Class trening_mentalny_cwiczenie2_class
             rightWay1.Font = fonty
             rightWay2.Font = fonty
         Else
-            Dim fonty As New Font("Arila", 18)
+            Dim fonty As New Font("Arial", 18)
             rightWay.Font = fonty
             rightWay1.Font = fonty
             rightWay2.Font = fonty
