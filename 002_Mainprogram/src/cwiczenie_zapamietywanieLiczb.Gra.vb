@@ -121,7 +121,7 @@ Partial Public Class cwiczenie_zapamietywanieLiczb
                     ' is enabled.
                     If (Panel16.Visible And Panel16.Enabled) Then
                         If (Panel36.Enabled) Then
-                            boom2()
+                            stronaNizej()
                         End If
 
                     End If
@@ -129,7 +129,7 @@ Partial Public Class cwiczenie_zapamietywanieLiczb
 
                     If (Panel16.Visible And Panel16.Enabled) Then
                         If (Panel37.Enabled) Then
-                            boom()
+                            stronaWyzej()
                         End If
 
                     End If
@@ -226,7 +226,7 @@ Partial Public Class cwiczenie_zapamietywanieLiczb
     ''' renumbered to the page after the one now shown. From the start, the row Label1-Label14 goes
     ''' 0-9 to 20-29 while the row Label54-Label34 (10-19) comes forward.
     ''' </summary>
-    Private Sub boom2()
+    Private Sub stronaNizej()
         Panel37.Enabled = True
         gora = True
         If (listajuzjestzwiekszajaca) Then
@@ -428,23 +428,23 @@ Partial Public Class cwiczenie_zapamietywanieLiczb
             listajuzjestzwiekszajaca = True
 
         End If
-        ' ProcessCmdKey checks Panel36.Enabled, so Down stays blocked until boom enables Panel36
+        ' ProcessCmdKey checks Panel36.Enabled, so Down stays blocked until stronaWyzej enables Panel36
         ' again.
         Panel36.Enabled = False
-        ' pozycjaslow is the number of pages below the first; boom lowers it by one.
+        ' pozycjaslow is the number of pages below the first; stronaWyzej lowers it by one.
         pozycjaslow += 1
         Me.Focus()
     End Sub
 
     Private Sub Panel36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel36.Click
-        boom2()
+        stronaNizej()
     End Sub
     ''' <summary>
-    ''' Moves up one page, undoing boom2. Here the row that is renumbered is the one brought
+    ''' Moves up one page, undoing stronaNizej. Here the row that is renumbered is the one brought
     ''' forward. After one Down, the row Label1-Label14 goes from 20-29 back to 0-9 and returns to
     ''' the front.
     ''' </summary>
-    Private Sub boom()
+    Private Sub stronaWyzej()
         Panel36.Enabled = True
         Panel37.Enabled = False
         gora = False
@@ -593,13 +593,13 @@ Partial Public Class cwiczenie_zapamietywanieLiczb
             Timer1.Start()
             listajuzjestzwiekszajaca = False
         End If
-        ' Up stays blocked until boom2 enables Panel37 again.
+        ' Up stays blocked until stronaNizej enables Panel37 again.
         Panel37.Enabled = False
         pozycjaslow -= 1
         Me.Focus()
     End Sub
 
     Private Sub Panel37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel37.Click
-        boom()
+        stronaWyzej()
     End Sub
 End Class
