@@ -459,13 +459,13 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien3
             ' This is an exact type match, so a control of a class derived from GroupBox or
             ' RadioButton would be skipped.
             If z.GetType Is GetType(GroupBox) Then
-                Dim ListaGroupBoxow As New List(Of RadioButton)
+                Dim ListaRadioButtonow As New List(Of RadioButton)
                 Dim ListaPowtorzeniaPoz As New List(Of Boolean)
 
                 For Each z2 As Object In z.controls
 
                     If z2.GetType Is GetType(RadioButton) Then
-                        ListaGroupBoxow.Add(z2)
+                        ListaRadioButtonow.Add(z2)
                         ListaPowtorzeniaPoz.Add(False)
                     ElseIf z2.GetType Is GetType(Label) Then
                         ' A fixed 349 by 64 box with AutoSize off makes long questions wrap inside
@@ -479,7 +479,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien3
                     ' the third RadioButton being the last control added to its GroupBox. On any
                     ' later pass every flag in ListaPowtorzeniaPoz is already True, and the While
                     ' loop would never end.
-                    If ListaGroupBoxow.Count > 2 Then
+                    If ListaRadioButtonow.Count > 2 Then
                         Dim i As Integer = 0
                         While i < 3
                             ' Draw an index from 0 to 2 until an unplaced option turns up, so the
@@ -487,23 +487,23 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien3
                             Dim nr As Integer = rand.Next(0, 3)
                             If ListaPowtorzeniaPoz(nr) = False Then
                                 ListaPowtorzeniaPoz(nr) = True
-                                ListaGroupBoxow(nr).Location = ListaPunktow.Item(i)
+                                ListaRadioButtonow(nr).Location = ListaPunktow.Item(i)
                                 i = i + 1
                             End If
 
                         End While
                         ' Whichever option was added to the GroupBox first starts out selected,
                         ' wherever it landed. Pressing sprawdź without choosing submits that one.
-                        ListaGroupBoxow(0).Checked = True
-                        ListaGroupBoxow(1).Checked = False
-                        ListaGroupBoxow(2).Checked = False
+                        ListaRadioButtonow(0).Checked = True
+                        ListaRadioButtonow(1).Checked = False
+                        ListaRadioButtonow(2).Checked = False
 
-                    ElseIf ListaGroupBoxow.Count = 2 Then
+                    ElseIf ListaRadioButtonow.Count = 2 Then
                         ' Two-option groups are not shuffled. They take the first two slots in
                         ' collection order and keep the checked state set in the designer. A
                         ' repeat pass for later controls would only set the same positions again.
-                        For i As Integer = 0 To ListaGroupBoxow.Count - 1
-                            ListaGroupBoxow(i).Location = ListaPunktow(i)
+                        For i As Integer = 0 To ListaRadioButtonow.Count - 1
+                            ListaRadioButtonow(i).Location = ListaPunktow(i)
                         Next
                     End If
 

@@ -391,15 +391,15 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien6
         punktyPozycjiRadioButtonow.Add(pozycja_2)
         punktyPozycjiRadioButtonow.Add(pozycja_3)
 
-        For Each Godzina As Object In Panel2.Controls
-            If Godzina.GetType Is GetType(GroupBox) Then
+        For Each grupa As Object In Panel2.Controls
+            If grupa.GetType Is GetType(GroupBox) Then
 
                 Dim listaRadioButtonow As New List(Of RadioButton)
                 Dim listaBoolPomocnicza As New List(Of Boolean)
 
-                ' Godzina is typed as Object, so .controls, .location and the rest are late-bound
+                ' grupa is typed as Object, so .controls, .location and the rest are late-bound
                 ' and need Option Strict Off.
-                For Each podpunkt As Object In Godzina.controls
+                For Each podpunkt As Object In grupa.controls
                     ' GetType Is matches the exact type only, so a subclass of RadioButton or
                     ' Label would be ignored.
                     If podpunkt.GetType Is GetType(RadioButton) Then

@@ -420,27 +420,27 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien2
         ListaPoz.Add(poz1)
         ListaPoz.Add(poz2)
         ListaPoz.Add(poz3)
-        For Each kontolka As Object In Me.Panel2.Controls
-            If kontolka.GetType() Is GetType(System.Windows.Forms.GroupBox) Then
-                Dim ListaToKTOREGO As New List(Of System.Windows.Forms.RadioButton)
-                Dim ListaTFkatatrofa As New List(Of Boolean)
-                For Each gupas As Object In kontolka.controls
-                    If gupas.GetType Is GetType(System.Windows.Forms.RadioButton) Then
-                        ListaToKTOREGO.Add(gupas)
-                        ListaTFkatatrofa.Add(False)
-                    ElseIf gupas.GetType Is GetType(System.Windows.Forms.Label) Then
+        For Each kontrolka As Object In Me.Panel2.Controls
+            If kontrolka.GetType() Is GetType(System.Windows.Forms.GroupBox) Then
+                Dim ListaRadioButtonow As New List(Of System.Windows.Forms.RadioButton)
+                Dim ListaZajetychPozycji As New List(Of Boolean)
+                For Each dziecko As Object In kontrolka.controls
+                    If dziecko.GetType Is GetType(System.Windows.Forms.RadioButton) Then
+                        ListaRadioButtonow.Add(dziecko)
+                        ListaZajetychPozycji.Add(False)
+                    ElseIf dziecko.GetType Is GetType(System.Windows.Forms.Label) Then
                         ' AutoSize must be off for the fixed 349x64 size to take effect. The fixed
                         ' size lets long questions wrap inside the group instead of running past
                         ' its edge.
-                        gupas.location = New Point(15, 21)
-                        gupas.autosize = False
-                        gupas.size = New Size(349, 64)
+                        dziecko.location = New Point(15, 21)
+                        dziecko.autosize = False
+                        dziecko.size = New Size(349, 64)
                     End If
                     ' This check runs after every child, not once per group, so it depends on the
                     ' radio buttons being the last children added to each GroupBox. In a
                     ' three-answer group the two-answer layout is applied first, when the count
                     ' reaches 2, and the shuffle then replaces it.
-                    If ListaToKTOREGO.Count > 2 Then
+                    If ListaRadioButtonow.Count > 2 Then
 
                         Dim nr As Integer = 0
                         ' Rejection sampling that builds a random permutation. Each draw picks an
@@ -449,22 +449,22 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien2
                         ' button 1 at y=138.
                         While nr < 3
                             Dim tmp As Integer = rand.Next(0, 3)
-                            If ListaTFkatatrofa(tmp) = False Then
-                                ListaTFkatatrofa(tmp) = True
-                                ListaToKTOREGO(tmp).Location = ListaPoz.Item(nr)
+                            If ListaZajetychPozycji(tmp) = False Then
+                                ListaZajetychPozycji(tmp) = True
+                                ListaRadioButtonow(tmp).Location = ListaPoz.Item(nr)
                                 nr += 1
                             End If
                         End While
                         ' Index 0 is the first radio button in the group's Controls order, not the
                         ' designer's default. One answer is always preselected, so pressing
                         ' "sprawdź" without choosing still records an answer.
-                        ListaToKTOREGO.Item(0).Checked = True
-                        ListaToKTOREGO.Item(1).Checked = False
-                        ListaToKTOREGO.Item(2).Checked = False
+                        ListaRadioButtonow.Item(0).Checked = True
+                        ListaRadioButtonow.Item(1).Checked = False
+                        ListaRadioButtonow.Item(2).Checked = False
 
-                    ElseIf ListaToKTOREGO.Count = 2 Then
-                        For i As Integer = 0 To ListaToKTOREGO.Count - 1
-                            ListaToKTOREGO.Item(i).Location = ListaPoz.Item(i)
+                    ElseIf ListaRadioButtonow.Count = 2 Then
+                        For i As Integer = 0 To ListaRadioButtonow.Count - 1
+                            ListaRadioButtonow.Item(i).Location = ListaPoz.Item(i)
                         Next
                     End If
 
