@@ -435,7 +435,7 @@ Public Class cwiczenie_RozsypaneSlowa
             .Size = New Size(276, 382)
             .Location = New Point((panel.Width - 276) / 2, (panel.Height - 382) / 2)
             .BorderStyle = BorderStyle.FixedSingle
-            .BackColor = Color.FromArgb(CType(CType(85, Byte), Integer), CType(CType(164, Byte), Integer), CType(CType(235, Byte), Integer))
+            .BackColor = Color.FromArgb(85, 164, 235)
         End With
         panel.Controls.Add(panel_odpowiedzi2)
 

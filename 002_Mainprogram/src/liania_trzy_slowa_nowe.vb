@@ -428,7 +428,7 @@ Public Class liania_trzy_slowa_nowe
 
     LiniaTrzySlowa_nm.generujIloscWierszy(poziom)
 
-    Panel2_nieRes.BackColor = Color.FromArgb(CType(CType(105, Byte), Integer), CType(CType(184, Byte), Integer), CType(CType(255, Byte), Integer))
+    Panel2_nieRes.BackColor = Color.FromArgb(105, 184, 255)
     licznik = 0
     pytanieczyzwiekszycPoziom = False
     Button2_nieRes.Enabled = False
@@ -478,7 +478,7 @@ Public Class liania_trzy_slowa_nowe
     LiniaTrzySlowa_nm.generujIloscWierszy(poziom)
     Panel3_nieRes.Enabled = True
 
-    Panel2_nieRes.BackColor = Color.FromArgb(CType(CType(105, Byte), Integer), CType(CType(184, Byte), Integer), CType(CType(255, Byte), Integer))
+    Panel2_nieRes.BackColor = Color.FromArgb(105, 184, 255)
     licznik = 0
     pytanieczyzwiekszycPoziom = False
     Button2_nieRes.Enabled = False
@@ -519,7 +519,7 @@ Public Class liania_trzy_slowa_nowe
     LiniaTrzySlowa_nm.generujIloscWierszy(poziom)
     Panel3_nieRes.Enabled = True
 
-    Panel2_nieRes.BackColor = Color.FromArgb(CType(CType(105, Byte), Integer), CType(CType(184, Byte), Integer), CType(CType(255, Byte), Integer))
+    Panel2_nieRes.BackColor = Color.FromArgb(105, 184, 255)
     licznik = 0
     pytanieczyzwiekszycPoziom = False
     Button2_nieRes.Enabled = False
