@@ -239,9 +239,7 @@ Public Class dzien1_zadanie2_nw
         TextBox1_nieRes.Focus()
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim lokalizacjapaska As New Point
-        lokalizacjapaska = Nothing
-        lokalizacjapaska = Panel6.Location
+        Dim lokalizacjapaska As Point = Panel6.Location
         lokalizacjapaska.X = lokalizacjapaska.X - 1
         Panel6.Location = lokalizacjapaska
         ' The bar moves 1 px per 2500 ms tick, so it reaches -120 after 120 ticks. A round
