@@ -155,6 +155,14 @@ Public Class CourseTests
         Return obj.GetType().GetField(nazwa, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(obj)
     End Function
 
+    ''' <summary>A shown 1280x800 window holding the task, as a day form holds it.</summary>
+    Private Shared Function Gospodarz(zad As Control) As Form
+        Dim okno As New Form With {.Size = New Size(1280, 800)}
+        okno.Show()
+        okno.Controls.Add(zad)
+        Return okno
+    End Function
+
     Private Shared Sub Wywolaj(obj As Object, metoda As String, ParamArray argumenty() As Object)
         obj.GetType().GetMethod(metoda, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(obj, argumenty)
     End Sub
@@ -165,10 +173,8 @@ Public Class CourseTests
     ''' </summary>
     <Fact>
     Public Sub Dzien1Zadanie1_PoPomylce_NastepnaRundaBezCzerwonychRamek()
-        Dim okno As New Form With {.Size = New Size(1280, 800)}
-        okno.Show()
         Dim zad As New dzien1_zadanie1
-        okno.Controls.Add(zad)
+        Dim okno As Form = Gospodarz(zad)
         zad.start(1)
         zad.Timer1.Stop()
         ' Every picture is put 100 px off its place, so each one is a miss.
@@ -189,10 +195,8 @@ Public Class CourseTests
     ''' </summary>
     <Fact>
     Public Sub Dzien1Zadanie3_KolejnaRunda_ZwalniaSlowaIZaslaniaDalej()
-        Dim okno As New Form With {.Size = New Size(1280, 800)}
-        okno.Show()
         Dim zad As New dzien1_zadanie3
-        okno.Controls.Add(zad)
+        Dim okno As Form = Gospodarz(zad)
         zad.start(1)
         For i = 1 To 5
             Wywolaj(zad, "Timer2_Tick", Nothing, EventArgs.Empty)
@@ -217,10 +221,8 @@ Public Class CourseTests
     ''' </summary>
     <Fact>
     Public Sub Dzien1Zadanie4_OdpowiedzNie_ChowaPytanieIDajeNowaRunde()
-        Dim okno As New Form With {.Size = New Size(1280, 800)}
-        okno.Show()
         Dim zad As New dzien1_zadanie4
-        okno.Controls.Add(zad)
+        Dim okno As Form = Gospodarz(zad)
         zad.start(1)
         For i = 1 To 3
             zad.Refresh_me()
@@ -242,10 +244,8 @@ Public Class CourseTests
     ''' </summary>
     <Fact>
     Public Sub Dzien5RozszerzoneSlowa_DrugaRunda_MaPodpisPunktow()
-        Dim okno As New Form With {.Size = New Size(1280, 800)}
-        okno.Show()
         Dim zad As New dzien5_rozszerzoneslowa
-        okno.Controls.Add(zad)
+        Dim okno As Form = Gospodarz(zad)
         zad.Start(1)
         Wywolaj(zad, "Timer2_Tick", Nothing, EventArgs.Empty)
         Wywolaj(zad, "Timer2_Tick", Nothing, EventArgs.Empty)
