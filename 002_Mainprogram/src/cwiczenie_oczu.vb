@@ -60,26 +60,21 @@ Public Class cwiczenie_oczu
 
                 'test defender
                 Dim ile_poza_zasiegiem As Integer = 0
-                ' An existing circle is counted only when the candidate is more than 72 px from it
-                ' on the X axis and also on the Y axis. 72 is the 70 px edge plus 2 px, so a
-                ' counted circle cannot touch the candidate.
+                ' An existing circle is counted when the candidate is more than 72 px from it on
+                ' the X axis or on the Y axis. 72 is the 70 px edge plus 2 px, so a counted circle
+                ' cannot touch the candidate, and the candidate is accepted only when every circle
+                ' is counted.
                 For p = 0 To (listaKwadratow.Count - 1)
 
-                    If (listaKwadratow(p).Location.X - 72) <= st_X AndAlso st_X <= (listaKwadratow(p).Location.X + 72) Then 'jesli w przedziale
+                    If (listaKwadratow(p).Location.X - 72) <= st_X AndAlso st_X <= (listaKwadratow(p).Location.X + 72) AndAlso (listaKwadratow(p).Location.Y - 72) <= st_Y AndAlso st_Y <= (listaKwadratow(p).Location.Y + 72) Then 'jesli w przedziale
                         'nie rob nic
                     Else 'jeśli poza przedziałem
-
-                        If (listaKwadratow(p).Location.Y - 72) <= st_Y AndAlso st_Y <= (listaKwadratow(p).Location.Y + 72) Then 'jesli w przedziale
-                            'nie rob nic
-                        Else 'jeśli poza przedziałem
-                            ile_poza_zasiegiem += 1
-                        End If
-
+                        ile_poza_zasiegiem += 1
                     End If
 
 
                 Next
-                If ile_poza_zasiegiem = (listaKwadratow.Count - 1) Then
+                If ile_poza_zasiegiem = listaKwadratow.Count Then
                     listaKwadratow.Add(pane2)
                     Exit While
 
