@@ -152,6 +152,16 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class1
                 Next
                 listaR.Add(wyraR)
             Next
+        ElseIf rodzaj = 2 Then
+            ' Words for both sides are two letters longer than the strings of the same level, as
+            ' in the extended-words exercise, since the shortest word list holds 3-letter words.
+            Dim slowa As List(Of String) = CallByName(zasoby, "lista_" & (poszer + 2) & "literowa", CallType.Get)
+            slowa.Clear()
+            CallByName(zasoby, "GenerujLista" & (poszer + 2) & "Literowa", CallType.Method)
+            For i1 As Integer = 0 To ile - 1
+                slowoL.Add(slowa(randomNum.Next(0, slowa.Count)))
+                slowoR.Add(slowa(randomNum.Next(0, slowa.Count)))
+            Next
         End If
 
         For i As Integer = 0 To ile - 1
