@@ -262,8 +262,8 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class2
     Private slowoR1 As New List(Of String)
     Private randomNum As New Random()
     ''' <summary>
-    ''' rodzaj 0 fills the lists with letters and 1 with digits. poziom sets both the string length
-    ''' and the panel width.
+    ''' rodzaj 0 fills the lists with letters, 1 with digits and any other value with words. poziom
+    ''' sets both the string length and the panel width.
     ''' </summary>
     Public Sub generujIloscWierszy(ByRef _panel As System.Windows.Forms.Panel, ByVal wysKomurki As Integer, ByVal rodzaj As Integer, ByVal poziom As Integer)
         _panel.Controls.Clear()
@@ -379,6 +379,17 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class2
                 listaR1.Add(name)
             Next
         Else
+            ' Words two letters longer than the strings of the same level, as in the
+            ' extended-words exercise, since the shortest word list holds 3-letter words.
+            Dim slowa As List(Of String) = CallByName(zasoby, "lista_" & (ile_cyfr + 2) & "literowa", CallType.Get)
+            slowa.Clear()
+            CallByName(zasoby, "GenerujLista" & (ile_cyfr + 2) & "Literowa", CallType.Method)
+            For i As Integer = 0 To iloscWierszy - 1 Step 1
+                slowoL.Add(slowa(randomNum.Next(0, slowa.Count)))
+                slowoL1.Add(slowa(randomNum.Next(0, slowa.Count)))
+                slowoR.Add(slowa(randomNum.Next(0, slowa.Count)))
+                slowoR1.Add(slowa(randomNum.Next(0, slowa.Count)))
+            Next
         End If
         For i As Integer = 0 To iloscWierszy - 1 Step 1
             Dim _goodtable As New TableLayoutPanel
