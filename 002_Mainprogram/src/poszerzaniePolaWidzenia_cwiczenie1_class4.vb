@@ -104,7 +104,15 @@ Public Class poszerzaniePolaWidzenia_cwiczenie1_class4
 	            listaR.Add(zal)
 			Next
         ElseIf rodzaj = 2 Then
-			
+			' Words two letters longer than the strings of the same level, as in the extended-words
+			' exercise, since the shortest word list holds 3-letter words.
+			Dim slowa As List(Of String) = CallByName(zasoby, "lista_" & (pog + 2) & "literowa", CallType.Get)
+			slowa.Clear()
+			CallByName(zasoby, "GenerujLista" & (pog + 2) & "Literowa", CallType.Method)
+			For i As Integer = 0 To fullPoziom - 1
+				slowoL.Add(slowa(randomNum.Next(0, slowa.Count)))
+				slowoR.Add(slowa(randomNum.Next(0, slowa.Count)))
+			Next
 		End If
 
 
