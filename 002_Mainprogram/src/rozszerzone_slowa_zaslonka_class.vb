@@ -192,9 +192,9 @@ Public Class rozszerzone_slowa_zaslonka_class
                         polozenieWiersza = -1
 
                         Dim get_ret As Boolean = False
-                        ' This path passes the round at a fixed 6 or more correct answers, where
-                        ' the button path uses half the answered rows.
-                        If refresher_poszerzajacy >= 6 Then get_ret = True
+                        ' Same pass mark as the button path: half the answered rows, rounded
+                        ' down.
+                        If refresher_poszerzajacy >= Math.Floor((iloscWierszy - 1) / 2) Then get_ret = True
                         checker(get_ret)
 
                     Else
