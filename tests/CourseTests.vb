@@ -261,6 +261,28 @@ Public Class CourseTests
     End Sub
 
     ''' <summary>
+    ''' The eye exercise with its most circles (20 after the first) on a day-sized panel places
+    ''' them all, and no two of them overlap.
+    ''' </summary>
+    <Fact>
+    Public Sub CwiczenieOczu_DwadziesciaOkregow_NieNachodzaNaSiebie()
+        Dim oczy As New cwiczenie_oczu With {.TopLevel = False, .FormBorderStyle = FormBorderStyle.None, .Size = New Size(1100, 604)}
+        Dim okno As Form = Gospodarz(oczy)
+        oczy.Show()
+        oczy.NumericUpDown1.Value = 20
+        oczy.Button1.PerformClick()
+        oczy.Timer1.Stop()
+        Dim kola As List(Of ShapedPanel) = Pole(oczy, "listaKwadratow")
+        Assert.Equal(21, kola.Count)
+        For a = 0 To kola.Count - 1
+            For b = a + 1 To kola.Count - 1
+                Assert.False(kola(a).Bounds.IntersectsWith(kola(b).Bounds), "circles " & a & " and " & b & " overlap")
+            Next
+        Next
+        okno.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' The pair check of the days' letter pairs (PPW_cwiczenie1_nw): a letter typed in place of
     ''' another is wrong, also when it is the plain form of an accented letter already typed right,
     ''' and so is an answer with an extra character; the pair typed in any order is right.

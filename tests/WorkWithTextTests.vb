@@ -111,4 +111,58 @@ Public Class WorkWithTextTests
         Assert.Equal(3, cw.punkty)
         Assert.Equal("0", zostalo.Text)
     End Sub
+
+    Private Shared Function Teksty(c As Control) As IEnumerable(Of String)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) If(TypeOf k Is Label, {k.Text}, Teksty(k)))
+    End Function
+
+    ''' <summary>
+    ''' The field-of-view row builders with rodzaj 2 (words), on a panel one row tall: the row
+    ''' shows a word on each side, at level 5 a 3-letter one.
+    ''' </summary>
+    <Fact>
+    Public Sub FieldOfViewWordRowsHoldWords()
+        For Each generator As Object In {New poszerzaniePolaWidzenia_cwiczenie1_class1, New poszerzaniePolaWidzenia_cwiczenie1_class2, New poszerzaniePolaWidzenia_cwiczenie1_class4}
+            Dim panel As New Panel With {.Width = 600, .Height = 30}
+            Dim rodzic As New Panel With {.Width = 800, .Height = 600}
+            rodzic.Controls.Add(panel)
+            If TypeOf generator Is poszerzaniePolaWidzenia_cwiczenie1_class4 Then
+                generator.generujIloscWierszy(panel, 30, 2, 5, 0, panel)
+            Else
+                generator.generujIloscWierszy(panel, 30, 2, 5)
+            End If
+            Dim slowa = Teksty(panel).Where(Function(t) t <> "•").ToList()
+            Assert.True(slowa.Count >= 2, generator.GetType().Name)
+            Assert.All(slowa, Sub(t) Assert.Equal(3, t.Length))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Extended words (roszerzone_slowa) on a panel of 9 rows: a round of 8 answers ended with
+    ''' Enter passes at the button's mark, half of them, so 4 right answers raise the level.
+    ''' </summary>
+    <Fact>
+    Public Sub ExtendedWordsRoundEndedWithEnterPassesAtHalf()
+        Dim prywatne = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim myProject As Type = GetType(Zasoby).Assembly.GetType("Main_program.My.MyProject")
+        Dim forms As Object = myProject.GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(Nothing)
+        Dim okno As roszerzone_slowa = forms.roszerzone_slowa
+        okno.Show()
+        okno.Panel3_nieRes.Height = 300
+        GetType(roszerzone_slowa).GetMethod("Rozpocznij", prywatne).Invoke(okno, {1})
+        GetType(roszerzone_slowa).GetMethod("Timer2_Tick", prywatne).Invoke(okno, {Nothing, EventArgs.Empty})
+        Dim slowa As Rozszerzone_slowa_class = GetType(roszerzone_slowa).GetField("Rozszerzone_slowa_class", prywatne).GetValue(okno)
+        Dim zaslonka As Object = GetType(roszerzone_slowa).GetField("rozszerzone_slowa_zaslonka_class", prywatne).GetValue(okno)
+        Dim pole As TextBox = zaslonka.GetType().GetField("T", prywatne).GetValue(zaslonka)
+        Dim enter As Reflection.MethodInfo = zaslonka.GetType().GetMethod("T_TextChanged", prywatne)
+        For wiersz = 0 To 7
+            enter.Invoke(zaslonka, {pole, New KeyEventArgs(Keys.Enter)})
+            pole.Text = If(wiersz < 4, slowa.slowoL(wiersz) & " " & slowa.slowoR(wiersz), "-")
+            enter.Invoke(zaslonka, {pole, New KeyEventArgs(Keys.Enter)})
+        Next
+        enter.Invoke(zaslonka, {pole, New KeyEventArgs(Keys.Enter)})
+        Assert.Equal(2, CInt(GetType(roszerzone_slowa).GetField("poziom", prywatne).GetValue(okno)))
+        okno.Timer2.Stop()
+        okno.Close()
+    End Sub
 End Class
