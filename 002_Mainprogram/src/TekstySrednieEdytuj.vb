@@ -28,13 +28,13 @@ Public Class TekstySrednieEdytuj
         Else
             ' The file holds each text as "**  " + text + newline. Splitting on "*" leaves empty
             ' pieces between the two asterisks. Only pieces longer than 10 characters are kept,
-            ' and each keeps its leading spaces and trailing newline.
+            ' each without the spaces and newline around it, so a save and reload keeps it as is.
             Dim result() As String = tekst.Split("*")
 
             Dim linia As String = ""
             For i As Integer = 0 To result.Length - 1
                 If result(i).Length > 10 Then
-                    listaTekstow.Add(result(i))
+                    listaTekstow.Add(result(i).Trim())
                     ' Each list item's text is its index in listaTekstow. Button3_Click depends on
                     ' this to find the entry to remove.
                     ListBox1.Items.Add((listaTekstow.Count - 1).ToString)
@@ -136,8 +136,8 @@ Public Class TekstySrednieEdytuj
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         dodajczyzmien = True
         ' The new entry is numbered with the current count, which matches the index the text will
-        ' get in listaTekstow.
-        ListBox1.Items.Add(ListBox1.Items.Count.ToString)
+        ' get in listaTekstow. A second click before saving adds no second entry.
+        If ListBox1.Items.Count = listaTekstow.Count Then ListBox1.Items.Add(ListBox1.Items.Count.ToString)
         RichTextBox1.Text = ""
         ' The list is locked so a selection cannot replace the text before it is saved.
         ListBox1.Enabled = False
@@ -222,7 +222,7 @@ Public Class TekstySrednieEdytuj
                 Dim linia As String = ""
                 For i As Integer = 0 To result.Length - 1
                     If result(i).Length > 10 Then
-                        listaTekstow.Add(result(i))
+                        listaTekstow.Add(result(i).Trim())
                         ListBox1.Items.Add((listaTekstow.Count - 1).ToString)
 
                     End If
@@ -288,7 +288,7 @@ Public Class TekstySrednieEdytuj
                 Dim linia As String = ""
                 For i As Integer = 0 To result.Length - 1
                     If result(i).Length > 10 Then
-                        listaTekstow.Add(result(i))
+                        listaTekstow.Add(result(i).Trim())
                         ListBox1.Items.Add((listaTekstow.Count - 1).ToString)
 
                     End If
