@@ -105,13 +105,14 @@ Public Class Czytelnia
     ''' <summary>
     ''' Draws the decoded image into a new Bitmap so the file stream can be closed at once. A Bitmap
     ''' built straight from a file or stream keeps it open for the Bitmap's lifetime, which would
-    ''' stop the cover being replaced or its folder being deleted.
+    ''' stop the cover being replaced or its folder being deleted. The copy takes the default 32-bit
+    ''' format, since no Graphics can draw on an indexed one such as a greyscale JPEG's.
     ''' </summary>
     Private Shared Function SafeImageFromFile(ByVal path As String) As Bitmap
         Dim bmp As Bitmap = Nothing
         Using fs As New FileStream(path, FileMode.Open, FileAccess.Read)
             Using img As New Bitmap(fs)
-                bmp = New Bitmap(img.Width, img.Height, img.PixelFormat)
+                bmp = New Bitmap(img.Width, img.Height)
                 Using g As Graphics = Graphics.FromImage(bmp)
                     g.DrawImage(img, Point.Empty)
                     g.Flush()
