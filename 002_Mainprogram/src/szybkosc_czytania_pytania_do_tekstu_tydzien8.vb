@@ -41,12 +41,14 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     End Sub
 
     ''' <summary>
-    ''' Every check handler follows this pattern. It disables the group, then colours only the
-    ''' chosen button: LightGreen with 5 points if right, Tomato if wrong. Either way it counts the
-    ''' question as answered.
+    ''' Every check handler follows this pattern. With no option chosen it does nothing and the
+    ''' question stays open. Otherwise it disables the group, then colours only the chosen button:
+    ''' LightGreen with 5 points if right, Tomato if wrong. Either way it counts the question as
+    ''' answered.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         'prawidłowe '180-250 słów/minute'
+        If Not RadioButton2.Checked AndAlso Not RadioButton1.Checked AndAlso Not RadioButton3.Checked Then Return
         GroupBox1.Enabled = False
 
         ' The right answer is tested first. The ElseIf branches list the wrong options of this
@@ -70,6 +72,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         'prawidłowe tak 
+        If Not RadioButton6.Checked AndAlso Not RadioButton5.Checked Then Return
         GroupBox2.Enabled = False
 
         If (RadioButton6.Checked = True) Then
@@ -88,6 +91,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
         'prawidłowe Wymawianiem w myślach czytanych słów.
+        If Not RadioButton10.Checked AndAlso Not RadioButton11.Checked AndAlso Not RadioButton12.Checked Then Return
         GroupBox4.Enabled = False
 
         If (RadioButton10.Checked = True) Then
@@ -105,6 +109,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
         'prawidłowe Sakady 
+        If Not RadioButton9.Checked AndAlso Not RadioButton8.Checked AndAlso Not RadioButton7.Checked Then Return
         GroupBox3.Enabled = False
 
         If (RadioButton9.Checked = True) Then
@@ -126,6 +131,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button6.Click
         'prawidłowe  '70 – 75%' 
+        If Not RadioButton18.Checked AndAlso Not RadioButton17.Checked AndAlso Not RadioButton16.Checked Then Return
         GroupBox6.Enabled = False
 
         If (RadioButton18.Checked = True) Then
@@ -143,6 +149,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
 
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button5.Click
         'prawidłowe '600 słów/minute' 
+        If Not RadioButton14.Checked AndAlso Not RadioButton15.Checked AndAlso Not RadioButton13.Checked Then Return
         GroupBox5.Enabled = False
 
         If (RadioButton14.Checked = True) Then
@@ -160,6 +167,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
 
     Private Sub Button8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button8.Click
         'prawidłowe '1993 roku' 
+        If Not RadioButton24.Checked AndAlso Not RadioButton23.Checked AndAlso Not RadioButton22.Checked Then Return
         GroupBox8.Enabled = False
 
         If (RadioButton24.Checked = True) Then
@@ -177,6 +185,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
 
     Private Sub Button9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button9.Click
         'prawidłowe Objęcie wzrokiem całego tekstu.
+        If Not RadioButton27.Checked AndAlso Not RadioButton26.Checked AndAlso Not RadioButton25.Checked Then Return
         GroupBox9.Enabled = False
 
         If (RadioButton27.Checked = True) Then
@@ -198,6 +207,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     ''' </summary>
     Private Sub Button12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button12.Click
         'prawidłowe 5 do 9 mnemonów. 
+        If Not RadioButton36.Checked AndAlso Not RadioButton34.Checked AndAlso Not RadioButton35.Checked Then Return
         GroupBox12.Enabled = False
 
         If (RadioButton36.Checked = True) Then
@@ -215,6 +225,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
 
     Private Sub Button10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button10.Click
         'prawidłowe ruchem ust w czasie czytania.
+        If Not RadioButton29.Checked AndAlso Not RadioButton30.Checked AndAlso Not RadioButton28.Checked Then Return
         GroupBox10.Enabled = False
 
         If (RadioButton29.Checked = True) Then
@@ -232,6 +243,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
 
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button7.Click
         'prawidłowe 2009 roku 
+        If Not RadioButton20.Checked AndAlso Not RadioButton21.Checked AndAlso Not RadioButton19.Checked Then Return
         GroupBox7.Enabled = False
 
         If (RadioButton20.Checked = True) Then
@@ -252,6 +264,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     ''' </summary>
     Private Sub Button11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button11.Click
         'prawidłowe w Moskiewskiej Akademii Nauk 
+        If Not RadioButton31.Checked AndAlso Not RadioButton33.Checked AndAlso Not RadioButton32.Checked Then Return
         GroupBox11.Enabled = False
 
         If (RadioButton31.Checked = True) Then
@@ -269,6 +282,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
 
     Private Sub Button14_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button14.Click
         'prawidłowe 9 tysięcy. 
+        If Not RadioButton41.Checked AndAlso Not RadioButton40.Checked AndAlso Not RadioButton42.Checked Then Return
         GroupBox14.Enabled = False
 
         If (RadioButton41.Checked = True) Then
@@ -290,6 +304,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     ''' </summary>
     Private Sub Button13_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button13.Click
         'prawidłowe nie
+        If Not RadioButton38.Checked AndAlso Not RadioButton39.Checked Then Return
         GroupBox13.Enabled = False
 
         If (RadioButton38.Checked = True) Then
@@ -308,6 +323,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     ''' </summary>
     Private Sub Button16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button16.Click
         'prawidłowe tak 
+        If Not RadioButton47.Checked AndAlso Not RadioButton48.Checked Then Return
         GroupBox16.Enabled = False
 
         If (RadioButton47.Checked = True) Then
@@ -326,6 +342,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     ''' </summary>
     Private Sub Button15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button15.Click
         'prawidłowe nie 
+        If Not RadioButton44.Checked AndAlso Not RadioButton45.Checked Then Return
         GroupBox15.Enabled = False
 
         If (RadioButton44.Checked = True) Then
@@ -343,6 +360,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     ''' </summary>
     Private Sub Button18_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button18.Click
         'prawidłowe z 292 do 488 słów/minutę. 
+        If Not RadioButton53.Checked AndAlso Not RadioButton54.Checked AndAlso Not RadioButton52.Checked Then Return
         GroupBox18.Enabled = False
 
         If (RadioButton53.Checked = True) Then
@@ -360,6 +378,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
 
     Private Sub Button17_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button17.Click
         'prawidłowe przewidywaniem 
+        If Not RadioButton50.Checked AndAlso Not RadioButton51.Checked AndAlso Not RadioButton49.Checked Then Return
         GroupBox17.Enabled = False
 
         If (RadioButton50.Checked = True) Then
@@ -379,6 +398,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     Private Sub Button20_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button20.Click
         ' GroupBox20 is displayed as question "19." and GroupBox19 as "20.", so this handler
         ' scores question 19.
+        If Not RadioButton58.Checked AndAlso Not RadioButton60.Checked AndAlso Not RadioButton59.Checked Then Return
         GroupBox20.Enabled = False
 
         If (RadioButton58.Checked = True) Then
@@ -398,6 +418,7 @@ Public Class szybkosc_czytania_pytania_do_tekstu_tydzien8
     Private Sub Button19_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button19.Click
         ' This handler scores the question shown as "20.". The right answer is the top option,
         ' RadioButton57.
+        If Not RadioButton57.Checked AndAlso Not RadioButton56.Checked AndAlso Not RadioButton55.Checked Then Return
         GroupBox19.Enabled = False
 
         If (RadioButton57.Checked = True) Then
