@@ -163,6 +163,31 @@ Public Class ReadingTests
     End Sub
 
     ''' <summary>
+    ''' In the quizzes of weeks 8 and 9 a question checked before any answer is picked stays open;
+    ''' once answered, it is locked.
+    ''' </summary>
+    <Fact>
+    Public Sub AQuestionOfWeeks8And9CheckedWithNoAnswerStaysOpen()
+        For Each pytania As Form In {New szybkosc_czytania_pytania_do_tekstu_tydzien8, New szybkosc_czytania_pytania_do_tekstu_tydzien9}
+            Pokaz(pytania)
+            ' Under Mono the radio that takes the focus on showing gets checked; no answer is picked.
+            For i As Integer = 1 To 20
+                For Each odpowiedz In Kontrolka(Of GroupBox)(pytania, "GroupBox" & i.ToString).Controls.OfType(Of RadioButton)()
+                    odpowiedz.Checked = False
+                Next
+            Next
+            For i As Integer = 1 To 20
+                Kontrolka(Of Button)(pytania, "Button" & i.ToString).PerformClick()
+                Assert.True(Kontrolka(Of GroupBox)(pytania, "GroupBox" & i.ToString).Enabled)
+            Next
+            Kontrolka(Of RadioButton)(pytania, "RadioButton6").Checked = True
+            Kontrolka(Of Button)(pytania, "Button2").PerformClick()
+            Assert.False(Kontrolka(Of GroupBox)(pytania, "GroupBox2").Enabled)
+            pytania.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' The week's reading, revealed tick by tick from its start button, turns its last page and
     ''' shows the closing panel; the form then closes.
     ''' </summary>
@@ -226,6 +251,30 @@ Public Class ReadingTests
     End Sub
 
     ''' <summary>
+    ''' A book whose cover is a greyscale JPEG shows that cover in the reading room.
+    ''' </summary>
+    <Fact>
+    Public Sub AGreyscaleCoverIsShownInTheReadingRoom()
+        Dim nazwa As String = "czytanie_" & Guid.NewGuid().ToString("N")
+        Dim folder As String = Path.Combine(Katalog, "Książki", nazwa)
+        Directory.CreateDirectory(folder)
+        Try
+            File.WriteAllText(Path.Combine(folder, nazwa & ".txt"), "Ala ma kota. Kot ma Alę.")
+            File.WriteAllBytes(Path.Combine(folder, nazwa & ".jpg"), Convert.FromBase64String("/9j/4AAQSkZJRgABAQAAAQABAAD/2wBDAAMCAgICAgMCAgIDAwMDBAYEBAQEBAgGBgUGCQgKCgkICQkKDA8MCgsOCwkJDRENDg8QEBEQCgwSExIQEw8QEBD/wAALCAAIAAgBAREA/8QAFAABAAAAAAAAAAAAAAAAAAAAAf/EABcQAAMBAAAAAAAAAAAAAAAAAAAZZqP/2gAIAQEAAD8AGmUep//Z"))
+            Using okno As New Form
+                Dim czytelnia As New Czytelnia
+                okno.Controls.Add(czytelnia)
+                okno.Show()
+                czytelnia.ListBox1.SelectedIndex = czytelnia.ListBox1.Items.IndexOf(nazwa)
+                Assert.NotNull(czytelnia.PictureBox1.BackgroundImage)
+                Assert.Equal(New Size(8, 8), czytelnia.PictureBox1.BackgroundImage.Size)
+            End Using
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A word list opened in Edytuj_slowa, extended through dodajSlowa_okno and saved, is read back
     ''' from its file with the new words, one per line.
     ''' </summary>
@@ -284,10 +333,26 @@ Public Class ReadingTests
             edytor.ListBox1.SelectedIndex = 0
             edytor.RichTextBox1.Text = "Zmieniony tekst o jeziorze."
             edytor.Button2.PerformClick()
-            Assert.Contains("Zmieniony tekst o jeziorze.", File.ReadAllText(plik))
+            Dim zapisany As String = File.ReadAllText(plik)
+            Assert.Contains("Zmieniony tekst o jeziorze.", zapisany)
+            ' Saving again, with nothing changed, leaves the file as it was.
+            edytor.Button2.PerformClick()
+            Assert.Equal(zapisany, File.ReadAllText(plik))
         Finally
             File.WriteAllBytes(plik, dawny)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Two clicks on "Dodaj nowy tekst" before saving add one entry for the new text, not two.
+    ''' </summary>
+    <Fact>
+    Public Sub TwoClicksOnAddNewTextAddOneEntry()
+        Dim edytor As New TekstySrednieEdytuj
+        edytor.Show()
+        edytor.Button1.PerformClick()
+        edytor.Button1.PerformClick()
+        Assert.Equal(edytor.listaTekstow.Count + 1, edytor.ListBox1.Items.Count)
     End Sub
 
     ''' <summary>
