@@ -263,8 +263,8 @@ Public Class Liczenie_w_pamieci_Class
             Next
             l.Add(j)
             Dim oo As Boolean = False
-            ' Each other equal count moves j one further, so l holds the first and last index a
-            ' tied value can take. For counts 1, 3, 3 the value 3 gives l = 1 and 2.
+            ' Each other equal count moves j one further, so l holds every index a tied value can
+            ' take. For counts 1, 3, 3, 3 the value 3 gives l = 1, 2 and 3.
             For ii As Integer = 0 To lista_druga.Count - 1
                 If x = lista_druga(ii) And (i = ii) = False Then
                     oo = True
@@ -272,7 +272,7 @@ Public Class Liczenie_w_pamieci_Class
                 End If
             Next
             If oo Then
-                l.Add(j)
+                l.AddRange(Enumerable.Range(l(0) + 1, j - l(0)))
             End If
 
             ' Green when i matches an entry of l, red otherwise; empty slots take part with count
