@@ -181,10 +181,10 @@ Public Class Neuron_class
         For i = 0 To listawylosowanych.Count - 1
             listawylosowanych(i).BackgroundImage = listaznaczkow(i)
             listawylosowanych(i).Enabled = False
-            If Application.OpenForms.OfType(Of Main_program.losowe_treningi).Any Then
-                losowe_treningi.NeuronGame.koniecGry(0)
-            End If
         Next
+        If Application.OpenForms.OfType(Of Main_program.losowe_treningi).Any Then
+            losowe_treningi.NeuronGame.koniecGry(0)
+        End If
     End Sub
 
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
