@@ -63,8 +63,8 @@ Public Class neuron
     End Sub
 
     ''' <summary>
-    ''' The end of a hosted board: the score is shown and goes to random training. Giving up
-    ''' reports once per tile, so only the first report counts.
+    ''' The end of a hosted board: the score is shown and goes to random training. Only the first
+    ''' report of a board counts.
     ''' </summary>
     Public Sub koniecGry(punkty As Integer)
         If Not Button1.Enabled Then Exit Sub
