@@ -171,4 +171,21 @@ Public Class MemoryTechniquesTests
         Assert.Equal(2, gra.punkty)
         Assert.Equal(2, gra.szanse)
     End Sub
+
+    ''' <summary>
+    ''' Counting in memory: answer slots holding 1, 3, 3, 3 are in a valid ascending order, so every
+    ''' slot, the middle one of the tie too, turns green.
+    ''' </summary>
+    <Fact>
+    Public Sub CountingTiesInAscendingOrderAreAllGreen()
+        Dim gra As New Liczenie_w_pamieci_Class
+        Dim pole = Function(nazwa As String) GetType(Liczenie_w_pamieci_Class).GetField(nazwa, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(gra)
+        Dim sloty = Enumerable.Range(0, 4).Select(Function(i) New PictureBox).ToArray()
+        CType(pole("lista_druga"), List(Of Integer)).AddRange({1, 3, 3, 3})
+        CType(pole("listaPCBox2"), List(Of PictureBox)).AddRange(sloty)
+
+        gra.sprawdz(New Panel)
+
+        Assert.All(sloty, Sub(slot) Assert.Equal(Color.LightGreen, slot.BackColor))
+    End Sub
 End Class
