@@ -546,6 +546,8 @@ Public Class reader
     Private Sub Label3_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label3.MouseUp
         isInResizing = False
         buduj(liczydlo)
+        iloscstro = testStron()
+        Label2.Text = znajdujesiena.ToString & "/" & iloscstro.ToString
     End Sub
 
     ''' <summary>
@@ -560,8 +562,10 @@ Public Class reader
             If isInResizing = False Then
             Else
 
-                If Width < maxSzer + 130 Then
-                    If e.X >= 0 Then
+                If Width <= maxSzer + 130 Then
+                    ' At or below the minimum width only a widening drag (to the left) is applied;
+                    ' a shrinking drag snaps the width back to maxSzer + 130.
+                    If e.X <= 0 Then
                         Width = Width - (2 * e.X)
 
                         If Form1.kolumna = 2 Then
@@ -608,10 +612,10 @@ Public Class reader
     End Sub
 
     ''' <summary>
-    ''' Counts pages by laying out whole pages of labels until the word cursor reaches the last
-    ''' index, and returns the number of pages. The local listaStron is a word index that hides the
+    ''' Counts pages by laying out whole pages of labels until the word cursor passes the last
+    ''' word, and returns the number of pages. The local listaStron is a word index that hides the
     ''' field of the same name; the field is not touched here. For an empty word list the first
-    ''' check already passes (0 &gt;= -1) and the result is 1.
+    ''' check already passes (0 &gt;= 0) and the result is 1.
     ''' </summary>
     Private Function testStron() As Integer
 
@@ -625,7 +629,9 @@ Public Class reader
 
                 For i = listaStron To Form1.listaslow2.Count - 1 Step 1
 
-                    If TextRenderer.MeasureText(text & " " & LTrim(text) & " ", Form1.PublicFontKolumna).Width < szerokoscLabela Then
+                    ' The same fit test as buduj, except that the first word of a line is always
+                    ' taken, so a word wider than the label cannot stop the count.
+                    If TextRenderer.MeasureText(text & " " & Form1.listaslow2(i) & " ", Form1.PublicFontKolumna).Width < szerokoscLabela Or text = "" Then
                         If text = "" Then
                             text = text & Form1.listaslow2(i)
 
@@ -639,9 +645,9 @@ Public Class reader
                 Next
             Next
 
-            ' The check uses Count - 1, so a cursor stopping on the last word also ends the count.
-            If listaStron >= Form1.listaslow2.Count - 1 Then
-                Exit Do ' jeżeli listaStron większe równe ostatniemu miejscu w tablicy to wyjdź
+            ' A cursor stopping on the last word still needs a page for it.
+            If listaStron >= Form1.listaslow2.Count Then
+                Exit Do ' every word has been placed
             Else
                 licznikodxd = licznikodxd + 1
             End If
@@ -704,13 +710,17 @@ Public Class reader
 
     ''' <summary>
     ''' Each entry is drawn at its x offset and y 0 of its label, in kolor1wszejLitery with the
-    ''' column font, on top of the letter the label already shows.
+    ''' column font, on top of the letter the label already shows. The offsets count from the
+    ''' start of the text, which a right-aligned label (wysrodkowanie 1) puts at its width minus
+    ''' the text's width.
     ''' </summary>
     Private Sub rysowanieLiter()
 
         For i As Integer = 0 To listaczerwona.Count - 1
             Dim G As System.Drawing.Graphics = listaLabeli(listaczerwona.Item(i).Item2).CreateGraphics
-            TextRenderer.DrawText(G, listaczerwona.Item(i).Item1, Form1.PublicFontKolumna, New Point(listaczerwona.Item(i).Item3, 0), Form1.kolor1wszejLitery)
+            Dim x As Integer = listaczerwona.Item(i).Item3
+            If Form1.wysrodkowanie = 1 Then x = x + listaLabeli(listaczerwona.Item(i).Item2).Width - TextRenderer.MeasureText(listaLabeli(listaczerwona.Item(i).Item2).Text, Form1.PublicFontKolumna).Width
+            TextRenderer.DrawText(G, listaczerwona.Item(i).Item1, Form1.PublicFontKolumna, New Point(x, 0), Form1.kolor1wszejLitery)
             G.Dispose()
         Next
     End Sub
