@@ -80,24 +80,9 @@ Public Class AssistantTests
         f.Close()
     End Sub
 
-    ''' <summary>
-    ''' Runs on a thread of its own: under Mono, after the reader was opened and Form1 closed on a
-    ''' thread, a message box on that thread closes at once.
-    ''' </summary>
     <Fact>
     Public Sub StartsTheMainProgramBesideItOrOffersTheWindowThatAddsIt()
-        Dim blad As Exception = Nothing
-        Dim watek As New Threading.Thread(Sub()
-                                              Try
-                                                  StartLubAktualizacja()
-                                              Catch ex As Exception
-                                                  blad = ex
-                                              End Try
-                                          End Sub)
-        watek.SetApartmentState(Threading.ApartmentState.STA)
-        watek.Start()
-        watek.Join()
-        If blad IsNot Nothing Then Throw blad
+        NaWatku(AddressOf StartLubAktualizacja)
     End Sub
 
     Private Sub StartLubAktualizacja()
@@ -177,9 +162,9 @@ Public Class AssistantTests
     Private ReadOnly tekst As String = String.Join(" ", Enumerable.Range(0, 300).Select(Function(n) {"czytanie", "szybkie", "to", "umiejetnosc", "ktora", "mozna", "cwiczyc", "w", "nauce", "i", "pracy"}(n * 7 Mod 11)))
 
     ''' <summary>
-    ''' Runs a column reader test on a thread of its own, with its own Form1: the reader's load
-    ''' handles pending messages, and under Mono those of a Form1 closed on the test thread throw and
-    ''' close every open form.
+    ''' Runs a test on a thread of its own, with its own Form1. Under Mono, messages of a Form1
+    ''' closed on the test thread throw and close every open form, and a message box there closes
+    ''' at once.
     ''' </summary>
     Private Sub NaWatku(test As Action)
         Dim blad As Exception = Nothing
